@@ -1,0 +1,555 @@
+Partial Public Class MainMenu
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Installed_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Installed.CellContentClick
+        Dim dg As DataGridView = CType(sender, DataGridView)
+
+        Try
+            If (dg.Columns(e.ColumnIndex).Name = "Column1") Then
+                ' Quotes are removed first so the ".exe" split below yields a bare file name.
+                Dim path As String = CStr(dg.Rows(e.RowIndex).Cells(6).Value).Replace(Chr(34), "")
+                Dim exe As String = path.Substring(0, path.IndexOf(".exe") + 4)  ' 実行ファイル名
+                Dim arg As String = path.Substring(path.IndexOf(".exe") + 4, path.Length - path.LastIndexOf(".exe") - 4)
+                ' 重要 rows are never run, 通常 rows need confirmation, and any other value runs the
+                ' uninstaller without asking.
+                If (dg.Rows(e.RowIndex).Cells(1).Value = "重要") Then
+                    MsgBox("Windowsの動作に必要ソフトは削除できません")
+                Else
+                    If (dg.Rows(e.RowIndex).Cells(1).Value = "通常") Then
+                        Dim msg As String = "このソフトは" + Chr(13) + Chr(10)
+                        If (dg.Rows(e.RowIndex).Cells(4).Value <> "") Then
+                            msg &= dg.Rows(e.RowIndex).Cells(4).Value
+                        Else
+                            msg &= dg.Rows(e.RowIndex).Cells(3).Value
+                        End If
+                        msg += Chr(13) + Chr(10) + "です。本当に削除しますか？"
+
+                        '本当に実行しますか？のメッセージを表示
+                        Confirm.Message.Text = msg
+                        Confirm.nextItem.Text = ""
+                        ' Submit shows "No" and Cancel shows "Yes"; the uninstaller runs only when
+                        ' Confirm reports OK.
+                        Confirm.Submit.Text = "いいえ"
+                        Confirm.Cancel.Text = "はい"
+                        Confirm.Cancel.Visible = True
+                        Confirm.ShowDialog()
+                        ' Cancel is hidden again so later uses of the same Confirm form start
+                        ' without it.
+                        Confirm.Cancel.Visible = False
+
+                        If (Confirm.DialogResult = DialogResult.OK) Then
+
+                            Dim p As System.Diagnostics.Process = New System.Diagnostics.Process
+                            p.StartInfo.FileName = exe
+                            p.StartInfo.Arguments = arg
+                            p.Start()
+                        End If
+                    Else
+                        Dim p As System.Diagnostics.Process = New System.Diagnostics.Process
+                        p.StartInfo.FileName = exe
+                        p.StartInfo.Arguments = arg
+                        p.Start()
+                    End If
+                End If
+            End If
+        Catch ex As Exception
+            ' Any failure, including a missing cell or a failed Process.Start, is shown to the
+            ' user instead of propagating.
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub loadMaster()
+        Dim data As String = ""
+
+        '新しいデータを読み込む
+        If (System.IO.File.Exists(Selnerel.installPath + "\software.dll") = True) Then
+            data = DecryptString(loadFile(Selnerel.installPath, "software.dll"), "<decryption-key>")
+            ' stRec is replaced only when software.dll exists; otherwise it keeps its previous
+            ' value.
+            stRec = Split(data, vbCrLf)
+        End If
+
+    End Sub
+
+    Private Sub ReloadBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadBtn.Click
+        InstalledList()
+    End Sub
+
+
+    Private Sub UninstallBtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UninstallBtn.Click
+        Dim MyProcess As System.Diagnostics.Process
+        MyProcess = System.Diagnostics.Process.Start("appwiz.cpl")
+    End Sub
+
+    Public Sub setreport()
+        Try
+            Dim info As PCInfo = getPCInfo()
+
+            ' OS名取得
+            Dim os As String = info.OSName.Replace("Microsoft ", "").Replace("Microsoft® ", "")
+
+            ' CPU名とデータバス幅を取得
+            Dim cpu As String = Trim(info.CPUName) + " " + Trim(info.CPUType) + "bit"
+            Dim mem As String = info.MemorySize & " MB"
+            Dim mbName As String = ""
+            Dim Vendor As String = ""
+            Dim Ver As String = ""
+
+            Dim objWMI As Object = CreateObject("WbemScripting.SWbemLocator")
+            Dim objItems As Object = objWMI.ConnectServer.ExecQuery("Select * From Win32_ComputerSystemProduct")
+            Dim objItm As Object
+            ' When WMI returns several products, the last one's values are used.
+            For Each objItm In objItems
+                mbName = objItm.Name
+                Vendor = objItm.Vendor
+                Ver = objItm.Version
+            Next
+
+            ReportBrowser.Navigate("http://support.example/app/help/bug.php?id=" + Selnerel.id + _
+                "&mac=" + Selnerel.mac + _
+                "&cpu=" + cpu + _
+                "&mem=" + mem + _
+                "&os=" + os + _
+                "&model=" + mbName + _
+                "&vendor=" + Vendor + _
+                "&version=" + Ver _
+            )
+            ReportBrowser.Select()
+            ReportBrowser.IsWebBrowserContextMenuEnabled = False
+            ' Releases the late-bound WMI references; any failure above is swallowed and the page
+            ' is not opened.
+            objItems = Nothing
+            objItm = Nothing
+            objWMI = Nothing
+        Catch ex As Exception
+        End Try
+    End Sub
+
+
+    Public Sub setProcessList()
+        ProcessList.Rows.Clear()
+
+        Dim Os As String = ""
+        Dim dummy As System.Drawing.Icon = getExeIcon("C:\Windows\system32\command.com")
+
+        Dim p() As System.Diagnostics.Process
+        p = System.Diagnostics.Process.GetProcesses()
+        Dim winDir As String = Environment.GetFolderPath(Environment.SpecialFolder.System).ToLower
+
+        For i = 0 To p.Length - 1
+            Dim rw As New DataGridViewRow
+            Dim exe As String = ""
+            Dim pri As String = ""
+            rw.CreateCells(ProcessList)
+
+            rw.Cells(2).Value = p(i).ProcessName
+            ' The Idle process is skipped before any module or priority lookup.
+            If p(i).ProcessName = "Idle" Then
+                Continue For
+            End If
+
+            Try
+                Dim pss As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(p(i).Id)
+
+                ' 実行ファイル名取得
+                Try
+                    exe = pss.MainModule.FileName
+                    ' Trims anything before the drive letter, e.g. "\??\C:\a.exe" has ':' at index
+                    ' 5 and becomes "C:\a.exe".
+                    If (exe.IndexOf(":") <> 1) Then
+                        exe = exe.Substring(exe.IndexOf(":") - 1)
+                    End If
+                Catch exx As System.ComponentModel.Win32Exception
+
+                End Try
+
+                ' 優先度読み込み
+                Try
+                    pri = pss.PriorityClass.ToString
+                Catch e As System.ComponentModel.Win32Exception
+                    ' A process whose priority cannot be read is left out of the list entirely.
+                    Continue For
+                End Try
+
+                Try
+                    Select Case pri
+                        ' RealTime is shown as 高 like High, so saving such a row writes 128
+                        ' (High).
+                        Case "RealTime"
+                            rw.Cells(0).Value = "高"
+                        Case "High"
+                            rw.Cells(0).Value = "高"
+                        Case "AboveNormal"
+                            rw.Cells(0).Value = "通常以上"
+                        Case "Normal"
+                            rw.Cells(0).Value = "通常"
+                        Case "BelowNormal"
+                            rw.Cells(0).Value = "通常以下"
+                        Case "Idle"
+                            rw.Cells(0).Value = "低"
+                        Case Else
+                            ' 上書きしない
+                    End Select
+                Catch ex As Exception
+                    ' 無視して続行
+                End Try
+
+                ' 実行ファイル名をもとにアイコンと企業名を取得
+                rw.Cells(3).Value = exe
+                If getExeIcon(exe) IsNot Nothing Then
+                    rw.Cells(1).Value = getExeIcon(exe.Replace(Chr(34), "")).ToBitmap
+                Else
+                    rw.Cells(1).Value = dummy.ToBitmap
+                End If
+
+                If exe = "" Then
+                    Continue For
+                Else
+                    Dim AppVersion As FileVersionInfo = FileVersionInfo.GetVersionInfo(exe)
+
+                    Dim ProcName As String = pss.ProcessName
+                    If AppVersion.FileDescription <> "" Then ProcName = AppVersion.FileDescription
+                    rw.Cells(2).Value = ProcName
+                    rw.Cells(4).Value = AppVersion.CompanyName
+
+                End If
+            Catch ex As Exception
+
+            End Try
+
+            ' 重複の回避
+            If Os.IndexOf(exe) = -1 Then
+                If exe.ToLower.IndexOf(winDir) >= 0 Then
+
+                Else
+                    ProcessList.Rows.Add(rw)
+                    Os = Os + exe + vbCrLf
+                End If
+            End If
+
+        Next
+        ProcessList.Sort(ProcessList.Columns(2), ComponentModel.ListSortDirection.Ascending)
+
+    End Sub
+
+    Public Function getChangeOnProcess(ByVal sender As DataGridView) As String
+        Dim stret As String = String.Empty
+        Dim intRowCount As Integer = 0
+        Dim strTmp As String = ""
+        Dim itmData() As String = Nothing
+        If (System.IO.File.Exists(Selnerel.installPath + "\process.conf") = True) Then
+            strTmp = loadFile(Selnerel.installPath, "process.conf")
+            itmData = Split(strTmp, vbCrLf)
+        End If
+        For Each Line As DataGridViewRow In sender.Rows
+            ' Reads the value now in the cell editor, so a priority chosen but not yet committed
+            ' is still saved.
+            Dim strTmp2 As String = Line.Cells(0).GetEditedFormattedValue(intRowCount, Nothing)
+            Dim exe As String = Line.Cells(3).Value    '実行ファイル名
+            Dim prio As Integer
+            ' These numbers are the Win32 priority-class values that ProcessPriorityClass uses
+            ' (256 RealTime, 128 High, 32768 AboveNormal, 32 Normal, 16384 BelowNormal, 64 Idle),
+            ' so setPriority can assign prio directly. prio has no initializer, so a row whose
+            ' text matches no case keeps the previous row's value, or 0 on the first row.
+            Select Case strTmp2
+                Case "リアルタイム"
+                    prio = 256
+                Case "高"
+                    prio = 128
+                Case "通常以上"
+                    prio = 32768
+                Case "通常"
+                    prio = 32
+                Case "通常以下"
+                    prio = 16384
+                Case "低"
+                    prio = 64
+            End Select
+            ' With no saved process.conf, no priority is changed on this call; the rows are only
+            ' returned for saving.
+            If strTmp <> "" Then
+                For i As Integer = 0 To itmData.Length - 1
+                    If itmData(i) <> "" Then
+                        Dim detail() As String = Split(itmData(i), ",")
+                        ' Each saved line is "priority,path" as built below; only a process whose
+                        ' saved value differs from the grid is changed.
+                        If exe = detail(1) And prio <> CDbl(detail(0)) Then
+                            ' 優先度を書き換え
+                            setPriority(exe, prio)
+                        End If
+                    End If
+                Next
+            End If
+            ' One line per grid row, e.g. "32,C:\App\app.exe".
+            stret = stret & prio & "," & exe & vbCrLf
+            intRowCount += 1
+        Next
+
+        Return stret
+    End Function
+
+    Sub setPriority(ByVal path As String, ByVal priority As Integer)
+        Dim plist() As Process = Process.GetProcesses()
+        For Each p As Process In plist
+            Try
+                ' Matches by exact full path as a string; processes whose module cannot be read
+                ' are skipped by the catch.
+                If p.MainModule.FileName = path And p.PriorityClass <> priority Then
+                    p.PriorityClass = priority
+                End If
+            Catch ex As Exception
+                ' 対象外なので何もしない
+            End Try
+        Next
+    End Sub
+
+    Sub ProcessFix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles doCPU.Click
+        ' プロセス情報を保存
+        saveFile(Selnerel.installPath, "process.conf", getChangeOnProcess(ProcessList))
+        EndCPU.Visible = True
+    End Sub
+
+    Sub ProcessLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reLoad.Click, Button33.Click
+        For i As Integer = 0 To ProcessList.RowCount - 1 Step 1
+            ProcessList.Rows.RemoveAt(0)
+        Next
+        setProcessList()
+    End Sub
+
+    Private Sub Path_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indexExe.Click, Button34.Click
+        Dim ofDialog As New OpenFileDialog()
+
+        'はじめのファイル名を指定する
+        'はじめに「ファイル名」で表示される文字列を指定する
+        ofDialog.FileName = ""
+        'はじめに表示されるフォルダを指定する
+        '指定しない（空の文字列）の時は、現在のディレクトリが表示される
+        ofDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
+        'オブジェクトを指定するフィルタ
+        ofDialog.Filter = "アプリケーション(*.exe;*.com)|*.exe;*.com|すべてのファイル(*.*)|*.*"
+        'デフォルトで表示されるフィルタを指定
+        ofDialog.FilterIndex = 1
+        'タイトルを設定する
+        ofDialog.Title = "優先度を変更するソフトウエアを選択してください"
+
+        If ofDialog.ShowDialog() = DialogResult.OK Then
+            Dim dummy As System.Drawing.Icon = getExeIcon("C:\Windows\system32\command.com")
+
+            Dim filepath As String = ofDialog.FileName
+            Dim rw As New DataGridViewRow
+            Dim exe As String = ""
+            rw.CreateCells(ProcessList)
+
+            ' A file added by hand starts at 通常 and is not checked against rows already in the
+            ' list.
+            rw.Cells(0).Value = "通常"
+
+            ' 実行ファイル名をもとにアイコンと企業名を取得
+            rw.Cells(3).Value = filepath
+            If getExeIcon(filepath) IsNot Nothing Then
+                rw.Cells(1).Value = getExeIcon(filepath.Replace(Chr(34), "")).ToBitmap
+            Else
+                rw.Cells(1).Value = dummy.ToBitmap
+            End If
+
+            Dim AppVersion As FileVersionInfo = FileVersionInfo.GetVersionInfo(filepath)
+
+            If AppVersion.FileDescription <> "" Then
+                rw.Cells(2).Value = AppVersion.FileDescription
+            Else
+                rw.Cells(2).Value = "名称不明"
+            End If
+            If AppVersion.CompanyName <> "" Then
+                rw.Cells(4).Value = AppVersion.CompanyName
+            Else
+                rw.Cells(4).Value = "不明"
+            End If
+
+            ProcessList.Rows.Add(rw)
+        End If
+
+    End Sub
+
+    Public Sub setStartUpList()
+        StartUpList.Visible = False
+        StartUpList.Rows.Clear()
+
+        Dim pass(), stTmp() As String
+        Dim data As String = ""
+        '新しいデータを読み込む
+        If (System.IO.File.Exists(Selnerel.installPath + "\startup.conf") = True) Then
+            data = DecryptString(loadFile(Selnerel.installPath, "startup.conf"), "<decryption-key>")
+            stTmp = Split(data, vbCrLf)
+        End If
+
+        Dim Icon As System.Drawing.Icon = Nothing
+        Dim programs As String
+        Dim winDir As String = ""
+        programs = ""
+        Try
+            Icon = getExeIcon(Environment.GetFolderPath(Environment.SpecialFolder.System) & "\command.com")
+            winDir = Environment.GetFolderPath(Environment.SpecialFolder.System).ToLower
+
+
+            ' レジストリから
+            programs = programs + getStartUpListFromDir("S")    ' Service
+            programs = programs + getStartUpListFromReg("HKEY_CURRENT_USER", "C")
+            programs = programs + getStartUpListFromReg("HKEY_LOCAL_MACHINE", "L")
+            programs = programs + getStartUpListFromDisenableReg()
+            programs = programs + getStartUpListFromDisenableFile()
+
+        Catch ex As Exception
+        End Try
+
+        ' Splitting on CR alone leaves the LF at the start of every piece after the first, e.g.
+        ' "\nC,...", which is why a two-character flag is cut to its last character below.
+        pass = programs.Split(Chr(13))
+
+        For Each str As String In pass
+            Try
+                Dim prg() As String = str.Split(",")
+                ' A command that contains a comma yields more than four fields, and the trailing
+                ' empty piece yields one; both are skipped.
+                If prg.Length = 4 Then
+
+                    Dim flag As String = prg(0)
+                    Dim exename As String = prg(1)
+                    Dim path As String = prg(2)
+
+                    '"を削除してからの処理
+                    Dim ch As Integer = path.LastIndexOf("\"c)
+                    If ch > 0 Then
+                        If path.IndexOf(" ", ch) > 0 Then
+                            path = path.Substring(0, path.IndexOf(" ", ch))
+                        End If
+                    End If
+
+                    Try
+                        ' 存在しないものは除く
+                        path = path.Replace(Chr(34), "")
+                        ' Entries whose file no longer exists are not listed.
+                        If System.IO.File.Exists(path) = False Then
+                            Continue For
+                        End If
+                        If flag.Length = 2 Then
+                            flag = flag.Substring(1, 1)
+                        End If
+                    Catch ex As Exception
+
+                    End Try
+
+                    Try
+                        If path.ToLower.IndexOf(winDir) < 0 Then
+                            Dim rw As New DataGridViewRow
+
+                            Try
+                                ' 表示登録
+                                rw.CreateCells(StartUpList)
+                                rw.Cells(0).Value = prg(3)
+                                If getExeIcon(path) IsNot Nothing Then
+                                    rw.Cells(2).Value = getExeIcon(path).ToBitmap
+                                Else
+                                    rw.Cells(2).Value = Icon.ToBitmap
+                                End If
+                                Dim AppVersion As FileVersionInfo = FileVersionInfo.GetVersionInfo(path)
+                                rw.Cells(3).Value = exename
+                                If AppVersion.FileDescription <> "" Then rw.Cells(3).Value = AppVersion.FileDescription
+                                ' An entry whose name is "system" is not listed.
+                                If rw.Cells(3).Value = "system" Then
+                                    Continue For
+                                End If
+                                rw.Cells(6).Value = path
+                                rw.Cells(7).Value = AppVersion.CompanyName
+                                rw.Cells(8).Value = flag
+                                rw.Cells(9).Value = exename
+                                rw.Cells(10).Value = prg(2)
+                                rw.Cells(11).Value = prg(3)
+                            Catch exx As Exception
+
+                            End Try
+
+                            Dim flg As Boolean = False
+                            Try
+                                ' 表示初期化
+                                For i As Integer = 0 To stTmp.Length - 1
+                                    If stTmp(i) <> "" Then
+                                        Dim itmData() As String = Split(stTmp(i), ",")
+                                        If rw.Cells(3).Value = itmData(0) Then
+                                            If itmData(1) = "有効" Then
+                                                rw.Cells(1).Value = True
+                                            Else
+                                                rw.Cells(1).Value = False
+                                            End If
+                                            rw.Cells(4).Value = itmData(2)
+                                            rw.Cells(5).Value = itmData(3)
+                                            flg = True
+                                        End If
+                                    End If
+                                    ' A row with no matching entry in startup.conf is shown as
+                                    ' enabled.
+                                    If flg = False Then rw.Cells(1).Value = True
+                                    rw.Cells(1).ReadOnly = True
+                                Next
+                            Catch exx As Exception
+
+                            End Try
+
+
+                            Try
+                                ' Keeps the text from the last backslash onward, backslash
+                                ' included, e.g. "C:\a\b.exe" becomes "\b.exe".
+                                Dim ch2 As Object = rw.Cells(3).Value.LastIndexOf("\"c)
+                                If ch2 > 0 Then
+                                    rw.Cells(3).Value = rw.Cells(3).Value.Substring(ch2)
+                                End If
+                            Catch exx As Exception
+
+                            End Try
+
+                            Try
+                                StartUpList.Rows.Add(rw)
+                            Catch exx As Exception
+
+                            End Try
+
+
+                        End If
+                    Catch ex As Exception
+
+                    End Try
+
+                End If
+            Catch ex As Exception
+
+            End Try
+
+        Next
+        StartUpList.Sort(StartUpList.Columns(3), ComponentModel.ListSortDirection.Ascending)
+        StartUpList.Visible = True
+    End Sub
+
+    Public Function getStartUpListFromReg(ByVal area As String, ByVal flag As String) As String
+        ' スタートアップデータ読み込み
+        Dim registables As String = ""
+        Dim item As String = ""
+        Dim fileName() As String
+
+        Try
+            fileName = GetSubValueNames(area, "Software\Microsoft\Windows\CurrentVersion\Run\")
+            For i = 0 To fileName.Length - 1
+                item = ReadKey(area, "Software\Microsoft\Windows\CurrentVersion\Run", fileName(i))
+                ' Each value under Run becomes "flag,valueName,command,True"; on an exception the
+                ' lines gathered so far are returned.
+                registables += flag + "," + fileName(i) + "," + item + ",True" + vbCrLf
+            Next
+        Catch ex As Exception
+
+        End Try
+
+        Return registables
+
+    End Function
+
+
+End Class

@@ -1,0 +1,514 @@
+Imports System.IO
+Imports System.Management
+
+
+Partial Public Class MainMenu
+    Inherits System.Windows.Forms.Form
+
+    Public Function getStartUpListFromDir(ByVal flag As String) As String
+
+        Dim startUpDirStr As String = ""
+        Dim targetPath As String = ""
+
+        ' One Try covers the whole scan. An error on any file, such as a shortcut whose target no
+        ' longer exists, ends the scan and returns only the lines gathered before it.
+        Try
+
+            Dim startupPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Startup)
+
+            Dim files() As String = IO.Directory.GetFiles(startupPath, "*")
+            ' The shared startup folder is derived by replacing the user name in the per-user
+            ' startup path with "All Users".
+            Dim filesx() As String = IO.Directory.GetFiles(startupPath.Replace(Environment.UserName, "All Users"), "*")
+
+            ' When both folders are empty the upper bound is -1, which gives an empty array.
+            Dim filesWhole(files.Length + filesx.Length - 1) As String
+            Array.Copy(files, filesWhole, files.Length)
+            Array.Copy(filesx, 0, filesWhole, files.Length, filesx.Length)
+
+            Dim shell = CreateObject("Wscript.Shell")
+
+            For Each f As String In filesWhole
+                If f.IndexOf(".lnk") > 0 Then
+                    Dim shortcut = shell.CreateShortcut(f)
+                    targetPath = shortcut.TargetPath
+                    Dim vi As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(targetPath)
+                    ' Each line is "source,shortcut path,target,True". The last field marks the
+                    ' item as currently enabled.
+                    startUpDirStr = startUpDirStr & flag & "," & f & "," & targetPath & ",True" & vbCrLf
+                End If
+            Next
+        Catch ex As Exception
+        End Try
+
+        Return startUpDirStr
+
+    End Function
+
+    Public Function getStartUpListFromDisenableReg() As String
+
+        Dim str As String = ""
+        Dim targetPath As String = ""
+        Try
+
+            Dim names As String() = Registry.GetSubKeyNames("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\")
+
+            For i As Integer = 0 To names.Length - 1
+                Dim Hkey As String = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" & names(i), "hkey")
+                targetPath = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" & names(i), "command")
+                ' The record's "hkey" value tells which Run key the item came from: "L" is the
+                ' machine's Run key and anything else is treated as the user's ("C").
+                If Hkey = "HKLM" Then
+                    ' The last field is False because these records describe disabled items.
+                    str = str & "L," & names(i) & "," & targetPath & ",False" & vbCrLf
+                Else
+                    str = str & "C," & names(i) & "," & targetPath & ",False" & vbCrLf
+                End If
+            Next
+
+        Catch ex As Exception
+        End Try
+
+        Return str
+
+    End Function
+
+    Public Function getStartUpListFromDisenableFile() As String
+
+        Dim str As String = ""
+        Dim targetPath As String = ""
+        Try
+
+            Dim names As String() = Registry.GetSubKeyNames("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\")
+
+            For i As Integer = 0 To names.Length - 1
+                ' This turns the "^" back into "\" to rebuild the full shortcut path that
+                ' enableStartup recreates.
+                Dim disc As String = names(i).Replace("^", "\")
+                targetPath = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" & names(i), "command")
+                str = str & "S," & disc & "," & targetPath & ",False" & vbCrLf
+
+            Next
+        Catch ex As Exception
+        End Try
+
+        Return str
+
+    End Function
+
+    Public Function getChangeOnStartup(ByVal sender As DataGridView) As String
+        Dim r As String = String.Empty
+        Dim e As DataGridViewDataErrorContexts
+        Dim count As Integer = 0
+        ' Row processing fills 0 to 80 of the bar, and StartFix_Click sets the rest. For example,
+        ' with 40 rows each row adds 2. With 3 rows each adds 26.67 and the last row rounds to 80.
+        Dim per As Double = 80 / sender.RowCount
+
+        For Each rw As DataGridViewRow In sender.Rows
+
+            ' The edited value is read so a checkbox the user has just clicked counts even before
+            ' the edit is committed. It comes back as "True" or "False".
+            Dim currentValue As String = rw.Cells(0).GetEditedFormattedValue(count, e)
+            ' Columns 8 to 11 hold the source letter, the identifier (shortcut path or value
+            ' name), the command and the original state.
+            Dim type As String = rw.Cells(8).Value
+            Dim disc As String = rw.Cells(9).Value
+            Dim path As String = rw.Cells(10).Value
+            Dim orgnl As String = rw.Cells(11).Value
+
+            r = r & currentValue & "," & type & "," & disc & "," & path & vbCrLf
+
+            ' Only rows whose check state differs from column 11, the state when the list was
+            ' loaded, touch the system. Unchanged rows are only logged in r.
+            If currentValue = "True" And orgnl = "False" Then
+                enableStartup(type, disc, path)
+            ElseIf currentValue = "False" And orgnl = "True" Then
+                disenableStartup(type, disc, path)
+            End If
+
+            count = count + 1
+
+            System.Threading.Thread.Sleep(100)
+
+            ProgressBar2.Value = count * per
+        Next
+
+
+        Return r
+    End Function
+
+    Public Sub enableStartup(ByVal type As String, ByVal disc As String, ByVal path As String)
+
+        Try
+
+
+            Select Case type
+
+
+                Case "S"
+                    ''ショートカットを作成'''
+                    Dim shell = CreateObject("Wscript.Shell")
+
+                    Dim shortcut = shell.CreateShortcut(disc)
+
+                    shortcut.TargetPath = path
+
+                    shortcut.Save()
+
+                    ' Registry key names cannot contain "\", so the shortcut path is stored with
+                    ' "^" in its place, as getStartUpListFromDisenableFile expects.
+                    disc = disc.Replace("\", "^")
+
+                    ' The record is removed only after the shortcut is saved. If saving throws,
+                    ' the Catch skips this line and the item still shows as disabled.
+                    Registry.DeleteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder", disc)
+
+
+                Case "L"
+
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run", disc, "REG_SZ", path)
+                    Registry.DeleteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg", disc)
+
+                Case "C"
+
+                    Registry.WriteKey("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run", disc, "REG_SZ", path)
+                    Registry.DeleteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg", disc)
+
+            End Select
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Public Sub disenableStartup(ByVal type As String, ByVal disc As String, ByVal path As String)
+
+        Try
+            Select Case type
+
+                Case "S"
+
+                    ''ショートカットを削除''
+                    If System.IO.File.Exists(disc) Then
+                        System.IO.File.Delete(disc)
+                    End If
+
+                    Dim f As String = disc.Replace("\", "^")
+
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "backup", "REG_SZ", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "command", "REG_SZ", path)
+                    ' This keeps only the file name of the target, for example "C:\Tools\app.exe"
+                    ' gives "app.exe". A path with no "\" gives LastIndexOf -1, so the whole
+                    ' string is kept.
+                    Dim itemName As String = path.Substring(path.LastIndexOf("\"c) + 1)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "item", "REG_SZ", itemName)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "location", "REG_SZ", "Startup")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "path", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+
+                Case "L"
+
+                    ' The Run value is removed before the disabled record is written. If the
+                    ' removal throws, no record is written and the item stays enabled.
+                    Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run", disc)
+
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "command", "REG_SZ", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "hkey", "HKLM", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "inimapping", "REG_SZ", "0")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "item", "REG_SZ", disc)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "key", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+
+
+                Case "C"
+
+                    Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run", disc)
+
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "command", "REG_SZ", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "hkey", "HKCU", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "inimapping", "REG_SZ", "0")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "item", "REG_SZ", disc)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "key", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+
+
+            End Select
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Public Sub StartFix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles doStartup.Click
+
+
+        getChangeOnStartup(StartUpList)
+
+        ProgressBar2.Value = 80
+
+        ' The list is reloaded so that column 11 matches the new state before any further changes.
+        setStartUpList()
+
+        ProgressBar2.Value = 100
+
+        EndStart.Visible = True
+
+    End Sub
+
+    Public Sub restoreReg(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rest.Click
+
+        Try
+
+
+            Dim his As String = Common.loadFile(My.Forms.Selnerel.installPath, RestoreHistory.Text + ".ger")
+
+            For Each his1 As String In Split(his, vbCrLf)
+
+                ' Fields are split on "###": 1 is the value type, 2 the hive, 3 the key, 4 the
+                ' value name and 5 the data. Field 0 is not used.
+                Dim hisArray As String() = Split(his1, "###")
+
+                ' Each line has its own Try, so a short or blank line, such as the one after a
+                ' trailing CrLf, is skipped and the remaining lines are still written.
+                Try
+                    Registry.WriteKey(hisArray(2), hisArray(3), hisArray(4), hisArray(1), hisArray(5))
+                Catch ex As Exception
+                End Try
+
+            Next
+            MsgBox("ロールバックが完了しました")
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Public Sub RestoreHistory_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim files() As String = IO.Directory.GetFiles(My.Forms.Selnerel.installPath, "*.reg")
+        Dim FileStr = ""
+
+        For i As Integer = 0 To files.Length - 1
+            FileStr = FileStr & files(i) & vbCrLf
+            Dim slash As Integer = files(i).LastIndexOf("\"c) + 1
+            ' The first 19 characters of the file name are the "yyyy-MM-dd HH-mm-ss" stamp that
+            ' BackupHistory_Click also uses as the restore point description, so this is the key
+            ' matched against item.description below. A name shorter than 19 characters throws
+            ' here.
+            Dim fn As String = files(i).Substring(slash, 19)
+            ' The combo box's item 0 is the blank entry added by setRestoreList, so the selected
+            ' index is one past the file index.
+            If i = RestoreHistory.SelectedIndex - 1 Then
+                restoreReg(files(i))
+
+                Dim wmi, item
+                wmi = GetObject("winmgmts:\\.\root\default").InstancesOf("systemrestore")
+
+                For Each item In wmi
+                    If item.description = fn Then
+                        Dim oWMI As Object
+                        oWMI = GetObject("winmgmts:{impersonationLevel=impersonate}!root/default:SystemRestore")
+                        Dim result = oWMI.Restore(item.sequencenumber)
+                        ' A return value of 0 means the restore was accepted. Only then is the
+                        ' machine restarted with shutdown -r so the restore can take effect.
+                        If result <> 0 Then
+                            MsgBox("リストアに失敗しました")
+                        Else
+                            Dim psi As New System.Diagnostics.ProcessStartInfo()
+                            psi.FileName = "shutdown.exe"
+                            psi.Arguments = "-r"
+                            psi.CreateNoWindow = True
+                            MsgBox("リストアが完了しました。再起動します")
+                            Dim p As System.Diagnostics.Process
+                            p = System.Diagnostics.Process.Start(psi)
+                        End If
+                    End If
+                Next
+            End If
+        Next
+    End Sub
+
+    Public Sub restoreReg(ByVal path)
+        If IO.File.Exists(path) Then
+            Dim psi As New System.Diagnostics.ProcessStartInfo()
+            psi.FileName = "regedit"
+            psi.UseShellExecute = True
+            psi.CreateNoWindow = False
+            ' The path is quoted so that install paths containing spaces reach regedit as one
+            ' argument.
+            psi.Arguments = "/i " & """" & path & """"
+            Dim p As System.Diagnostics.Process
+            p = System.Diagnostics.Process.Start(psi)
+        End If
+    End Sub
+
+    Public Sub setRestoreList()
+
+        Dim files() As String = IO.Directory.GetFiles(My.Forms.Selnerel.installPath, "*.ger")
+        Dim FileStr = ""
+
+        RestoreHistory.Items.Clear()
+        ' The blank first entry means index 0 selects no backup. The other handlers rely on this
+        ' offset.
+        RestoreHistory.Items.Add("")
+
+
+        For i As Integer = 0 To files.Length - 1
+            Try
+                Dim fi As New System.IO.FileInfo(files(i))
+                If fi.Length > 10 Or True Then
+                    FileStr = FileStr & files(i) & vbCrLf
+                    Dim slash As Integer = files(i).LastIndexOf("\"c) + 1
+                    ' Only the 19-character timestamp is shown, and it is also the base name used
+                    ' to load the matching ".ger" file.
+                    files(i) = files(i).Substring(slash, 19)
+                    RestoreHistory.Items.Add(files(i))
+                End If
+            Catch ex As Exception
+            End Try
+
+        Next
+
+        RestoreHistory.SelectedIndex = 0
+
+    End Sub
+
+    Public Sub BackupHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+        Dim sn As DateTime
+        sn = DateTime.Now
+        ' Hyphens replace the colons because colons are not allowed in file names. This
+        ' 19-character stamp is both the export file name and the restore point description.
+        Dim dateStr As String = sn.ToString("yyyy-MM-dd HH-mm-ss")
+
+        Dim files() As String = IO.Directory.GetFiles(My.Forms.Selnerel.installPath, "*.reg")
+        Dim upper = 5
+
+        ' This loop deletes from index 0 up to Length - 5, which keeps four of the files GetFiles
+        ' returns before the new export is added. For example, with 7 files indices 0 to 2 are
+        ' deleted. With fewer than 5 files the upper bound is below 0 and nothing is deleted.
+        For i As Integer = 0 To files.Length - upper
+            System.IO.File.Delete(files(i))
+        Next
+
+        ' regedit is started without waiting, so the export may still be running while the restore
+        ' point is created.
+        backupReg(My.Forms.Selnerel.installPath + "\" + dateStr + ".reg")
+
+
+        Dim sr As ManagementClass = New ManagementClass("root\default:SystemRestore")
+
+        ' For SystemRestore.CreateRestorePoint, 0 is the application-install restore point type
+        ' and 100 is the begin-system-change event type.
+        sr.InvokeMethod("CreateRestorePoint", _
+                        New Object() {dateStr, 0, 100})
+
+        setRestoreList()
+
+    End Sub
+
+    Private Sub backupReg(ByVal path)
+        Dim psi As New System.Diagnostics.ProcessStartInfo()
+        psi.FileName = "regedit"
+        psi.UseShellExecute = True
+        psi.CreateNoWindow = False
+        psi.Arguments = "/e " & """" & path & """"
+        Dim p As System.Diagnostics.Process
+        p = System.Diagnostics.Process.Start(psi)
+    End Sub
+
+    Private Sub InitDisable()
+
+        MenuItemTune.Enabled = False
+        MenuItemStartup.Enabled = False
+        MenuItemUninstall.Enabled = False
+        MenuItemCPU.Enabled = False
+        MenuItemWindows.Enabled = False
+        MenuItemSecure.Enabled = False
+        MenuItemRollback.Enabled = False
+
+        Dis1.Visible = True
+        Dis2.Visible = True
+        Dis3.Visible = True
+        Dis4.Visible = True
+        Dis5.Visible = True
+        Dis6.Visible = True
+        Dis7.Visible = True
+
+    End Sub
+
+    Private Sub InitRadix()
+        MenuItemStartup.Visible = False
+        MenuItemUninstall.Visible = False
+        MenuItemCPU.Visible = False
+        MenuItemWindows.Visible = False
+        MenuItemSecure.Visible = False
+        MenuItemLicence2.Visible = False
+        MenuItemPurchase.Visible = True
+
+        Menu02.Visible = False
+        Menu03.Visible = False
+        Menu04.Visible = False
+        Menu05.Visible = False
+        Menu06.Visible = False
+        Menu09.Visible = False
+        Menu13.Visible = True
+
+        ' The remaining buttons are moved up 42 pixels apart to close the gaps left by the hidden
+        ' ones.
+        Menu13.Location = New System.Drawing.Point(5, 86)
+        Menu07.Location = New System.Drawing.Point(5, 128)
+        Menu08.Location = New System.Drawing.Point(5, 170)
+        Menu10.Location = New System.Drawing.Point(5, 212)
+
+        Label7.Visible = False
+
+        Button8.Visible = False
+        Button9.Visible = False
+        Button10.Visible = False
+        Button11.Visible = False
+        Button14.Visible = False
+        Button56.Visible = True
+
+        Navi02.Visible = False
+
+        LabelMenu02.Visible = False
+        LabelMenu03.Visible = False
+        LabelMenu04.Visible = False
+        LabelMenu05.Visible = False
+        LabelMenu06.Visible = False
+        LabelMenu07.Text = "ライセンスの適用・延長処理を行います"
+        LabelMenu09.Visible = False
+        LabelMenu13.Visible = True
+
+        GroupStudy2.Visible = False
+
+        Navi03.Location = New Point(13, 80)
+        Label12.Location = New Point(57, 80)
+        Button56.Location = New Point(13, 106)
+        LabelMenu13.Location = New Point(44, 108)
+        Button12.Location = New Point(13, 137)
+        LabelMenu07.Location = New Point(44, 139)
+        Button13.Location = New Point(13, 170)
+        LabelMenu08.Location = New Point(44, 172)
+        Button15.Location = New Point(13, 201)
+        LabelMenu10.Location = New Point(44, 203)
+
+        CheckIEAddon.Checked = False
+        CheckFFAddon.Checked = False
+        CheckGCAddon.Checked = False
+
+        Button7.Visible = False
+        Button8.Visible = False
+        Button9.Visible = False
+        Button10.Visible = False
+        Button11.Visible = False
+
+        LabelMenu02.Visible = False
+        LabelMenu03.Visible = False
+        LabelMenu04.Visible = False
+        LabelMenu05.Visible = False
+        LabelMenu06.Visible = False
+
+    End Sub
+
+End Class

@@ -1,0 +1,282 @@
+Imports System.IO
+Imports System.Text
+Imports System.Windows.Forms
+Imports System.ServiceProcess
+
+Imports VB = Microsoft.VisualBasic
+
+Imports System.Security.Cryptography
+
+Module Mod_Master
+
+    Public Sub setMaster()
+        Dim Master As String = ""
+
+        Dim Sheet As String = ""
+        Dim OSList() As String = Nothing
+        Dim Line() As String = Nothing
+
+        Try
+            Try
+                Master = DecryptString(loadFile(Selnerel.installPath, "Selnerel.dll"), "DECRYPTION_KEY_PLACEHOLDER")
+                Form_Master.Master.AutoGenerateColumns = False
+                Line = VB.Split(Master, vbCrLf)
+            Catch ex As Exception
+                ' If reading fails, the file is deleted, fetched again and decrypted once more. If
+                ' that also fails, Line stays Nothing and each later step fails into its own
+                ' message.
+                Try
+                    deleteFile(Selnerel.installPath, "Selnerel.dll")
+                    updateFile(Selnerel.installPath, "Selnerel.dll")
+                    Master = DecryptString(loadFile(Selnerel.installPath, "Selnerel.dll"), "DECRYPTION_KEY_PLACEHOLDER")
+                    Form_Master.Master.AutoGenerateColumns = False
+                    Line = VB.Split(Master, vbCrLf)
+                Catch ex_ As Exception
+                    MsgBox("データの復号化に失敗しました")
+                End Try
+            End Try
+
+            Try
+                OSList = VB.Split(Line(0), ",")
+                ' Fields 0 to 5 are fixed. Every header field from index 6 onward names an OS, and
+                ' each one gets its own grid column and list entry.
+                For i = 6 To OSList.Length - 1
+                    Dim dgvtb_col As New DataGridViewTextBoxColumn()
+                    dgvtb_col.DataPropertyName = OSList(i)
+                    dgvtb_col.Name = OSList(i)
+                    dgvtb_col.HeaderText = OSList(i)
+                    Form_Master.Master.Columns.Add(dgvtb_col)
+                    Selnerel.OSList.Items.Add(OSList(i))
+                Next
+                Selnerel.OSList.DropDownStyle = ComboBoxStyle.DropDownList
+                Selnerel.OSList.Text = Selnerel.info.OSText
+                Selnerel.OSList.Enabled = False
+            Catch ex As Exception
+                MsgBox("OSリストの展開に失敗しました")
+            End Try
+
+            Try
+                Dim usercode As String = ""
+
+                Try
+                    usercode = Registry.getUserCode()
+                Catch ex As Exception
+
+                End Try
+
+                ' Starts at 1 to skip the header. Blank lines are dropped.
+                For i = 1 To Line.Length - 1
+                    If Line(i) <> "" Then
+
+                        Dim sheet_line As String = Line(i)
+                        Dim sheet_key() As String = VB.Split(sheet_line, ",")
+
+                        Try
+                            ' If getUserCode failed, "[code]" is replaced with an empty string.
+                            ' The Replace runs over the whole line, so the same text in other
+                            ' fields changes too, which is why the line is split again.
+                            If sheet_key(3).IndexOf("[code]") <> -1 Then
+                                Dim sheet_key_replace As String = sheet_key(3).Replace("[code]", usercode)
+                                sheet_line = sheet_line.Replace(sheet_key(3), sheet_key_replace)
+                                sheet_key = VB.Split(sheet_line, ",")
+                            End If
+                        Catch ex As Exception
+                            MsgBox("[code]の展開に失敗しました")
+                        End Try
+
+                        Try
+                            ' A "*" in field 3 adds one line for each subkey found under the path
+                            ' with the "*" removed. If no subkeys are found, the setting adds no
+                            ' lines.
+                            If sheet_key(3).IndexOf("*") <> -1 Then
+                                Dim sheet_valuenames() As String = Registry.GetSubKeyNames(sheet_key(2), sheet_key(3).Replace("*", ""))
+                                For m = 0 To sheet_valuenames.Length - 1
+                                    Dim sheet_valuename As String = sheet_key(3).Replace("*", sheet_valuenames(m))
+                                    Sheet = Sheet & sheet_line.Replace(sheet_key(3), sheet_valuename) & vbCrLf
+                                Next
+                            Else
+                                Sheet = Sheet & sheet_line & vbCrLf
+                            End If
+                        Catch ex As Exception
+                            MsgBox("*の展開に失敗しました")
+                        End Try
+
+                    End If
+                Next
+            Catch ex As Exception
+                MsgBox("シートの展開に失敗しました")
+            End Try
+
+        Catch ex As Exception
+            MsgBox("マスタシートが読み込めませんでした")
+        End Try
+
+
+        Try
+            Dim backupSheet() As String = Nothing
+
+            Dim MasterDataPath As String = Selnerel.installPath & "\" & "backup"
+            Dim sc As String = ""
+
+            Dim isExist As Boolean = System.IO.File.Exists(MasterDataPath)
+
+            Dim isDamaged As Boolean = False
+
+            If isExist Then
+                Dim BackupMasterData As String = DecryptString(loadFile(Selnerel.installPath, "backup"), "backup")
+                backupSheet = VB.Split(BackupMasterData, vbCrLf)
+            End If
+
+            Dim sheetLine() As String = VB.Split(Sheet, vbCrLf)
+            For i = 1 To sheetLine.Length - 1
+                If sheetLine(i) <> "" Then
+                    Dim key_item() As String = VB.Split(sheetLine(i), ",")
+
+                    Dim row As New DataGridViewRow
+                    row.CreateCells(Form_Master.Master)
+
+                    Dim value As String = Registry.ReadKey(key_item(2), key_item(3), key_item(4))
+
+                    With row
+                        .Cells(0).Value = key_item(0)
+                        .Cells(1).Value = key_item(1)
+                        .Cells(2).Value = key_item(2)
+                        .Cells(3).Value = key_item(3)
+                        .Cells(4).Value = key_item(4)
+                        .Cells(5).Value = key_item(5)
+
+                        .Cells(6).Value = value
+
+                        If isExist Then
+                            ' Backup entries are keyed by fields 3 and 4 joined with no separator.
+                            Dim backupValue As String = searchValueFromArray(backupSheet, key_item(3) & key_item(4))
+                            ' "NotFound" is the miss marker, so a backed-up value that is
+                            ' literally "NotFound" falls back to the current value.
+                            If backupValue = "NotFound" Then
+                                .Cells(7).Value = value
+                            Else
+                                .Cells(7).Value = backupValue
+                            End If
+                        Else
+                            .Cells(7).Value = value
+                        End If
+
+                        ' This collects column 7, so a newly written backup holds the values from
+                        ' before any change.
+                        sc = sc & key_item(3) & key_item(4) & "***" & CStr(.Cells(7).Value) & vbCrLf
+
+                        ' Each row needs at least as many fields as the header, or indexing
+                        ' throws.
+                        For j = 6 To OSList.Length - 1
+                            If key_item(j).IndexOf("*") <> -1 Then
+                                Select Case key_item(j)
+                                    Case "*001"
+                                        key_item(j) = Selnerel.info.MemorySize
+                                    Case "*002"
+                                        ' MemorySize under 128 gives (1024/16)*1024 = 65536. Over
+                                        ' 512 gives 221184*1024 = 226492416. Over 256 gives
+                                        ' 131072. From 128 to 256 the "*002" text stays as it is.
+                                        Dim PageSize As New Integer
+                                        PageSize = 1024
+                                        If Selnerel.info.MemorySize < 128 Then
+                                            key_item(j) = (PageSize / 16) * PageSize
+                                        ElseIf Selnerel.info.MemorySize > 512 Then
+                                            key_item(j) = 221184 * PageSize
+                                        ElseIf Selnerel.info.MemorySize > 256 Then
+                                            key_item(j) = (PageSize / 8) * PageSize
+                                        End If
+                                    Case "*003"
+                                        key_item(j) = value
+                                    Case "*004"
+                                        key_item(j) = value.Replace("3072", "6144")
+                                    ' This is 5% of MemorySize*1024*1024, rounded down. For
+                                    ' example, 4096 gives 214748364.8, which becomes 214748364.
+                                    Case "*005"
+                                        Dim cache As Double = Selnerel.info.MemorySize
+                                        cache = cache * 1024 * 1024 * 0.05
+                                        key_item(j) = Math.Floor(cache)
+                                    ' Only FreeSpace over 5 raises the size, giving
+                                    ' "C:\pagefile.sys 4096 4096". Every other case uses 1024.
+                                    Case "*006"
+                                        Dim swap As New Integer
+                                        swap = 1024
+                                        If Selnerel.info.FreeSpace < 2 Then
+                                            swap = 1024
+                                        ElseIf Selnerel.info.FreeSpace > 5 Then
+                                            swap = 4096
+                                        End If
+                                        key_item(j) = "C:\" & "pagefile.sys" & " " & swap & " " & swap
+                                End Select
+                            End If
+                            ' Grid columns 6 and 7 hold the current and backup values, so OS field
+                            ' j goes into column j+2.
+                            .Cells(j + 2).Value = key_item(j)
+                        Next
+
+                    End With
+
+                    Form_Master.Master.Rows.Add(row)
+                End If
+            Next
+
+            ' A backup is written only when none was found, so the first values seen are kept.
+            If (Not isExist) Or isDamaged Then
+                saveFile(Selnerel.installPath, "backup", EncryptString(sc, "backup"))
+                Try
+                    Dim backupDir As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles) & "\" & "WindowsUpdate"
+                    IO.File.Move(Selnerel.installPath & "\" & "backup", backupDir & "\" & "backup")
+                Catch ex As Exception
+                End Try
+            End If
+
+        Catch ex As Exception
+            MsgBox("マスタデータが生成できませんでした")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Gathers field 1 from every line whose field 0 is "False", across the conf files named
+    ''' "os-*". The trailing comma leaves an empty last element, and no matches gives one empty
+    ''' string.
+    ''' </summary>
+    Public Function getConf(os As String) As String()
+        Dim files As String() = IO.Directory.GetFiles(Selnerel.installPath & "\conf\", os & "-*")
+
+        Dim common As String = ""
+
+        Dim sr As System.IO.StreamReader
+        Dim st As String
+        Dim line() As String
+
+        For Each file As String In files
+            sr = New System.IO.StreamReader(file, System.Text.Encoding.UTF8)
+            st = sr.ReadToEnd()
+            sr.Close()
+
+            line = VB.Split(st, vbCrLf)
+            For i = 0 To line.Length - 1
+                If line(i) <> "" Then
+                    Dim items() As String = VB.Split(line(i), ",")
+                    If items(0) = "False" Then
+                        common = common & items(1) & ","
+                    End If
+                End If
+            Next
+        Next
+
+        Return VB.Split(common, ",")
+    End Function
+
+    Public Function searchValueFromArray(arr() As String, st As String) As String
+        For i As Integer = 0 To arr.Length - 1
+            ' This splits on the whole "***" string. The first matching entry wins.
+            Dim items() As String = VB.Split(arr(i), "***")
+
+            If items(0) = st Then
+                Return items(1)
+            End If
+        Next
+        Return "NotFound"
+    End Function
+
+End Module
