@@ -2,7 +2,7 @@ Imports System.Net
 Partial Public Class MainMenu
     Inherits System.Windows.Forms.Form
 
-    Public Sub BuyLic_Click(sender As Object, e As EventArgs) Handles Panel20.Click
+    Public Sub BuyLic_Click(sender As Object, e As EventArgs) Handles Panel20.Click, Button57.Click
 
         closeLic()
 

@@ -172,7 +172,7 @@ Partial Public Class MainMenu
         DataGridViewCellStyle3.ForeColor = System.Drawing.Color.Red
         DataGridViewCellStyle3.NullValue = False
         Me.Recommend.DefaultCellStyle = DataGridViewCellStyle3
-        Me.Recommend.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Recommend.FlatStyle = System.Windows.Forms.FlatStyle.Flat ' Mono's check-box column refuses Popup
         Me.Recommend.HeaderText = "推奨設定"
         Me.Recommend.MinimumWidth = 45
         Me.Recommend.Name = "Recommend"

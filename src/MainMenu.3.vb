@@ -9,7 +9,7 @@ Partial Public Class MainMenu
     ''' The parent ID is read from the label first, because every layout branch below and the
     ''' licence page choice depend on it.
     ''' </summary>
-    Public Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Selnerel.parentID = LabelParent.Text
         Dim sFilePath = System.Environment.GetFolderPath( _
            System.Environment.SpecialFolder.ProgramFiles)
@@ -114,6 +114,14 @@ Partial Public Class MainMenu
             Dim x As Integer = pos.X + e.X - DiffPoint.X 'フォーム移動
             Dim y As Integer = pos.Y + e.Y - DiffPoint.Y
             Me.Location = New Point(x, y)
+        End If
+    End Sub
+    Private Sub PanelTitle_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseDown
+        ' The form has no border, so the title panel is the drag handle. DiffPoint is where it was
+        ' grabbed, which MouseMove subtracts to keep that point under the cursor.
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            IsDragging = True
+            DiffPoint = New Point(e.X, e.Y)
         End If
     End Sub
 

@@ -262,7 +262,7 @@ Partial Public Class MainMenu
     ''' <summary>
     ''' Closing this window ends the whole application, so any other open forms close with it.
     ''' </summary>
-    Private Sub Form_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
         Application.Exit()
     End Sub
 

@@ -234,7 +234,7 @@ Partial Public Class MainMenu
     '###########                            ##############
     '#####################################################
 
-    Public Sub Menu00_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu00.Click, MenuItemTools.Click, Button29.Click
+    Public Sub Menu00_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu00.Click, MenuItemTools.Click, Button29.Click, Help.Click
         ' closeinst runs before any page change, here and in every other menu handler, including
         ' clicks that end on the licence page.
         closeinst()
@@ -396,5 +396,178 @@ Partial Public Class MainMenu
             PanelPower.BorderStyle = BorderStyle.FixedSingle
             PanelIME.BorderStyle = BorderStyle.FixedSingle
         End If
+    End Sub
+    '#####################################################
+    '###########                            ##############
+    '###########            MENU 7          ##############
+    '###########                            ##############
+    '#####################################################
+
+    Public Sub Menu06_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu06.Click, LabelMenu06.Click, MenuItemSecure.Click, Button11.Click, Button42.Click, Button43.Click, Button45.Click, Button47.Click
+        ' Button42/43/45/47 are the "next" buttons of the four Windows-settings instruction panels.
+        closeinst()
+        ' Same lock as Menu02 to Menu05 in MenuMouseHover and setImage for Menu06.
+        If Selnerel.licType = 0 Or Selnerel.parentID = "4h3mp7nh" Then
+            Menu07_Click(sender, e)
+        Else
+            setImage(6)
+            SubIcon.BackgroundImage = My.Resources.deleteBS
+            If Selnerel.language = "en" Then
+                SubTitle.Text = "Resolve security software conflicts"
+            ElseIf Selnerel.language = "tw" Then
+                SubTitle.Text = "解決防毒軟體干擾設定"
+            Else
+                SubTitle.Text = "セキュリティソフト干渉解決"
+            End If
+        End If
+    End Sub
+    '#####################################################
+    '###########                            ##############
+    '###########            MENU 8          ##############
+    '###########                            ##############
+    '#####################################################
+
+    Public Sub Menu07_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu07.Click, LabelMenu07.Click, MenuItemLicense.Click, MenuItemLicence2.Click, Button12.Click
+        ' The licence page has no lock: every locked handler sends the user here. closeinst also
+        ' closes LicP1 to LicP3, so callers that want one of them open it after this call.
+        closeinst()
+        setImage(7)
+        SubIcon.BackgroundImage = My.Resources.lisenceBS
+        If Selnerel.language = "en" Then
+            SubTitle.Text = "License management"
+        ElseIf Selnerel.language = "tw" Then
+            SubTitle.Text = "註冊碼管理"
+        Else
+            SubTitle.Text = "ライセンス管理"
+        End If
+    End Sub
+    '#####################################################
+    '###########                            ##############
+    '###########            MENU 9          ##############
+    '###########                            ##############
+    '#####################################################
+
+    Public Sub Menu08_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu08.Click, LabelMenu08.Click, MenuItemRollback.Click, Button13.Click
+        closeinst()
+        ' Menu08 checks licType alone, as in MenuMouseHover and setImage.
+        If Selnerel.licType = 0 Then
+            Menu07_Click(sender, e)
+        Else
+            setImage(8)
+            SubIcon.BackgroundImage = My.Resources.roolbackBS
+            If Selnerel.language = "en" Then
+                SubTitle.Text = "Rollback"
+            ElseIf Selnerel.language = "tw" Then
+                SubTitle.Text = "系統還原"
+            Else
+                SubTitle.Text = "ロールバック"
+            End If
+            ' The rollback list is rebuilt on every visit from the .ger files in the install
+            ' folder.
+            setRestoreList()
+        End If
+    End Sub
+    '#####################################################
+    '###########                            ##############
+    '###########            MENU 10         ##############
+    '###########                            ##############
+    '#####################################################
+
+    Public Sub Menu09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu09.Click, LabelMenu09.Click, MenuItemProtect.Click, Button14.Click
+        closeinst()
+        ' Menu09 is locked by licType2, as in MenuMouseHover and setImage. The protect page
+        ' itself is opened by its own menu handler.
+        If Selnerel.licType2 = 0 Then
+            Menu07_Click(sender, e)
+        Else
+            BrowserProtectBToolStripMenuItem_Click(sender, e)
+        End If
+    End Sub
+    '#####################################################
+    '###########                            ##############
+    '###########            MENU 11         ##############
+    '###########                            ##############
+    '#####################################################
+
+    Public Sub Menu10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu10.Click, LabelMenu10.Click, MenuItemReport.Click, Button15.Click, Button52.Click, Label5.Click
+        ' Button52 and Label5 are the report link on the Remove page. The report form itself is
+        ' loaded by setreport in Form_Load.
+        closeinst()
+        setImage(10)
+        SubIcon.BackgroundImage = My.Resources.mailBS
+        If Selnerel.language = "en" Then
+            SubTitle.Text = "Bug Report/Feature Request"
+        ElseIf Selnerel.language = "tw" Then
+            SubTitle.Text = "錯誤報告・改善建議"
+        Else
+            SubTitle.Text = "バグ報告・改善要望"
+        End If
+    End Sub
+    '#####################################################
+    '###########                            ##############
+    '###########            MENU 14         ##############
+    '###########                            ##############
+    '#####################################################
+
+    Public Sub Menu13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu13.Click, LabelMenu13.Click, MenuItemPurchase.Click, Button56.Click
+        ' The purchase page has no locked state, as in setImage.
+        closeinst()
+        setImage(15)
+        SubIcon.BackgroundImage = My.Resources.lisenceBS
+        If Selnerel.language = "en" Then
+            SubTitle.Text = "Purchase license"
+        ElseIf Selnerel.language = "tw" Then
+            SubTitle.Text = "購買註冊碼"
+        Else
+            SubTitle.Text = "ライセンス購入"
+        End If
+    End Sub
+
+    Private Sub MenuItemVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemVersion.Click
+        closeinst()
+        setImage(11)
+        SubIcon.BackgroundImage = My.Resources.バージョンアイコン
+        If Selnerel.language = "en" Then
+            SubTitle.Text = "Version"
+        ElseIf Selnerel.language = "tw" Then
+            SubTitle.Text = "版本"
+        Else
+            SubTitle.Text = "バージョン"
+        End If
+        Version.Text = Application.ProductVersion
+    End Sub
+
+    Private Sub MenuItemPCInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemPCInfo.Click
+        closeinst()
+        setImage(12)
+        SubIcon.BackgroundImage = My.Resources.infoBS
+        If Selnerel.language = "en" Then
+            SubTitle.Text = "PC information"
+        ElseIf Selnerel.language = "tw" Then
+            SubTitle.Text = "PC資訊"
+        Else
+            SubTitle.Text = "PC情報"
+        End If
+        ' The same values setreport sends, from the PC information the launcher read.
+        CPUName.Text = Trim(Selnerel.info.CPUName) + " " + Trim(Selnerel.info.CPUType) + "bit"
+        MemorySize.Text = Selnerel.info.MemorySize & " MB"
+        OSName.Text = Selnerel.info.OSName
+        SystemName.Text = Environment.UserName
+        MACAddress.Text = Selnerel.mac
+    End Sub
+
+    ''' <summary>
+    ''' Hides the overlay panels on PanelParent (the Windows-settings instructions, the three
+    ''' "done" panels and the licence panels), so they do not cover the page chosen next.
+    ''' </summary>
+    Private Sub closeinst()
+        InstIME.Visible = False
+        InstUAC.Visible = False
+        InstPower.Visible = False
+        InstPrinter.Visible = False
+        EndTune.Visible = False
+        EndStart.Visible = False
+        EndCPU.Visible = False
+        closeLic()
     End Sub
 End Class

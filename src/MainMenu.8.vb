@@ -84,6 +84,51 @@ Partial Public Class MainMenu
 
     End Sub
 
+    ' UAC
+    Private Sub WinUAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinUAC.Click, doWinUAC.Click
+        ' The leave handler for WinUAC compares against this same "UAC" literal.
+        clearWin("UAC")
+        WinDesc.Text = "下記の手順でUACを無効化してください"
+        InstIME.Visible = False
+        InstUAC.Visible = True
+        InstPower.Visible = False
+        InstPrinter.Visible = False
+        ' The user accounts panel holds the UAC setting the instruction panel walks through.
+        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("control.exe", "/name Microsoft.UserAccounts")
+    End Sub
+
+    ''' <summary>
+    ''' Records the selected section in WinNow, which the leave handlers read, and shows that
+    ''' section's button green and the other three red.
+    ''' </summary>
+    Private Sub clearWin(ByVal name As String)
+        WinNow.Text = name
+        WinUAC.BackgroundImage = My.Resources.赤UAC
+        WinPrinter.BackgroundImage = My.Resources.赤PRI
+        WinPower.BackgroundImage = My.Resources.赤BAT
+        WinIME.BackgroundImage = My.Resources.赤IME
+        If name = "UAC" Then
+            WinUAC.BackgroundImage = My.Resources.緑UAC
+        ElseIf name = "Printer" Then
+            WinPrinter.BackgroundImage = My.Resources.緑PRI
+        ElseIf name = "Power" Then
+            WinPower.BackgroundImage = My.Resources.緑BAT
+        ElseIf name = "IME" Then
+            WinIME.BackgroundImage = My.Resources.緑IME
+        End If
+    End Sub
+
+    ' Hidden layout buttons: XP shows the IME panel in place of the UAC panel (see initPosision).
+    Private Sub debugXP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles debugXP.Click
+        PanelUAC.Visible = False
+        PanelIME.Visible = True
+    End Sub
+
+    Private Sub debugV78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles debugV78.Click
+        PanelUAC.Visible = True
+        PanelIME.Visible = False
+    End Sub
+
     'UAC Hover
     Private Sub WinUAC_ON(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinUAC.MouseHover
         ' Hovering always shows the blue image. The leave handler then picks green or red.
@@ -329,6 +374,17 @@ Partial Public Class MainMenu
         EndTune.Visible = True
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Runs the one-off maintenance that the saved options ask for. Of the maintenance options,
+    ''' only the registry cleaning has code in this program (RegClean, which also writes the .ger
+    ''' rollback file that the rollback page lists).
+    ''' </summary>
+    Private Sub doMaint()
+        If Common.checkKey("mntReg") = "1" Then
+            RegClean.delete()
+        End If
     End Sub
 
 End Class

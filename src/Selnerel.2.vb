@@ -102,6 +102,17 @@ Partial Public Class Selnerel
         End If
     End Sub
 
+    ''' <summary>
+    ''' The form has no title bar of its own, so PanelTitle is the drag handle: a left press starts
+    ''' the drag that MouseMove follows and MouseUp ends.
+    ''' </summary>
+    Private Sub Button1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseDown
+        If e.Button = System.Windows.Forms.MouseButtons.Left Then
+            IsDragging = True
+            DiffPoint = New Point(e.X, e.Y)
+        End If
+    End Sub
+
     Private Sub Button1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseUp
         ' Releasing any other button leaves a drag in progress.
         If e.Button = System.Windows.Forms.MouseButtons.Left Then

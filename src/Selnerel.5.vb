@@ -12,6 +12,15 @@ Partial Public Class Selnerel
     Public proxy As Boolean
     Public type1 As String
     Public type2 As String
+    Public language As String
+    Public info As PCInfo
+    Public licType As Integer
+    Public licType2 As Integer
+    Public serverMAC As String
+    Public inst1 As String
+    Public inst2 As String
+    Public validTune As Boolean
+    Public validProtect As Boolean
 
     Friend WithEvents UserID As System.Windows.Forms.Label
     Friend WithEvents SplashBar As System.Windows.Forms.ProgressBar
@@ -294,6 +303,56 @@ Partial Public Class Selnerel
 
         Return ""
     End Function
+
+    ''' <summary>
+    ''' The parent (reseller) code the server holds for id, the same lookup FormConfLic makes when
+    ''' a licence is applied.
+    ''' </summary>
+    Public Function getParent(ByVal id As String) As String
+        Return Trim(FormConfLic.checkParent(id))
+    End Function
+
+    ''' <summary>
+    ''' Asks the server to start the tune licence inst1 for the licence's MAC. The answer is not
+    ''' read: the caller fetches the record again with INST2MAC1.
+    ''' </summary>
+    Sub WebActivate()
+        WebCall("http://service.example/app/activate.php?inst=" + inst1 + "&mac=" + serverMAC)
+    End Sub
+
+    ''' <summary>
+    ''' The same for the protect licence inst2; the caller reads it back with INST2MAC2.
+    ''' </summary>
+    Sub WebActivate2()
+        WebCall("http://service.example/app/activate2.php?inst=" + inst2 + "&mac=" + serverMAC)
+    End Sub
+
+    ''' <summary>
+    ''' Asks the server to send the user the notice mail for a licence just started.
+    ''' </summary>
+    Sub WebNoticeMail(ByVal id As String, ByVal inst As String)
+        WebCall("http://service.example/app/noticeMail.php?id=" + id + "&inst=" + inst)
+    End Sub
+
+    ' A request whose answer is not used. Errors are swallowed like the other calls here, and the
+    ' response is closed so its connection is free for the next request.
+    Private Sub WebCall(ByVal url As String)
+        Dim xreq As System.Net.HttpWebRequest = Nothing
+        Dim xres As System.Net.HttpWebResponse = Nothing
+        Try
+            xreq = DirectCast(System.Net.WebRequest.Create(url), System.Net.HttpWebRequest)
+            xreq.Timeout = 600000
+
+            If proxy = False Then
+                xreq.Proxy = Nothing
+            End If
+
+            xres = DirectCast(xreq.GetResponse(), System.Net.HttpWebResponse)
+            xres.Close()
+        Catch e As Exception
+
+        End Try
+    End Sub
 
     Function refMac(ByVal rest As String, ByVal inst As String) As String
 

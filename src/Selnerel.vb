@@ -35,6 +35,9 @@ Partial Public Class Selnerel
         Label5.Top -= Panel5.Top
         Label5.Left -= Panel5.Left
 
+        ' Every web request reads proxy, and the first ones (updateFile below) follow here.
+        proxy = (checkKey("Proxy") = "1")
+
         ' oem is compared as a string. Any value that matches none of the branches below falls
         ' through to the default branding in Else.
         oem = isOEM(True, True)
@@ -496,6 +499,125 @@ Partial Public Class Selnerel
 
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' The rest of the start, run by the first BootTimer1 tick once the form shows its "starting"
+    ''' shade: the master sheet, then the tune and protect licences of this PC, which assign puts
+    ''' on both forms.
+    ''' </summary>
+    Sub Form_SP_Load()
+        ' Both timers stop first. assign can open modal dialogs (Confirm, MsgBox), and a timer
+        ' still running would tick inside them and start this again.
+        BootTimer1.Enabled = False
+        BootTimer2.Enabled = False
+
+        ' The licence cache. FormConfLic deletes "inst" here after a licence change, so the next
+        ' start asks the server for the key again.
+        Dim target As String = FormConfLic.getProgramFolder() & "\WindowsUpdate"
+
+        Mod_Master.setMaster()
+        SplashBar.Value = 30
+
+        ' The cached key, else the newest key the server has for one of this PC's MACs.
+        If System.IO.File.Exists(target & "\inst") Then inst1 = Common.loadFile(target, "inst")
+        If inst1 = "" Then inst1 = MAC2INST1()
+        If System.IO.File.Exists(target & "\inst2") Then inst2 = Common.loadFile(target, "inst2")
+        If inst2 = "" Then inst2 = MAC2INST2()
+        SplashBar.Value = 50
+
+        ' INST2MAC1/2 answer "" only when the server could not be reached; with no key the server
+        ' still answers, and the record is the empty ",,,,,,,". con is set before assign, which
+        ' may already open MainMenu for a command-line switch.
+        Dim rest1 As String = INST2MAC1(inst1)
+        Dim rest2 As String = INST2MAC2(inst2)
+        MainMenu.con.Checked = (rest1 <> "" Or rest2 <> "")
+        ' Offline, the saved record is used, if one of this PC's MACs decrypts it.
+        If rest1 = "" And System.IO.File.Exists(target & "\rest") Then rest1 = refMac(Common.loadFile(target, "rest"), inst1)
+        If rest2 = "" And System.IO.File.Exists(target & "\rest2") Then rest2 = refMac(Common.loadFile(target, "rest2"), inst2)
+        SpecMac.Text = mac
+        SplashBar.Value = 70
+
+        ' assign returns the parent code, which the tiles compare before MainMenu has loaded. A
+        ' record too short for it throws.
+        Try
+            parentID = assign(rest1, rest2, target)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
+        SplashBar.Value = SplashBar.Maximum
+    End Sub
+
+    ''' <summary>
+    ''' Starts the resident helper Tachikaze.exe from the install folder unless it already runs.
+    ''' </summary>
+    Sub addTachikaze()
+        Try
+            If Not Common.checkProcessByName("Tachikaze") Then
+                System.Diagnostics.Process.Start(installPath & "\Tachikaze.exe")
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Every control that needs screen scaling is listed here, passed to the helper for its control
+    ''' type, as MainMenu.scaling does for MainMenu.
+    ''' </summary>
+    Public Sub scaling()
+
+        AutoScaleLabel(Label1)
+        AutoScaleLabel(Label2)
+        AutoScaleLabel(Label3)
+        AutoScaleLabel(Label4)
+        AutoScaleLabel(Label5)
+        AutoScaleLabel(Label6)
+        AutoScaleLabel(Label7)
+        AutoScaleLabel(Label8)
+        AutoScaleLabel(Label9)
+        AutoScaleLabel(Label10)
+        AutoScaleLabel(Label11)
+        AutoScaleLabel(Label12)
+        AutoScaleLabel(Label13)
+        AutoScaleLabel(Label14)
+        AutoScaleLabel(Label15)
+        AutoScaleLabel(Label16)
+        AutoScaleLabel(Label17)
+        AutoScaleLabel(Label18)
+        AutoScaleLabel(Label19)
+        AutoScaleLabel(Label20)
+        AutoScaleLabel(Label22)
+        AutoScaleLabel(Label24)
+        AutoScaleLabel(Label25)
+        AutoScaleLabel(UserID)
+        AutoScaleLabel(SpecMac)
+        AutoScaleLabel(TuneDate)
+        AutoScaleLabel(TuneDay)
+        AutoScaleLabel(TuneState)
+        AutoScaleLabel(ProtectDate)
+        AutoScaleLabel(ProtectDay)
+        AutoScaleLabel(ProtectState)
+        AutoScaleLabel(ShadeText)
+        AutoScaleLabel(LabelOS)
+        AutoScaleLabel(LabelCPU)
+        AutoScaleLabel(LabelRAM)
+        AutoScaleLabel(LabelHDD)
+
+        AutoScaleCombobox(OSList)
+
+        AutoScaleButton(Button2)
+        AutoScaleButton(Button3)
+        AutoScaleButton(Button4)
+        AutoScaleButton(Button5)
+        AutoScaleButton(Button6)
+        AutoScaleButton(Button9)
+
+        AutoScaleGroup(GroupBox1)
+        AutoScaleGroup(GroupBox2)
+        AutoScaleGroup(GroupBox3)
+        AutoScaleGroup(GroupBox4)
     End Sub
 
 End Class

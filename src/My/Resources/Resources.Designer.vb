@@ -708,6 +708,16 @@ Namespace My.Resources
         '''<summary>
         '''  System.Drawing.Bitmap 型のローカライズされたリソースを検索します。
         '''</summary>
+        Friend ReadOnly Property gardato() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("gardato", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  System.Drawing.Bitmap 型のローカライズされたリソースを検索します。
+        '''</summary>
         Friend ReadOnly Property getlisence() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("getlisence", resourceCulture)
