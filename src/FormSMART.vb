@@ -60,14 +60,14 @@ Public Class FormSMART
 
             Dim Temperature_Threshold As Integer = 100
             ' This pairs the Nth WMI instance with the Nth entry from GetDrives by position. C
-            ' must grow once per instance in both branches. More instances than drives throws
-            ' IndexOutOfRangeException.
-            driveInfo = aryDrive(C)
+            ' must grow once per instance in both branches. A disk past the last drive has no
+            ' drive to pair with and is listed without a drive name.
+            driveInfo = If(C <= UBound(aryDrive), aryDrive(C), Nothing)
 
             Dim AS_DataGridView2 As String = ""
 
             ' Non-fixed drives only move the counter. They get no list entry and no values.
-            If driveInfo.DriveType <> IO.DriveType.Fixed Then
+            If driveInfo IsNot Nothing AndAlso driveInfo.DriveType <> IO.DriveType.Fixed Then
 
                 C = C + 1
 
@@ -104,7 +104,7 @@ Public Class FormSMART
                 End Try
 
                 ' シリアルネームなどの表示
-                ComboBox1.Items.Add(driveInfo.Name & " " & StrModel & " " & StrDrive)
+                ComboBox1.Items.Add(If(driveInfo Is Nothing, "", driveInfo.Name) & " " & StrModel & " " & StrDrive)
 
                 For i = 1 To UBound(SMARTData.VendorSpecific)
 

@@ -390,7 +390,7 @@ Partial Public Class MainMenu
         ' the box beforehand, so a non-empty result comes from this run only.
         If FormClean.TextBox1.Text <> "" Then
             If Selnerel.parentID = "j68arp7m" Then
-                If getUTM(Selnerel.id) = 0 Then
+                If getUTM(Selnerel.id) = "0" Then
                     FormClean.Label1.Text = "アドウェアが検出されました。駆除しています・・・"
                     FormClean.ControlBox = False
                     FormClean.PictureBox1.Visible = True

@@ -440,8 +440,8 @@ Partial Public Class MainMenu
             '------------------ローカルデータ （デスクトップ）
             Dim sefpath = path.Substring(path.LastIndexOf("\"))
 
-            ' The live folder is deleted before the backup's existence is checked. With no backup,
-            ' the move below fails silently and the target ends up absent.
+            ' With no backup there is nothing to restore, and the live folder stays.
+            If Not IO.Directory.Exists(Selnerel.installPath & "\backup" & sefpath & dir & target) Then Exit Sub
             If IO.Directory.Exists(path & dir & target) Then
 
                 '元々のデータがある場合削除してから追加

@@ -27,6 +27,7 @@ Partial Public Class MainMenu
     Sub restoreFile(path As String, dir As String, target As String)
         Try
             Dim pathE As String = path.Substring(path.LastIndexOf("\"))
+            If Not File.Exists(Selnerel.installPath & "\backup" & pathE & dir & target) Then Exit Sub
             If File.Exists(path & dir & target) Then
                 Try
                     File.Delete(path & dir & target)
@@ -72,6 +73,8 @@ Partial Public Class MainMenu
                     If (targetD.LastIndexOf("\") > 0) Then
                         targetD = targetD.Substring(targetD.LastIndexOf("\") + 1)
                     End If
+                    ' Mono joins the listed names with "/".
+                    targetD = IO.Path.GetFileName(targetD)
                     If (Not targetD = "Program Files") And Not targetD = "Program Files (x86)" And Not targetD = "ProgramData" And Not targetD = "update" And folderRm.IndexOf(targetD) = -1 Then
                         Dim rResult As String = "N/F"
                         rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & targetD)
@@ -98,6 +101,7 @@ Partial Public Class MainMenu
                     If (target.LastIndexOf("\") > 0) Then
                         target = target.Substring(target.LastIndexOf("\") + 1)
                     End If
+                    target = IO.Path.GetFileName(target)
                     If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And folderRm.IndexOf(target) = -1 Then
                         Dim rResult As String = "N/F"
                         rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
@@ -123,6 +127,7 @@ Partial Public Class MainMenu
                     If (target.LastIndexOf("\") > 0) Then
                         target = target.Substring(target.LastIndexOf("\") + 1)
                     End If
+                    target = IO.Path.GetFileName(target)
                     If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And folderRm.IndexOf(target) = -1 Then
                         Dim rResult As String = "N/F"
                         rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
@@ -148,6 +153,7 @@ Partial Public Class MainMenu
                     If (target.LastIndexOf("\") > 0) Then
                         target = target.Substring(target.LastIndexOf("\") + 1)
                     End If
+                    target = IO.Path.GetFileName(target)
                     If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And folderRm.IndexOf(target) = -1 Then
                         Dim rResult As String = "N/F"
                         rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)

@@ -8,8 +8,8 @@ Partial Public Class MainMenu
             If (dg.Columns(e.ColumnIndex).Name = "Column1") Then
                 ' Quotes are removed first so the ".exe" split below yields a bare file name.
                 Dim path As String = CStr(dg.Rows(e.RowIndex).Cells(6).Value).Replace(Chr(34), "")
-                Dim exe As String = path.Substring(0, path.IndexOf(".exe") + 4)  ' 実行ファイル名
-                Dim arg As String = path.Substring(path.IndexOf(".exe") + 4, path.Length - path.LastIndexOf(".exe") - 4)
+                Dim exe As String = path.Substring(0, path.ToLower.IndexOf(".exe") + 4)  ' 実行ファイル名
+                Dim arg As String = path.Substring(path.ToLower.IndexOf(".exe") + 4, path.Length - path.ToLower.IndexOf(".exe") - 4)
                 ' 重要 rows are never run, 通常 rows need confirmation, and any other value runs the
                 ' uninstaller without asking.
                 If (dg.Rows(e.RowIndex).Cells(1).Value = "重要") Then
@@ -143,7 +143,12 @@ Partial Public Class MainMenu
             Dim pri As String = ""
             rw.CreateCells(ProcessList)
 
-            rw.Cells(2).Value = p(i).ProcessName
+            Try
+                rw.Cells(2).Value = p(i).ProcessName
+            Catch ex As InvalidOperationException
+                ' The process has ended since the list was taken (Mono reads the name only now).
+                Continue For
+            End Try
             ' The Idle process is skipped before any module or priority lookup.
             If p(i).ProcessName = "Idle" Then
                 Continue For
@@ -157,7 +162,7 @@ Partial Public Class MainMenu
                     exe = pss.MainModule.FileName
                     ' Trims anything before the drive letter, e.g. "\??\C:\a.exe" has ':' at index
                     ' 5 and becomes "C:\a.exe".
-                    If (exe.IndexOf(":") <> 1) Then
+                    If (exe.IndexOf(":") > 1) Then
                         exe = exe.Substring(exe.IndexOf(":") - 1)
                     End If
                 Catch exx As System.ComponentModel.Win32Exception
@@ -220,7 +225,8 @@ Partial Public Class MainMenu
 
             ' 重複の回避
             If Os.IndexOf(exe) = -1 Then
-                If exe.ToLower.IndexOf(winDir) >= 0 Then
+                ' An unknown system folder (GetFolderPath gives "" under Mono) leaves nothing out.
+                If winDir <> "" And exe.ToLower.IndexOf(winDir) >= 0 Then
 
                 Else
                     ProcessList.Rows.Add(rw)
@@ -440,7 +446,8 @@ Partial Public Class MainMenu
                     End Try
 
                     Try
-                        If path.ToLower.IndexOf(winDir) < 0 Then
+                        ' An unknown system folder (GetFolderPath gives "" under Mono) leaves nothing out.
+                        If winDir = "" Or path.ToLower.IndexOf(winDir) < 0 Then
                             Dim rw As New DataGridViewRow
 
                             Try

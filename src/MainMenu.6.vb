@@ -212,7 +212,7 @@ Partial Public Class MainMenu
                     Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run", disc)
 
                     Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "command", "REG_SZ", path)
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "hkey", "HKLM", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "hkey", "REG_SZ", "HKLM")
                     Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "inimapping", "REG_SZ", "0")
                     Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "item", "REG_SZ", disc)
                     Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "key", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
@@ -223,7 +223,7 @@ Partial Public Class MainMenu
                     Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run", disc)
 
                     Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "command", "REG_SZ", path)
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "hkey", "HKCU", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "hkey", "REG_SZ", "HKCU")
                     Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "inimapping", "REG_SZ", "0")
                     Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "item", "REG_SZ", disc)
                     Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "key", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
@@ -356,6 +356,8 @@ Partial Public Class MainMenu
                 Dim fi As New System.IO.FileInfo(files(i))
                 If fi.Length > 10 Or True Then
                     FileStr = FileStr & files(i) & vbCrLf
+                    ' The folder is cut off with the system's own separator ("/" under Mono).
+                    files(i) = IO.Path.GetFileName(files(i))
                     Dim slash As Integer = files(i).LastIndexOf("\"c) + 1
                     ' Only the 19-character timestamp is shown, and it is also the base name used
                     ' to load the matching ".ger" file.

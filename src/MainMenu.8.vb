@@ -221,7 +221,7 @@ Partial Public Class MainMenu
 
     ''' <summary>
     ''' Every option is written to the registry, each one followed by a progress step. doMaint runs
-    ''' only after all of them have been written. The highest progress value set is 33, so
+    ''' only after all of them have been written; the bar is then filled. The steps go up to 33, so
     ''' ProgressBar1.Maximum must be at least 33, or setting Value throws.
     ''' </summary>
     Public Sub doTune_Click()
@@ -369,6 +369,7 @@ Partial Public Class MainMenu
         ' This runs after every option above has been written, so it runs against the registry
         ' state that was just saved.
         doMaint()
+        ProgressBar1.Value = ProgressBar1.Maximum
 
         '完了画面
         EndTune.Visible = True

@@ -73,9 +73,9 @@ Partial Public Class MainMenu
             ' throws, and the outer Catch skips every fixed write below as well.
             dataValue = Trim(key.Substring(index, num2 - index))
             dataAfterValue = key.Substring(num2)
-            ' The current value is copied to the program's own key for Detune, unless that stored
-            ' copy already reads 1024,20480,1024.
-            If (Common.checkKey("SharedSection") <> "1024,20480,1024") Then
+            ' The current value is copied to the program's own key for Detune, unless it is already
+            ' the tuned value written below, so a second run keeps the saved original.
+            If (dataValue <> "2048,20480,1024") Then
                 Call Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "SharedSection", "REG_SZ", dataValue)
             End If
             ' The space lost to Trim is put back. For example, "SharedSection=1024,20480,768

@@ -128,7 +128,8 @@ Module Mod_Master
             End If
 
             Dim sheetLine() As String = VB.Split(Sheet, vbCrLf)
-            For i = 1 To sheetLine.Length - 1
+            ' Sheet holds no header line, so its first line is a setting too.
+            For i = 0 To sheetLine.Length - 1
                 If sheetLine(i) <> "" Then
                     Dim key_item() As String = VB.Split(sheetLine(i), ",")
 

@@ -1,0 +1,227 @@
+Imports Microsoft.Win32
+Imports Xunit
+
+' The tune-up page (doTune_Click: Tune, Detune, doMaint) and the rollback page (setRestoreList,
+' restoreReg). The licence server refuses, so each test starts at the job's own code, after the
+' program's forms were loaded as the program loads them (start-up form, its Form_SP_Load with the
+' master sheet, the main menu and the tune-up page). The OS is Windows 10 (64-bit) through the WMI
+' stand-in; the registry values are made for each test and put back afterwards.
+Public Class TuneUpTests
+
+    Const SubSystems = "SYSTEM\CurrentControlSet\Control\Session Manager\SubSystems"
+    Const MemoryKey = "SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management"
+    Const Interfaces = "SYSTEM\CurrentControlSet\Services\Tcpip\Parameters\Interfaces"
+    Const Lanman = "SYSTEM\CurrentControlSet\services\LanmanWorkstation\Parameters"
+    Const AppPaths = "SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths"
+    Const Csrss = "%SystemRoot%\system32\csrss.exe ObjectDirectory=\Windows SharedSection=1024,20480,768 Windows=On SubSystemType=Windows"
+
+    ' Every key a test run may write to: (hive, key).
+    Shared ReadOnly Touched As String(,) = {
+        {"HKLM", "Software\Selnerel\Selnerel"}, {"HKLM", SubSystems}, {"HKLM", MemoryKey},
+        {"HKLM", Interfaces & "\{A}"}, {"HKLM", Interfaces & "\{B}"}, {"HKLM", Lanman},
+        {"HKLM", "SYSTEM\CurrentControlSet\Services\CertPropSvc"}, {"HKLM", "SYSTEM\CurrentControlSet\Services\EMDMgmt"},
+        {"HKLM", AppPaths & "\selneltest.exe"}, {"HKLM", "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\Selnerel"},
+        {"HKCU", "Control Panel\Desktop"}, {"HKCU", "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"},
+        {"HKCU", "Software\Microsoft\Internet Explorer\BrowserEmulation\ClearableListData"},
+        {"HKCU", "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"}, {"HKU", "Control Panel\Mouse"}}
+
+    Shared Function Hive(name As String) As RegistryKey
+        Return If(name = "HKLM", Microsoft.Win32.Registry.LocalMachine, If(name = "HKCU", Microsoft.Win32.Registry.CurrentUser, Microsoft.Win32.Registry.Users))
+    End Function
+
+    ' Records the touched keys and gives back what puts them as they were: keys that did not exist
+    ' are removed (the key itself first: Mono's registry would save a changed key again later), the
+    ' values of the others are written back and saved at once.
+    Shared Function Snapshot() As Action
+        Dim undo As New List(Of Action)
+        For i = 0 To Touched.GetUpperBound(0)
+            Dim h = Hive(Touched(i, 0)), key = Touched(i, 1), parts = key.Split("\"c)
+            For n = 1 To parts.Length
+                Dim path = String.Join("\", parts.Take(n))
+                Using k = h.OpenSubKey(path)
+                    If k Is Nothing Then undo.Add(Sub() Array.ForEach({key, path}, Sub(x) h.DeleteSubKeyTree(x, False))) : Exit For
+                    If n < parts.Length Then Continue For
+                    Dim values = k.GetValueNames().ToDictionary(Function(v) v, Function(v) Tuple.Create(k.GetValue(v, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), k.GetValueKind(v)))
+                    undo.Add(Sub()
+                                 Using w = h.OpenSubKey(path, True)
+                                     For Each v In w.GetValueNames() : w.DeleteValue(v) : Next
+                                     For Each v In values : w.SetValue(v.Key, v.Value.Item1, v.Value.Item2) : Next
+                                     w.Flush()
+                                 End Using
+                             End Sub)
+                End Using
+            Next
+        Next
+        Return Sub() undo.ForEach(Sub(a) a())
+    End Function
+
+    Shared Function Read(hiveName As String, key As String, name As String) As String
+        Return Global.Selnerel.Registry.ReadKey(hiveName, key, name)
+    End Function
+
+    Shared Sub Write(hiveName As String, key As String, name As String, kind As RegistryValueKind, value As Object)
+        Using k = Hive(hiveName).CreateSubKey(key)
+            k.SetValue(name, value, kind)
+        End Using
+    End Sub
+
+    ' The registry input of a tune or detune run: current values the master sheet and the fixed
+    ' tweaks change, and two services that Tune disables on Windows 10.
+    Shared Sub MakeTuneInput()
+        Write("HKCU", "Control Panel\Desktop", "MenuShowDelay", RegistryValueKind.String, "400")
+        Write("HKU", "Control Panel\Mouse", "MouseHoverTime", RegistryValueKind.String, "400")
+        Hive("HKLM").CreateSubKey(Interfaces & "\{A}").Close()
+        Write("HKLM", Interfaces & "\{B}", "TcpAckFrequency", RegistryValueKind.DWord, 2)
+        Using k = Hive("HKLM").OpenSubKey(MemoryKey, True)
+            If k IsNot Nothing Then k.DeleteValue("IoPageLockLimit", False)
+        End Using
+        Write("HKLM", SubSystems, "Windows", RegistryValueKind.ExpandString, Csrss)
+        Write("HKLM", "Software\Selnerel\Selnerel", "Tune", RegistryValueKind.DWord, 0)
+        Using k = Hive("HKLM").OpenSubKey("Software\Selnerel\Selnerel", True)
+            k.DeleteValue("SharedSection", False)
+        End Using
+        Write("HKLM", "SYSTEM\CurrentControlSet\Services\CertPropSvc", "DisplayName", RegistryValueKind.String, "Certificate Propagation")
+        Write("HKLM", "SYSTEM\CurrentControlSet\Services\CertPropSvc", "Start", RegistryValueKind.DWord, 3)
+        Write("HKLM", "SYSTEM\CurrentControlSet\Services\EMDMgmt", "DisplayName", RegistryValueKind.String, "ReadyBoost")
+        Write("HKLM", "SYSTEM\CurrentControlSet\Services\EMDMgmt", "Start", RegistryValueKind.DWord, 3)
+    End Sub
+
+    ' Loads the forms as the program does, opens the tune-up page, runs body with the main menu,
+    ' then closes the forms and puts the registry and the install folder back as they were.
+    Shared Sub WithProgram(makeInput As Action, body As Action(Of Global.Selnerel.MainMenu))
+        StartupFormTests.RunOnSta(
+            Sub()
+                Environment.SetEnvironmentVariable("SELNEREL_OS_CAPTION", "Microsoft Windows 10 Pro")
+                StandInServer.EnsureStarted()
+                Dim restore = Snapshot()
+                Dim forms = Global.Selnerel.My.MyProject.Forms
+                Dim dir = IO.Path.GetDirectoryName(GetType(Global.Selnerel.MainMenu).Assembly.Location)
+                ' A backup of the master sheet's originals from an earlier run is set aside.
+                Dim backup = IO.Path.Combine(dir, "backup")
+                Dim kept = If(IO.File.Exists(backup), IO.File.ReadAllBytes(backup), Nothing)
+                IO.File.Delete(backup)
+                Dim before = IO.Directory.GetFiles(dir)
+                Try
+                    makeInput()
+                    forms.Selnerel.Show()
+                    forms.Selnerel.Form_SP_Load() ' as BootTimer1's first tick does
+                    forms.MainMenu.Show()
+                    forms.MainMenu.Menu01_Click(forms.MainMenu.Menu01, EventArgs.Empty)
+                    body(forms.MainMenu)
+                Finally
+                    forms.MainMenu.Dispose()
+                    forms.Selnerel.Dispose()
+                    forms.Form_Master.Dispose()
+                    restore()
+                    For Each f In IO.Directory.GetFiles(dir).Except(before).Where(Function(x) x = backup Or x.EndsWith(".ger")) : IO.File.Delete(f) : Next
+                    If kept IsNot Nothing Then IO.File.WriteAllBytes(backup, kept)
+                    Environment.SetEnvironmentVariable("SELNEREL_OS_CAPTION", Nothing)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TuneWritesTheMasterSheetTheFixedTweaksAndTheServices()
+        WithProgram(AddressOf MakeTuneInput,
+            Sub(m)
+                m.CheckTune.Checked = True
+                m.CheckReg.Checked = False
+                m.CheckReal.Checked = False
+                m.doTune_Click()
+
+                Dim info = Global.Selnerel.My.MyProject.Forms.Selnerel.info
+                Assert.Equal("10(64)", info.OSText)
+                ' The master sheet's 10(64) column, the first row included.
+                Assert.Equal("100", Read("HKCU", "Control Panel\Desktop", "MenuShowDelay"))
+                Assert.Equal("100", Read("HKU", "Control Panel\Mouse", "MouseHoverTime"))
+                Assert.Equal("1", Read("HKLM", Interfaces & "\{A}", "TcpAckFrequency"))
+                Assert.Equal("1", Read("HKLM", Interfaces & "\{B}", "TcpAckFrequency"))
+                Assert.Equal(If(info.MemorySize > 512, "226492416", "131072"), Read("HKLM", MemoryKey, "IoPageLockLimit"))
+                Assert.Equal("N/F", Read("HKCU", "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "DisableThumbnailCache"))
+                ' The fixed tweaks, the desktop heap and its saved original.
+                Assert.Equal(Csrss.Replace("1024,20480,768", "2048,20480,1024"), Read("HKLM", SubSystems, "Windows"))
+                Assert.Equal("REG_EXPAND_SZ", Global.Selnerel.Registry.ReadType("HKLM", SubSystems, "Windows"))
+                Assert.Equal("1024,20480,768", Read("HKLM", "Software\Selnerel\Selnerel", "SharedSection"))
+                Assert.Equal("30", Read("HKLM", Lanman, "IRPStackSize"))
+                Assert.Equal("30000", Read("HKCU", "Control Panel\Desktop", "HungAppTimeout"))
+                ' The services, and the options saved.
+                Assert.Equal("4", Read("HKLM", "SYSTEM\CurrentControlSet\Services\CertPropSvc", "Start"))
+                Assert.Equal("4", Read("HKLM", "SYSTEM\CurrentControlSet\Services\EMDMgmt", "Start"))
+                Assert.Equal("1", Read("HKLM", "Software\Selnerel\Selnerel", "Tune"))
+                Assert.Equal(m.ProgressBar1.Maximum, m.ProgressBar1.Value)
+                Assert.True(m.EndTune.Visible)
+                ' Opening the page again shows the saved options.
+                m.CheckReal.Checked = True
+                m.CheckTune.Checked = False
+                m.Menu01_Click(m.Menu01, EventArgs.Empty)
+                Assert.False(m.CheckReal.Checked)
+                Assert.True(m.CheckTune.Checked)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DetuneAfterTwoTunesPutsTheOriginalValuesBack()
+        WithProgram(AddressOf MakeTuneInput,
+            Sub(m)
+                m.CheckTune.Checked = True
+                m.doTune_Click()
+                m.doTune_Click()
+                m.CheckTune.Checked = False
+                m.doTune_Click()
+
+                Assert.Equal("400", Read("HKCU", "Control Panel\Desktop", "MenuShowDelay"))
+                Assert.Equal("400", Read("HKU", "Control Panel\Mouse", "MouseHoverTime"))
+                Assert.Equal("N/F", Read("HKLM", Interfaces & "\{A}", "TcpAckFrequency"))
+                Assert.Equal("2", Read("HKLM", Interfaces & "\{B}", "TcpAckFrequency"))
+                Assert.Equal("N/F", Read("HKLM", MemoryKey, "IoPageLockLimit"))
+                Assert.Equal(Csrss, Read("HKLM", SubSystems, "Windows"))
+                Assert.Equal("N/F", Read("HKLM", Lanman, "IRPStackSize"))
+                Assert.Equal("2", Read("HKLM", "SYSTEM\CurrentControlSet\Services\CertPropSvc", "Start"))
+                Assert.Equal("0", Read("HKLM", "Software\Selnerel\Selnerel", "Tune"))
+            End Sub)
+    End Sub
+
+    Const Stale = "C:\Program Files\SelnerelNoSuchApp"
+
+    <Fact>
+    Public Sub MaintenanceCleansTheRegistryIntoARollbackFile()
+        WithProgram(Sub() Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale),
+            Sub(m)
+                m.CheckTune.Checked = False
+                m.CheckReg.Checked = True
+                m.doTune_Click()
+
+                ' The entry that points to a missing folder is gone, and recorded for the rollback.
+                Assert.Equal("N/F", Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
+                Dim dir = Global.Selnerel.My.MyProject.Forms.Selnerel.installPath
+                Dim record = "B###REG_SZ###HKEY_LOCAL_MACHINE###" & AppPaths & "\selneltest.exe###Path###" & Stale & vbCrLf
+                Dim ger = IO.Directory.GetFiles(dir, "*.ger").Single(Function(g) IO.File.ReadAllText(g).Contains(record))
+                Assert.Matches("^\d{4}-\d\d-\d\d \d\d-\d\d-\d\d\.ger$", IO.Path.GetFileName(ger))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RollbackListsTheFilesAndWritesTheirValuesBack()
+        WithProgram(Sub() Hive("HKLM").CreateSubKey(AppPaths & "\selneltest.exe").Close(),
+            Sub(m)
+                Dim dir = Global.Selnerel.My.MyProject.Forms.Selnerel.installPath
+                IO.File.WriteAllText(IO.Path.Combine(dir, "2026-01-02 03-04-05.ger"),
+                    "B###REG_SZ###HKEY_LOCAL_MACHINE###" & AppPaths & "\selneltest.exe###Path###" & Stale & vbCrLf &
+                    "B###REG_DWORD###HKEY_LOCAL_MACHINE###" & AppPaths & "\selneltest.exe###UseUrl###1" & vbCrLf)
+                m.setRestoreList()
+                Assert.Equal("", m.RestoreHistory.Items(0))
+                Assert.Contains("2026-01-02 03-04-05", m.RestoreHistory.Items.Cast(Of String)())
+                m.RestoreHistory.SelectedItem = "2026-01-02 03-04-05"
+
+                ' The "rollback complete" message is closed as soon as it shows.
+                Dim t As New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                AddHandler t.Tick, Sub() Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.Close())
+                m.restoreReg(m.Rest, EventArgs.Empty)
+                t.Dispose()
+
+                Assert.Equal(Stale, Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
+                Assert.Equal("1", Read("HKLM", AppPaths & "\selneltest.exe", "UseUrl"))
+                Assert.Equal("REG_DWORD", Global.Selnerel.Registry.ReadType("HKLM", AppPaths & "\selneltest.exe", "UseUrl"))
+            End Sub)
+    End Sub
+End Class
