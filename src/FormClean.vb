@@ -33,7 +33,7 @@ Public Class FormClean
 
         ' Load and Button1_Click use the same partner and no-UTM test, so change all three
         ' together.
-        If Selnerel.parentID = "j68arp7m" AndAlso MainMenu.getUTM(Selnerel.id) = "0" Then
+        If Selnerel.parentID = "j68arp7m" And MainMenu.getUTM(Selnerel.id) = "0" Then
             Button1.Visible = False
             Label2.Visible = False
             Label3.Visible = True
@@ -50,7 +50,7 @@ Public Class FormClean
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If Selnerel.parentID = "j68arp7m" AndAlso MainMenu.getUTM(Selnerel.id) = "0" Then
+        If Selnerel.parentID = "j68arp7m" And MainMenu.getUTM(Selnerel.id) = "0" Then
             System.Diagnostics.Process.Start("https://www.vendor.example/utm/index.php?kno=" & MainMenu.getTel(Selnerel.id) & "&mode=close")
         End If
         Me.Close()
@@ -62,7 +62,7 @@ Public Class FormClean
         Me.Button3.Visible = False
         Me.Label3.Visible = False
 
-        If Selnerel.parentID = "j68arp7m" AndAlso MainMenu.getUTM(Selnerel.id) = "0" Then
+        If Selnerel.parentID = "j68arp7m" And MainMenu.getUTM(Selnerel.id) = "0" Then
             Button1.Visible = False
             Label2.Visible = True
             Me.Size = New Size(456, 461)
