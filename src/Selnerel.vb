@@ -4,8 +4,14 @@ Imports Microsoft.Win32
 Partial Public Class Selnerel
     Inherits System.Windows.Forms.Form
 
+    ' Mono raises Load again when it makes the form's window anew (ShowInTaskbar changes); the
+    ' start runs once, as under Windows.
+    Private loaded As Boolean
+
     ' ロード時
     Private Sub Selnerel_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        If loaded Then Return
+        loaded = True
 
         '使用言語を設定
         factor = 96 / My.Forms.Form_Master.CurrentAutoScaleDimensions.Width

@@ -10,17 +10,15 @@ Public Class MainMenuPagesTests
     Private Shared Function PagesAfterClicks(menu As Global.Selnerel.MainMenu, controls As Object()) As Integer()
         Return controls.Select(Function(c)
                                    menu.FuncTab.SelectedIndex = 3
-                                   StartupFlowTests.Raise(c, "OnClick", EventArgs.Empty)
+                                   Raise(c)
                                    Return menu.FuncTab.SelectedIndex
                                End Function).ToArray()
     End Function
 
     <Fact>
     Public Sub LockedPagesSendToTheLicencePage()
-        StartupFlowTests.RunStarted(
-            Sub(form)
-                StartupFlowTests.Raise(form.Panel5, "OnClick", EventArgs.Empty)
-                Dim m = Global.Selnerel.My.MyProject.Forms.MainMenu
+        Start(
+            Sub(form, m, scratch)
                 ' The tools 01-05 with their entries, 06 and 08 (licence-gated) and 09 (protect).
                 Dim locked As Object() = {m.Menu01, m.LabelMenu01, m.Panel12, m.Panel15,
                     m.Menu02, m.LabelMenu02, m.Button7, m.Button32, m.Button35,
@@ -39,10 +37,8 @@ Public Class MainMenuPagesTests
 
     <Fact>
     Public Sub OpenPagesShowTheirPagesAndFigures()
-        StartupFlowTests.RunStarted(
-            Sub(form)
-                StartupFlowTests.Raise(form.Panel5, "OnClick", EventArgs.Empty)
-                Dim m = Global.Selnerel.My.MyProject.Forms.MainMenu
+        Start(
+            Sub(form, m, scratch)
                 Assert.Equal({0, 0, 0, 0}, PagesAfterClicks(m, {m.Menu00, m.MenuItemTools, m.Button29, m.Help}))
                 Assert.Equal({7, 7, 7, 7, 7}, PagesAfterClicks(m, {m.Menu07, m.LabelMenu07, m.Button12, m.MenuItemLicense, m.MenuItemLicence2}))
                 Assert.Equal({10, 10, 10, 10, 10, 10}, PagesAfterClicks(m, {m.Menu10, m.LabelMenu10, m.Button15, m.MenuItemReport, m.Button52, m.Label5}))
@@ -62,11 +58,11 @@ Public Class MainMenuPagesTests
 
                 ' The borderless window moves with its title bar while the left button is down.
                 Dim start = m.Location
-                StartupFlowTests.Raise(m.PanelTitle, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-                StartupFlowTests.Raise(m.PanelTitle, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 30, 25, 0))
+                Raise(m.PanelTitle, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                Raise(m.PanelTitle, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 30, 25, 0))
                 Assert.Equal(New Point(start.X + 20, start.Y + 15), m.Location)
-                StartupFlowTests.Raise(m.PanelTitle, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 30, 25, 0))
-                StartupFlowTests.Raise(m.PanelTitle, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 60, 60, 0))
+                Raise(m.PanelTitle, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 30, 25, 0))
+                Raise(m.PanelTitle, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 60, 60, 0))
                 Assert.Equal(New Point(start.X + 20, start.Y + 15), m.Location)
             End Sub)
     End Sub

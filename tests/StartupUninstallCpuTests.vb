@@ -17,41 +17,8 @@ Public Class StartupUninstallCpuTests
     Shared ReadOnly HKLM As RegistryKey = Microsoft.Win32.Registry.LocalMachine
     Shared ReadOnly HKCU As RegistryKey = Microsoft.Win32.Registry.CurrentUser
 
-    ' Loads the forms as the program does and runs body with the main menu and a new folder; then
-    ' closes the forms, deletes the folder, and puts the install folder's files back as they were.
-    Shared Sub WithProgram(menu As Action(Of Global.Selnerel.MainMenu), body As Action(Of Global.Selnerel.MainMenu, String))
-        StartupFormTests.RunOnSta(
-            Sub()
-                StandInServer.EnsureStarted()
-                Dim forms = Global.Selnerel.My.MyProject.Forms
-                Dim install = Path.GetDirectoryName(GetType(Global.Selnerel.MainMenu).Assembly.Location)
-                Dim saved = Directory.GetFiles(install).ToDictionary(Function(f) f, Function(f) File.ReadAllBytes(f))
-                Dim dir = Path.Combine(Path.GetTempPath(), "selnerel-test-" & Guid.NewGuid().ToString("N"))
-                Directory.CreateDirectory(dir)
-                Try
-                    forms.Selnerel.Show()
-                    forms.Selnerel.Form_SP_Load() ' as BootTimer1's first tick does
-                    forms.MainMenu.Show()
-                    menu(forms.MainMenu)
-                    body(forms.MainMenu, dir)
-                Finally
-                    forms.MainMenu.Dispose()
-                    forms.Selnerel.Dispose()
-                    forms.Form_Master.Dispose()
-                    Directory.Delete(dir, True)
-                    For Each f In Directory.GetFiles(install).Except(saved.Keys) : File.Delete(f) : Next
-                    For Each f In saved : File.WriteAllBytes(f.Key, f.Value) : Next
-                End Try
-            End Sub)
-    End Sub
-
-    ' Deletes the value name under key, or with isKey the subkey name with everything below it.
-    Shared Sub Remove(hive As RegistryKey, key As String, name As String, Optional isKey As Boolean = False)
-        Using k = hive.OpenSubKey(key, True)
-            If k Is Nothing Then Return
-            If isKey Then k.DeleteSubKeyTree(name, False) Else k.DeleteValue(name, False)
-        End Using
-    End Sub
+    ' What the tests write to: put back after each.
+    Shared ReadOnly Touched As String() = {"HKLM\" & Run, "HKCU\" & Run, "HKLM\" & StoreReg, "HKLM\" & StoreFile, "HKLM\" & Uninstall}
 
     Shared Function Row(grid As DataGridView, column As Integer, value As String) As DataGridViewRow
         Return grid.Rows.Cast(Of DataGridViewRow)().SingleOrDefault(Function(r) CStr(r.Cells(column).Value) = value)
@@ -63,44 +30,36 @@ Public Class StartupUninstallCpuTests
     Public Sub StartupPageDisablesAndEnablesRunEntries()
         Dim names = {"selnereltestl", "selnereltestc"} ' Mono keeps registry key names in lower case
         Dim hives = {HKLM, HKCU}
-        Try
-            WithProgram(Sub(m) m.Menu02_Click(m.Menu02, EventArgs.Empty),
-                Sub(m, dir)
-                    Dim exe = Path.Combine(dir, "app.exe")
-                    File.Copy("/bin/sleep", exe)
-                    Dim cmd = """" & exe.Replace("/", "\") & """ /min"
-                    For i = 0 To 1
-                        Using k = hives(i).CreateSubKey(Run) : k.SetValue(names(i), cmd) : End Using
-                    Next
-
-                    m.setStartUpList()
-                    For Each n In names
-                        Assert.Equal("True", Row(m.StartUpList, 9, n).Cells(11).Value)
-                        Row(m.StartUpList, 9, n).Cells(0).Value = False
-                    Next
-                    m.StartFix_Click(m.doStartup, EventArgs.Empty)
-                    For i = 0 To 1
-                        Assert.Null(hives(i).OpenSubKey(Run).GetValue(names(i)))
-                        Assert.Equal(cmd, Global.Selnerel.Registry.ReadKey("HKLM", StoreReg & "\" & names(i), "command"))
-                        Assert.Equal("False", Row(m.StartUpList, 9, names(i)).Cells(11).Value)
-                        Row(m.StartUpList, 9, names(i)).Cells(0).Value = True
-                    Next
-
-                    m.StartFix_Click(m.doStartup, EventArgs.Empty)
-                    For i = 0 To 1
-                        Assert.Equal(cmd, hives(i).OpenSubKey(Run).GetValue(names(i)))
-                        Assert.Null(hives(1 - i).OpenSubKey(Run).GetValue(names(i)))
-                        Assert.Null(HKLM.OpenSubKey(StoreReg & "\" & names(i)))
-                        Assert.Equal("True", Row(m.StartUpList, 9, names(i)).Cells(11).Value)
-                    Next
-                End Sub)
-        Finally
+        Start(Sub(s, m, dir)
+            m.Menu02_Click(m.Menu02, EventArgs.Empty)
+            Dim exe = Path.Combine(dir, "app.exe")
+            File.Copy("/bin/sleep", exe)
+            Dim cmd = """" & exe.Replace("/", "\") & """ /min"
             For i = 0 To 1
-                Remove(HKLM, Run, names(i))
-                Remove(HKCU, Run, names(i))
-                Remove(HKLM, StoreReg, names(i), True)
+                Using k = hives(i).CreateSubKey(Run) : k.SetValue(names(i), cmd) : End Using
             Next
-        End Try
+
+            m.setStartUpList()
+            For Each n In names
+                Assert.Equal("True", Row(m.StartUpList, 9, n).Cells(11).Value)
+                Row(m.StartUpList, 9, n).Cells(0).Value = False
+            Next
+            m.StartFix_Click(m.doStartup, EventArgs.Empty)
+            For i = 0 To 1
+                Assert.Null(hives(i).OpenSubKey(Run).GetValue(names(i)))
+                Assert.Equal(cmd, Global.Selnerel.Registry.ReadKey("HKLM", StoreReg & "\" & names(i), "command"))
+                Assert.Equal("False", Row(m.StartUpList, 9, names(i)).Cells(11).Value)
+                Row(m.StartUpList, 9, names(i)).Cells(0).Value = True
+            Next
+
+            m.StartFix_Click(m.doStartup, EventArgs.Empty)
+            For i = 0 To 1
+                Assert.Equal(cmd, hives(i).OpenSubKey(Run).GetValue(names(i)))
+                Assert.Null(hives(1 - i).OpenSubKey(Run).GetValue(names(i)))
+                Assert.Null(HKLM.OpenSubKey(StoreReg & "\" & names(i)))
+                Assert.Equal("True", Row(m.StartUpList, 9, names(i)).Cells(11).Value)
+            Next
+        End Sub, keys:=Touched)
     End Sub
 
     ' A shortcut the program moves into the disabled store is listed there; ticked, the program
@@ -109,32 +68,25 @@ Public Class StartupUninstallCpuTests
     ' program lists no folder and the shortcut is disabled through the page's own disenableStartup.)
     <Fact>
     Public Sub StartupPageMovesShortcutsIntoTheStoreAndBack()
-        Dim lnk As String = Nothing
-        Try
-            WithProgram(Sub(m) m.Menu02_Click(m.Menu02, EventArgs.Empty),
-                Sub(m, dir)
-                    Dim target = Path.Combine(dir, "app.exe").Replace("/", "\")
-                    File.Copy("/bin/sleep", target)
-                    Directory.CreateDirectory(Path.Combine(dir, "startup"))
-                    lnk = Path.Combine(dir, "startup", "app.lnk").Replace("/", "\")
-                    Dim made = CreateObject("WScript.Shell").CreateShortcut(lnk)
-                    made.TargetPath = target
-                    made.Save()
+        Start(Sub(s, m, dir)
+            m.Menu02_Click(m.Menu02, EventArgs.Empty)
+            Dim target = Path.Combine(dir, "app.exe").Replace("/", "\")
+            File.Copy("/bin/sleep", target)
+            Directory.CreateDirectory(Path.Combine(dir, "startup"))
+            Dim lnk = Path.Combine(dir, "startup", "app.lnk").Replace("/", "\")
+            Shortcut(lnk, target)
 
-                    m.disenableStartup("S", lnk, target)
-                    Assert.False(File.Exists(lnk))
-                    m.setStartUpList()
-                    Dim r = Row(m.StartUpList, 9, lnk)
-                    Assert.Equal({"S", target, "False"}, {r.Cells(8).Value, r.Cells(10).Value, r.Cells(11).Value})
-                    r.Cells(0).Value = True
-                    m.StartFix_Click(m.doStartup, EventArgs.Empty)
+            m.disenableStartup("S", lnk, target)
+            Assert.False(File.Exists(lnk))
+            m.setStartUpList()
+            Dim r = Row(m.StartUpList, 9, lnk)
+            Assert.Equal({"S", target, "False"}, {r.Cells(8).Value, r.Cells(10).Value, r.Cells(11).Value})
+            r.Cells(0).Value = True
+            m.StartFix_Click(m.doStartup, EventArgs.Empty)
 
-                    Assert.Equal(target, CreateObject("WScript.Shell").CreateShortcut(lnk).TargetPath)
-                    Assert.Null(HKLM.OpenSubKey(StoreFile & "\" & lnk.Replace("\", "^")))
-                End Sub)
-        Finally
-            If lnk IsNot Nothing Then Remove(HKLM, StoreFile, lnk.Replace("\", "^"), True)
-        End Try
+            Assert.Equal(target, CreateObject("WScript.Shell").CreateShortcut(lnk).TargetPath)
+            Assert.Null(HKLM.OpenSubKey(StoreFile & "\" & lnk.Replace("\", "^")))
+        End Sub, keys:=Touched)
     End Sub
 
     ' Three installed programs: the two rated 削除 and 遅延 in software.dll are listed as 不安定 and
@@ -144,50 +96,36 @@ Public Class StartupUninstallCpuTests
     Public Sub UninstallPageListsRatedProgramsAndRunsTheUninstaller()
         Dim keys = {"selneltest1", "selneltest2", "selneltest3"}
         Dim names = {"Selnerel Test Unstable", "Selnerel Test Slow", "Selnerel Test Stable"}
-        Try
-            WithProgram(Sub(m) m.Menu03_Click(m.Menu03, EventArgs.Empty),
-                Sub(m, dir)
-                    Dim uninst = Path.Combine(dir, "UNINST.EXE")
-                    File.WriteAllText(uninst, "#!/bin/sh" & vbLf & "echo ""$@"" > " & dir & "/ran" & vbLf)
-                    Process.Start("chmod", "+x " & uninst).WaitForExit()
-                    For i = 0 To 2
-                        Using k = HKLM.CreateSubKey(Uninstall & "\" & keys(i))
-                            k.SetValue("DisplayName", names(i))
-                            k.SetValue("UninstallString", """" & uninst & """ /x " & dir & "/app.exe")
-                        End Using
-                    Next
-                    Dim install = Global.Selnerel.My.MyProject.Forms.Selnerel.installPath
-                    File.WriteAllText(Path.Combine(install, "software.dll"), Global.Selnerel.Common.EncryptString(
-                        names(0) & ",削除,," & vbCrLf & names(1) & ",遅延,," & vbCrLf, "<decryption-key>"))
+        Start(Sub(s, m, dir)
+            m.Menu03_Click(m.Menu03, EventArgs.Empty)
+            Dim uninst = Path.Combine(dir, "UNINST.EXE")
+            File.WriteAllText(uninst, "#!/bin/sh" & vbLf & "echo ""$@"" > " & dir & "/ran" & vbLf)
+            Process.Start("chmod", "+x " & uninst).WaitForExit()
+            For i = 0 To 2
+                Using k = HKLM.CreateSubKey(Uninstall & "\" & keys(i))
+                    k.SetValue("DisplayName", names(i))
+                    k.SetValue("UninstallString", """" & uninst & """ /x " & dir & "/app.exe")
+                End Using
+            Next
+            Dim install = Global.Selnerel.My.MyProject.Forms.Selnerel.installPath
+            File.WriteAllText(Path.Combine(install, "software.dll"), Global.Selnerel.Common.EncryptString(
+                names(0) & ",削除,," & vbCrLf & names(1) & ",遅延,," & vbCrLf, "<decryption-key>"))
 
-                    m.loadMaster()
-                    m.InstalledList()
-                    Assert.Equal("不安定", Row(m.Installed, 3, names(0)).Cells(1).Value)
-                    Assert.Equal("遅延", Row(m.Installed, 3, names(1)).Cells(1).Value)
-                    Assert.Null(Row(m.Installed, 3, names(2)))
+            m.loadMaster()
+            m.InstalledList()
+            Assert.Equal("不安定", Row(m.Installed, 3, names(0)).Cells(1).Value)
+            Assert.Equal("遅延", Row(m.Installed, 3, names(1)).Cells(1).Value)
+            Assert.Null(Row(m.Installed, 3, names(2)))
 
-                    Dim boxes = 0
-                    Using t As New Timer With {.Interval = 500}
-                        ' A message box (the page's error path) is counted and closed.
-                        AddHandler t.Tick, Sub()
-                                               For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
-                                                   boxes += 1 : f.Close()
-                                               Next
-                                           End Sub
-                        t.Start()
-                        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
-                            m.Installed, {New DataGridViewCellEventArgs(0, Row(m.Installed, 3, names(0)).Index)})
-                    End Using
-                    For i = 1 To 50
-                        If File.Exists(Path.Combine(dir, "ran")) Then Exit For
-                        Threading.Thread.Sleep(100)
-                    Next
-                    Assert.Equal(0, boxes)
-                    Assert.Equal("/x " & dir & "/app.exe", File.ReadAllText(Path.Combine(dir, "ran")).Trim())
-                End Sub)
-        Finally
-            For Each k In keys : Remove(HKLM, Uninstall, k, True) : Next
-        End Try
+            ' A message box (the page's error path) is recorded and closed.
+            Dim boxes = Modal(Sub() Raise(m.Installed, "OnCellContentClick", New DataGridViewCellEventArgs(0, Row(m.Installed, 3, names(0)).Index)))
+            For i = 1 To 50
+                If File.Exists(Path.Combine(dir, "ran")) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Empty(boxes)
+            Assert.Equal("/x " & dir & "/app.exe", File.ReadAllText(Path.Combine(dir, "ran")).Trim())
+        End Sub, keys:=Touched)
     End Sub
 
     ' A running program is listed at 通常; 実行 saves the list to process.conf, and after the choice
@@ -196,25 +134,25 @@ Public Class StartupUninstallCpuTests
     Public Sub CpuPageSetsAndSavesAPriority()
         Dim child As Process = Nothing
         Try
-            WithProgram(Sub(m) m.Menu04_Click(m.Menu04, EventArgs.Empty),
-                Sub(m, dir)
-                    Dim exe = Path.Combine(dir, "selnerel-cpu-test")
-                    File.Copy("/bin/sleep", exe)
-                    child = Process.Start(New ProcessStartInfo(exe, "60") With {.UseShellExecute = False})
-                    Threading.Thread.Sleep(300)
+            Start(Sub(s, m, dir)
+                m.Menu04_Click(m.Menu04, EventArgs.Empty)
+                Dim exe = Path.Combine(dir, "selnerel-cpu-test")
+                File.Copy("/bin/sleep", exe)
+                child = Process.Start(New ProcessStartInfo(exe, "60") With {.UseShellExecute = False})
+                Threading.Thread.Sleep(300)
 
-                    m.setProcessList()
-                    Dim r = Row(m.ProcessList, 3, exe)
-                    Assert.Equal("通常", r.Cells(0).Value)
-                    m.ProcessFix_Click(m.doCPU, EventArgs.Empty)
-                    r.Cells(0).Value = "通常以下"
-                    m.ProcessFix_Click(m.doCPU, EventArgs.Empty)
+                m.setProcessList()
+                Dim r = Row(m.ProcessList, 3, exe)
+                Assert.Equal("通常", r.Cells(0).Value)
+                m.ProcessFix_Click(m.doCPU, EventArgs.Empty)
+                r.Cells(0).Value = "通常以下"
+                m.ProcessFix_Click(m.doCPU, EventArgs.Empty)
 
-                    child.Refresh()
-                    Assert.Equal(ProcessPriorityClass.BelowNormal, child.PriorityClass)
-                    Dim saved = Global.Selnerel.Common.loadFile(Global.Selnerel.My.MyProject.Forms.Selnerel.installPath, "process.conf")
-                    Assert.Contains("16384," & exe & vbCrLf, saved)
-                End Sub)
+                child.Refresh()
+                Assert.Equal(ProcessPriorityClass.BelowNormal, child.PriorityClass)
+                Dim saved = Global.Selnerel.Common.loadFile(Global.Selnerel.My.MyProject.Forms.Selnerel.installPath, "process.conf")
+                Assert.Contains("16384," & exe & vbCrLf, saved)
+            End Sub, keys:=Touched)
         Finally
             If child IsNot Nothing AndAlso Not child.HasExited Then child.Kill()
         End Try

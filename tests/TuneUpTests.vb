@@ -15,45 +15,11 @@ Public Class TuneUpTests
     Const AppPaths = "SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths"
     Const Csrss = "%SystemRoot%\system32\csrss.exe ObjectDirectory=\Windows SharedSection=1024,20480,768 Windows=On SubSystemType=Windows"
 
-    ' Every key a test run may write to: (hive, key).
-    Shared ReadOnly Touched As String(,) = {
-        {"HKLM", "Software\Selnerel\Selnerel"}, {"HKLM", SubSystems}, {"HKLM", MemoryKey},
-        {"HKLM", Interfaces & "\{A}"}, {"HKLM", Interfaces & "\{B}"}, {"HKLM", Lanman},
-        {"HKLM", "SYSTEM\CurrentControlSet\Services\CertPropSvc"}, {"HKLM", "SYSTEM\CurrentControlSet\Services\EMDMgmt"},
-        {"HKLM", AppPaths & "\selneltest.exe"}, {"HKLM", "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\Selnerel"},
-        {"HKCU", "Control Panel\Desktop"}, {"HKCU", "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"},
-        {"HKCU", "Software\Microsoft\Internet Explorer\BrowserEmulation\ClearableListData"},
-        {"HKCU", "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"}, {"HKU", "Control Panel\Mouse"}}
-
-    Shared Function Hive(name As String) As RegistryKey
-        Return If(name = "HKLM", Microsoft.Win32.Registry.LocalMachine, If(name = "HKCU", Microsoft.Win32.Registry.CurrentUser, Microsoft.Win32.Registry.Users))
-    End Function
-
-    ' Records the touched keys and gives back what puts them as they were: keys that did not exist
-    ' are removed (the key itself first: Mono's registry would save a changed key again later), the
-    ' values of the others are written back and saved at once.
-    Shared Function Snapshot() As Action
-        Dim undo As New List(Of Action)
-        For i = 0 To Touched.GetUpperBound(0)
-            Dim h = Hive(Touched(i, 0)), key = Touched(i, 1), parts = key.Split("\"c)
-            For n = 1 To parts.Length
-                Dim path = String.Join("\", parts.Take(n))
-                Using k = h.OpenSubKey(path)
-                    If k Is Nothing Then undo.Add(Sub() Array.ForEach({key, path}, Sub(x) h.DeleteSubKeyTree(x, False))) : Exit For
-                    If n < parts.Length Then Continue For
-                    Dim values = k.GetValueNames().ToDictionary(Function(v) v, Function(v) Tuple.Create(k.GetValue(v, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), k.GetValueKind(v)))
-                    undo.Add(Sub()
-                                 Using w = h.OpenSubKey(path, True)
-                                     For Each v In w.GetValueNames() : w.DeleteValue(v) : Next
-                                     For Each v In values : w.SetValue(v.Key, v.Value.Item1, v.Value.Item2) : Next
-                                     w.Flush()
-                                 End Using
-                             End Sub)
-                End Using
-            Next
-        Next
-        Return Sub() undo.ForEach(Sub(a) a())
-    End Function
+    ' Every key a test run may write to, besides the start's own.
+    Shared ReadOnly Touched As String() = {"HKLM\" & SubSystems, "HKLM\" & MemoryKey, "HKLM\" & Interfaces & "\{A}", "HKLM\" & Interfaces & "\{B}",
+        "HKLM\" & Lanman, "HKLM\SYSTEM\CurrentControlSet\Services\CertPropSvc", "HKLM\SYSTEM\CurrentControlSet\Services\EMDMgmt",
+        "HKLM\" & AppPaths & "\selneltest.exe", "HKCU\Control Panel\Desktop", "HKCU\Software\Microsoft\Internet Explorer\BrowserEmulation\ClearableListData",
+        "HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "HKU\Control Panel\Mouse"}
 
     Shared Function Read(hiveName As String, key As String, name As String) As String
         Return Global.Selnerel.Registry.ReadKey(hiveName, key, name)
@@ -86,43 +52,23 @@ Public Class TuneUpTests
         Write("HKLM", "SYSTEM\CurrentControlSet\Services\EMDMgmt", "Start", RegistryValueKind.DWord, 3)
     End Sub
 
-    ' Loads the forms as the program does, opens the tune-up page, runs body with the main menu,
-    ' then closes the forms and puts the registry and the install folder back as they were.
-    Shared Sub WithProgram(makeInput As Action, body As Action(Of Global.Selnerel.MainMenu))
-        StartupFormTests.RunOnSta(
-            Sub()
-                Environment.SetEnvironmentVariable("SELNEREL_OS_CAPTION", "Microsoft Windows 10 Pro")
-                StandInServer.EnsureStarted()
-                Dim restore = Snapshot()
-                Dim forms = Global.Selnerel.My.MyProject.Forms
-                Dim dir = IO.Path.GetDirectoryName(GetType(Global.Selnerel.MainMenu).Assembly.Location)
-                ' A backup of the master sheet's originals from an earlier run is set aside.
-                Dim backup = IO.Path.Combine(dir, "backup")
-                Dim kept = If(IO.File.Exists(backup), IO.File.ReadAllBytes(backup), Nothing)
-                IO.File.Delete(backup)
-                Dim before = IO.Directory.GetFiles(dir)
-                Try
-                    makeInput()
-                    forms.Selnerel.Show()
-                    forms.Selnerel.Form_SP_Load() ' as BootTimer1's first tick does
-                    forms.MainMenu.Show()
-                    forms.MainMenu.Menu01_Click(forms.MainMenu.Menu01, EventArgs.Empty)
-                    body(forms.MainMenu)
-                Finally
-                    forms.MainMenu.Dispose()
-                    forms.Selnerel.Dispose()
-                    forms.Form_Master.Dispose()
-                    restore()
-                    For Each f In IO.Directory.GetFiles(dir).Except(before).Where(Function(x) x = backup Or x.EndsWith(".ger")) : IO.File.Delete(f) : Next
-                    If kept IsNot Nothing Then IO.File.WriteAllBytes(backup, kept)
-                    Environment.SetEnvironmentVariable("SELNEREL_OS_CAPTION", Nothing)
-                End Try
-            End Sub)
+    ' Starts the program on Windows 10 (64-bit) after makeInput, opens the tune-up page and runs
+    ' body with the main menu.
+    Shared Sub OnTunePage(makeInput As Action, body As Action(Of Global.Selnerel.MainMenu))
+        Environment.SetEnvironmentVariable("SELNEREL_OS_CAPTION", "Microsoft Windows 10 Pro")
+        Try
+            Start(Sub(s, m, scratch)
+                      m.Menu01_Click(m.Menu01, EventArgs.Empty)
+                      body(m)
+                  End Sub, keys:=Touched, input:=makeInput)
+        Finally
+            Environment.SetEnvironmentVariable("SELNEREL_OS_CAPTION", Nothing)
+        End Try
     End Sub
 
     <Fact>
     Public Sub TuneWritesTheMasterSheetTheFixedTweaksAndTheServices()
-        WithProgram(AddressOf MakeTuneInput,
+        OnTunePage(AddressOf MakeTuneInput,
             Sub(m)
                 m.CheckTune.Checked = True
                 m.CheckReg.Checked = False
@@ -161,7 +107,7 @@ Public Class TuneUpTests
 
     <Fact>
     Public Sub DetuneAfterTwoTunesPutsTheOriginalValuesBack()
-        WithProgram(AddressOf MakeTuneInput,
+        OnTunePage(AddressOf MakeTuneInput,
             Sub(m)
                 m.CheckTune.Checked = True
                 m.doTune_Click()
@@ -185,7 +131,7 @@ Public Class TuneUpTests
 
     <Fact>
     Public Sub MaintenanceCleansTheRegistryIntoARollbackFile()
-        WithProgram(Sub() Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale),
+        OnTunePage(Sub() Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale),
             Sub(m)
                 m.CheckTune.Checked = False
                 m.CheckReg.Checked = True
@@ -202,7 +148,7 @@ Public Class TuneUpTests
 
     <Fact>
     Public Sub RollbackListsTheFilesAndWritesTheirValuesBack()
-        WithProgram(Sub() Hive("HKLM").CreateSubKey(AppPaths & "\selneltest.exe").Close(),
+        OnTunePage(Sub() Hive("HKLM").CreateSubKey(AppPaths & "\selneltest.exe").Close(),
             Sub(m)
                 Dim dir = Global.Selnerel.My.MyProject.Forms.Selnerel.installPath
                 IO.File.WriteAllText(IO.Path.Combine(dir, "2026-01-02 03-04-05.ger"),
@@ -214,10 +160,7 @@ Public Class TuneUpTests
                 m.RestoreHistory.SelectedItem = "2026-01-02 03-04-05"
 
                 ' The "rollback complete" message is closed as soon as it shows.
-                Dim t As New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
-                AddHandler t.Tick, Sub() Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.Close())
-                m.restoreReg(m.Rest, EventArgs.Empty)
-                t.Dispose()
+                Modal(Sub() m.restoreReg(m.Rest, EventArgs.Empty))
 
                 Assert.Equal(Stale, Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
                 Assert.Equal("1", Read("HKLM", AppPaths & "\selneltest.exe", "UseUrl"))
