@@ -1,10 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports System.Runtime.Remoting.Messaging
-Imports System.Runtime.Remoting.Proxies
-Imports System.Windows.Forms
-Imports Xunit
-
 ' The licence, report, Windows settings, version, PC information and disk check jobs of MainMenu,
 ' run through their own handlers against the stand-in server (which refuses every licence).
 Public Class LicenceReportDiskTests

@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports System.Drawing
-Imports Xunit
-
 ' MainMenu's pages, reached through the controls' events as the form joins them, after a start
 ' whose licence lookups the stand-in server refused; MainMenu is opened by the start tile.
 Public Class MainMenuPagesTests

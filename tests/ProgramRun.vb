@@ -1,9 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports System.Runtime.ExceptionServices
-Imports System.Windows.Forms
-Imports Microsoft.Win32
-
 ' How the tests run the program: started as it starts itself, its events raised as the user's
 ' actions raise them, its modal windows answered from a timer; and what puts back the registry
 ' keys and the program folder afterwards.
@@ -83,7 +77,7 @@ Friend Module ProgramRun
     ' is closed and what it said recorded. Returns what the windows said, in order.
     Friend Function Modal(act As Action, Optional answer As Func(Of Form, String) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
-        Dim t As New Timer With {.Interval = 100}
+        Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                t.Stop()
                                For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()

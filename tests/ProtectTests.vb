@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Net
-Imports System.Windows.Forms
-Imports Xunit
-
 ' The protect page (TabPageBP), begun at the page's own buttons, behind the protect licence.
 ' Where the code names C:\Program Files\<name> (checkProgram, deleteProgram), Mono takes the path as
 ' relative and, for Directory.Exists/GetFiles/Move, as one folder literally named

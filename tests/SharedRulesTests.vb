@@ -1,6 +1,3 @@
-Imports Microsoft.Win32
-Imports Xunit
-
 ' The rules of the shared modules that the jobs rest on: registry kinds and sentinels, the
 ' encryption and its wrong-key failure, service start values.
 Public Class SharedRulesTests

@@ -1,5 +1,3 @@
-Imports System.Net
-
 ' Runs the stand-in web server (stubs/Server) once for the test run, on a thread of this process and
 ' a free port, and points this process's default proxy at it, as the start command's http_proxy does
 ' for the program. The server sets the program's Proxy setting itself.

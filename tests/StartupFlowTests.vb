@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports Xunit
-
 ' The start-up flow on a refused licence, as the program runs it: the start-up form's default
 ' instance, its Load, BootTimer1's Form_SP_Load with the stand-in licence server, then MainMenu.
 Public Class StartupFlowTests

@@ -1,9 +1,3 @@
-Imports System.IO
-Imports System.Runtime.ExceptionServices
-Imports System.Text.RegularExpressions
-Imports System.Threading
-Imports Xunit
-
 ' The forms' default instances are shared state, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 

@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports Microsoft.Win32
-Imports Xunit
-
 ' The startup page (setStartUpList, StartFix_Click), the uninstall page (loadMaster, InstalledList,
 ' the 【削除】 button) and the CPU page (setProcessList, ProcessFix_Click). The licence server
 ' refuses, so each test opens the page through its menu handler (which sends it to the licence

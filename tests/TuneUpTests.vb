@@ -1,6 +1,3 @@
-Imports Microsoft.Win32
-Imports Xunit
-
 ' The tune-up page (doTune_Click: Tune, Detune, doMaint) and the rollback page (setRestoreList,
 ' restoreReg). The licence server refuses, so each test starts at the job's own code, after the
 ' program's forms were loaded as the program loads them (start-up form, its Form_SP_Load with the
