@@ -17,7 +17,7 @@ Public Class Confirm
         Try
             'リクエストを作成する
             request = CType(System.Net.WebRequest.Create( _
-                "http://account-service.example/account/resend.php?id=" + Uri.EscapeUriString(userid.Text)), _
+                "http://account-service.example/account/resend.php?id=" + Uri.EscapeDataString(userid.Text)), _
                             System.Net.HttpWebRequest)
             ' Timeout is in milliseconds, so 600000 waits up to ten minutes for the account
             ' service.
@@ -35,6 +35,7 @@ Public Class Confirm
             MsgBox(Common.getContents(response.GetResponseStream()))
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -124,9 +124,8 @@ Public Class FormSMART
                         If temp = 6 Then temperature = SMARTData.VendorSpecific(i) '温度取得
                         ' This is raw byte 2 of attribute 194. startCount is not shown anywhere.
                         If temp = 8 Then startCount = SMARTData.VendorSpecific(i)
-                        ' This reads raw byte 4 of attribute 194 and replaces the default of 100.
-                        ' If that byte is 0, any nonzero temperature shows red.
-                        If temp = 10 Then Temperature_Threshold = SMARTData.VendorSpecific(i) '温度限界取得
+                        ' Raw byte 4 of attribute 194 is a recorded temperature (or 0), not a
+                        ' limit, so the threshold stays at its default of 100.
 
                     End If
 
@@ -158,7 +157,8 @@ Public Class FormSMART
 
 
                 ' These cells are overwritten for each fixed drive, so the grid ends up showing
-                ' the last one.
+                ' the last one, in the colour of its own temperature.
+                DataGridView2.Rows(2).Cells(1).Style.ForeColor = DataGridView2.DefaultCellStyle.ForeColor
                 If temperature = 0 Then
 
                     DataGridView2.Rows(2).Cells(1).Value = "-"

@@ -53,25 +53,27 @@ Public Class Form_Install
                 newRow.CreateCells(Installed)
                 Dim iExe As String = ""
                 If Not sI = "N/F" Then
-                    If sI.LastIndexOf(",") > 0 Then
-                        sI = sI.Substring(0, sI.LastIndexOf(","))
+                    ' The icon index after the comma, read above as "###", is cut off.
+                    If sI.LastIndexOf("###") > 0 Then
+                        sI = sI.Substring(0, sI.LastIndexOf("###"))
                     End If
                     If Not Hardware.getExeIcon(sI) Is Nothing Then
                         iExe = sI
                     End If
                 End If
                 If iExe = "" Then
-                    If Array.IndexOf(stName, sP) > 0 Then
+                    If Array.IndexOf(stName, sP) >= 0 Then
                         Continue For
                     End If
-                    If Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", "")) > 0 Then
+                    If Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", "")) >= 0 Then
                         Continue For
                     End If
                 Else
-                    If Array.IndexOf(stName, sP) > 0 Then
+                    If Array.IndexOf(stName, sP) >= 0 Then
                         stName(Array.IndexOf(stName, sP)) = ""
                     End If
-                    If Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", "")) > 0 Then
+                    If Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", "")) >= 0 Then
+                        stName(Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", ""))) = ""
                         stEXE(Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", ""))) = ""
                     End If
                 End If
@@ -116,8 +118,8 @@ Public Class Form_Install
                 End If
                 If stImage(j) = "" And Not stCMD(j) = "" Then
                     Dim e As String = stCMD(j)
-                    If stCMD(j).IndexOf("""") > 0 And Not stCMD(j).IndexOf("""") = stCMD(j).LastIndexOf("""") Then
-                        e = stCMD(j).Substring(stCMD(j).IndexOf(""""), stCMD(j).LastIndexOf("""") - stCMD(j).IndexOf(""""))
+                    If stCMD(j).IndexOf("""") >= 0 And Not stCMD(j).IndexOf("""") = stCMD(j).LastIndexOf("""") Then
+                        e = stCMD(j).Substring(stCMD(j).IndexOf("""") + 1, stCMD(j).LastIndexOf("""") - stCMD(j).IndexOf("""") - 1)
                     ElseIf stCMD(j).IndexOf(" ") > 0 Then
                         e = stCMD(j).Substring(0, stCMD(j).LastIndexOf(" "))
                     End If
@@ -221,8 +223,8 @@ Public Class Form_Install
             ' Header clicks (row -1) and clicks outside the button column are ignored.
             If e.RowIndex >= 0 AndAlso dgv.Columns(e.ColumnIndex).Name = "Column1" Then
                 Dim cmd As String = CStr(dgv.Rows(e.RowIndex).Cells(6).Value).Replace("""", "")
-                Dim exeFile As String = cmd.Substring(0, cmd.IndexOf(".exe") + 4)
-                Dim optTxt As String = cmd.Substring(cmd.IndexOf(".exe") + 4, cmd.Length - cmd.LastIndexOf(".exe") - 4)
+                Dim exeFile As String = cmd.Substring(0, cmd.ToLower.IndexOf(".exe") + 4)
+                Dim optTxt As String = cmd.Substring(cmd.ToLower.IndexOf(".exe") + 4, cmd.Length - cmd.ToLower.IndexOf(".exe") - 4)
                 If dgv.Rows(e.RowIndex).Cells(1).Value = "重要" Then
                     MsgBox("Windowsの動作に必要ソフトは削除できません")
                     Return

@@ -56,12 +56,13 @@ Partial Public Class MainMenu
             Try
                 ' True moves the items away; False puts previously moved items back. Both branches
                 ' must list the same folder and name pairs so each move has a matching restore.
+                ' appdataL & "Low\" is the LocalLow folder beside Local.
                 If protection Then
                     'VNT
                     moveFile(localDataLow, "\VNT\", "vntldr.exe")
                     moveFile(xx, "\Tasks\", "Scheduled Update for Ask Toolbar")
-                    moveDirectory(localDataLow, "Low\", "AskToolbar", False)
-                    moveDirectory(localDataLow, "\Google\Chrome\User Data\Default\Extensions\", "aaaaojmikegpiepcfdkkjaplodkpfmlo", False)
+                    moveDirectory(appdataL, "Low\", "AskToolbar", False)
+                    moveDirectory(appdataL, "\Google\Chrome\User Data\Default\Extensions\", "aaaaojmikegpiepcfdkkjaplodkpfmlo", False)
                     moveDirectory(user, "\", "Ask", False)
                     moveDirectory(user, "\", "APN", False)
                     moveDirectory(user, "\", "AskPartnerNetwork", False)
@@ -69,8 +70,8 @@ Partial Public Class MainMenu
                     'VNT
                     restoreFile(localDataLow, "\VNT\", "vntldr.exe")
                     restoreFile(xx, "\Tasks\", "Scheduled Update for Ask Toolbar")
-                    restoreDirectory(localDataLow, "Low\", "AskToolbar")
-                    restoreDirectory(localDataLow, "\Google\Chrome\User Data\Default\Extensions\", "aaaaojmikegpiepcfdkkjaplodkpfmlo")
+                    restoreDirectory(appdataL, "Low\", "AskToolbar")
+                    restoreDirectory(appdataL, "\Google\Chrome\User Data\Default\Extensions\", "aaaaojmikegpiepcfdkkjaplodkpfmlo")
                     restoreDirectory(user, "\", "Ask")
                     restoreDirectory(user, "\", "APN")
                     restoreDirectory(user, "\", "AskPartnerNetwork")

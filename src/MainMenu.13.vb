@@ -60,41 +60,39 @@ Partial Public Class MainMenu
             Try
                 Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "ResetWebSettings")
                 Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "HomePage")
-                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "Cashe")
+                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "Cache")
                 Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "History")
                 Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "Advanced")
 
                 Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Restrictions", "NoBrowserOptions")
-                ' This key path ends with a space after Control Panel, so it names a different key
-                ' from the one used above.
-                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "DisallowCpl")
-                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "GeneralTab")
-                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "SecurityTab")
-                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "PrivacyTab")
-                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "ContentTab")
-                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "ConnectionsTab")
-                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "ProgramsTab")
-                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "AdvancedTab")
+                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "DisallowCpl")
+                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "GeneralTab")
+                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "SecurityTab")
+                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "PrivacyTab")
+                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "ContentTab")
+                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "ConnectionsTab")
+                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "ProgramsTab")
+                Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "AdvancedTab")
 
                 Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Microsoft\Internet Explorer\Toolbar\WebBrowser", "ITBarLayout")
                 Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Microsoft\Internet Explorer\Toolbar\WebBrowser", "ITBar7Layout")
                 'ie　レイアウト
                 Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "ResetWebSettings")
                 Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "HomePage")
-                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "Cashe")
+                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "Cache")
                 Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "History")
                 Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "Advanced")
 
                 Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Restrictions", "NoBrowserOptions")
                 'ie　レイアウト
-                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "DisallowCpl")
-                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "GeneralTab")
-                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "SecurityTab")
-                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "PrivacyTab")
-                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "ContentTab")
-                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "ConnectionsTab")
-                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "ProgramsTab")
-                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel ", "AdvancedTab")
+                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "DisallowCpl")
+                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "GeneralTab")
+                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "SecurityTab")
+                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "PrivacyTab")
+                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "ContentTab")
+                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "ConnectionsTab")
+                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "ProgramsTab")
+                Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Policies\Microsoft\Internet Explorer\Control Panel", "AdvancedTab")
 
 
                 Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Microsoft\Internet Explorer\Toolbar\WebBrowser", "ITBarLayout")
@@ -450,14 +448,14 @@ Partial Public Class MainMenu
                 Catch ex As Exception
 
                 End Try
-                'フォルダがない場合作成
-                Try
-                    IO.Directory.CreateDirectory(path & dir)
-                Catch ex As Exception
-
-                End Try
-
             End If
+            ' The parent is made also when the live folder is gone with it, as Move needs it.
+            'フォルダがない場合作成
+            Try
+                IO.Directory.CreateDirectory(path & dir)
+            Catch ex As Exception
+
+            End Try
 
             'データ復元
 

@@ -33,11 +33,12 @@ Partial Public Class MainMenu
                     File.Delete(path & dir & target)
                 Catch ex As Exception
                 End Try
-                Try
-                    System.IO.Directory.CreateDirectory(path & dir)
-                Catch ex As Exception
-                End Try
             End If
+            ' The folder is made also when it is gone with the file, as Move needs it.
+            Try
+                System.IO.Directory.CreateDirectory(path & dir)
+            Catch ex As Exception
+            End Try
             Try
                 File.Move(Selnerel.installPath & "\backup" & pathE & dir & target, path & dir & target)
             Catch ex As Exception
@@ -75,7 +76,7 @@ Partial Public Class MainMenu
                     End If
                     ' Mono joins the listed names with "/".
                     targetD = IO.Path.GetFileName(targetD)
-                    If (Not targetD = "Program Files") And Not targetD = "Program Files (x86)" And Not targetD = "ProgramData" And Not targetD = "update" And folderRm.IndexOf(targetD) = -1 Then
+                    If (Not targetD = "Program Files") And Not targetD = "Program Files (x86)" And Not targetD = "ProgramData" And Not targetD = "update" And (vbCrLf & folderRm).IndexOf(vbCrLf & targetD & " 駆除日（") = -1 Then
                         Dim rResult As String = "N/F"
                         rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & targetD)
 
@@ -102,7 +103,7 @@ Partial Public Class MainMenu
                         target = target.Substring(target.LastIndexOf("\") + 1)
                     End If
                     target = IO.Path.GetFileName(target)
-                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And folderRm.IndexOf(target) = -1 Then
+                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And (vbCrLf & folderRm).IndexOf(vbCrLf & target & " 駆除日（") = -1 Then
                         Dim rResult As String = "N/F"
                         rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
 
@@ -128,7 +129,7 @@ Partial Public Class MainMenu
                         target = target.Substring(target.LastIndexOf("\") + 1)
                     End If
                     target = IO.Path.GetFileName(target)
-                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And folderRm.IndexOf(target) = -1 Then
+                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And (vbCrLf & folderRm).IndexOf(vbCrLf & target & " 駆除日（") = -1 Then
                         Dim rResult As String = "N/F"
                         rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
 
@@ -154,7 +155,7 @@ Partial Public Class MainMenu
                         target = target.Substring(target.LastIndexOf("\") + 1)
                     End If
                     target = IO.Path.GetFileName(target)
-                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And folderRm.IndexOf(target) = -1 Then
+                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And (vbCrLf & folderRm).IndexOf(vbCrLf & target & " 駆除日（") = -1 Then
                         Dim rResult As String = "N/F"
                         rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
 
@@ -476,7 +477,7 @@ Partial Public Class MainMenu
         Dim res As HttpWebResponse = Nothing
         Try
 
-            req = CType(WebRequest.Create("http://tune.example/app/addRid.php?uid=" & Selnerel.id & "&key=" & Selnerel.inst2 & "&ridName=" & name & "&ridDate=" & day), HttpWebRequest)
+            req = CType(WebRequest.Create("http://tune.example/app/addRid.php?uid=" & Selnerel.id & "&key=" & Selnerel.inst2 & "&ridName=" & Uri.EscapeDataString(name) & "&ridDate=" & Uri.EscapeDataString(day)), HttpWebRequest)
             req.Timeout = 600000
             If Not Selnerel.proxy Then
                 req.Proxy = Nothing
@@ -527,7 +528,7 @@ Partial Public Class MainMenu
             Return resultMsg
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         Return ""
     End Function

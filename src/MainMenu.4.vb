@@ -376,8 +376,9 @@ Partial Public Class MainMenu
                 Dim InstIconCheck As String = ""
 
                 If Icon <> "N/F" Then
-                    If Icon.LastIndexOf(",") > 0 Then
-                        Icon = Icon.Substring(0, Icon.LastIndexOf(","))
+                    ' The icon index after the comma, read above as "###", is cut off.
+                    If Icon.LastIndexOf("###") > 0 Then
+                        Icon = Icon.Substring(0, Icon.LastIndexOf("###"))
                     End If
                     ' The icon path is kept only when getExeIcon yields an Icon for it. Otherwise
                     ' the later searches try to find one.
@@ -392,16 +393,17 @@ Partial Public Class MainMenu
                 ' an icon blanks the earlier slot instead, so the entry that has an icon is the
                 ' one listed.
                 If InstIconCheck = "" Then
-                    If Array.IndexOf(Str2, DispName) > 0 Then Continue For
-                    If Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", "")) > 0 Then
+                    If Array.IndexOf(Str2, DispName) >= 0 Then Continue For
+                    If Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", "")) >= 0 Then
                         Continue For
                     End If
                 Else
-                    If Array.IndexOf(Str2, DispName) > 0 Then
+                    If Array.IndexOf(Str2, DispName) >= 0 Then
                         Str2(Array.IndexOf(Str2, DispName)) = ""
                     End If
 
-                    If Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", "")) > 0 Then
+                    If Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", "")) >= 0 Then
+                        Str2(Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", ""))) = ""
                         Str4(Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", ""))) = ""
                     End If
                 End If
@@ -465,8 +467,8 @@ SkipSearch2:
 
                 If Str3(i) = "" And Not Str5(i) = "" Then
                     Dim ValIcon As String = Str5(i)
-                    If Str5(i).IndexOf("""") > 0 And Not Str5(i).IndexOf("""") = Str5(i).LastIndexOf("""") Then
-                        ValIcon = Str5(i).Substring(Str5(i).IndexOf(""""), Str5(i).LastIndexOf("""") - Str5(i).IndexOf(""""))
+                    If Str5(i).IndexOf("""") >= 0 And Not Str5(i).IndexOf("""") = Str5(i).LastIndexOf("""") Then
+                        ValIcon = Str5(i).Substring(Str5(i).IndexOf("""") + 1, Str5(i).LastIndexOf("""") - Str5(i).IndexOf("""") - 1)
                     ElseIf Str5(i).IndexOf(" ") > 0 Then
                         ValIcon = Str5(i).Substring(0, Str5(i).LastIndexOf(" "))
                     End If

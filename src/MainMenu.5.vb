@@ -117,12 +117,13 @@ Partial Public Class MainMenu
             )
             ReportBrowser.Select()
             ReportBrowser.IsWebBrowserContextMenuEnabled = False
-            ' Releases the late-bound WMI references; any failure above is swallowed and the page
-            ' is not opened.
+            ' Releases the late-bound WMI references; on any failure above the page is not opened
+            ' and the error is shown.
             objItems = Nothing
             objItm = Nothing
             objWMI = Nothing
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -253,11 +254,10 @@ Partial Public Class MainMenu
             ' is still saved.
             Dim strTmp2 As String = Line.Cells(0).GetEditedFormattedValue(intRowCount, Nothing)
             Dim exe As String = Line.Cells(3).Value    '実行ファイル名
-            Dim prio As Integer
+            Dim prio As Integer = 0
             ' These numbers are the Win32 priority-class values that ProcessPriorityClass uses
             ' (256 RealTime, 128 High, 32768 AboveNormal, 32 Normal, 16384 BelowNormal, 64 Idle),
-            ' so setPriority can assign prio directly. prio has no initializer, so a row whose
-            ' text matches no case keeps the previous row's value, or 0 on the first row.
+            ' so setPriority can assign prio directly. A row whose text matches no case gets 0.
             Select Case strTmp2
                 Case "リアルタイム"
                     prio = 256
@@ -386,8 +386,9 @@ Partial Public Class MainMenu
         '新しいデータを読み込む
         If (System.IO.File.Exists(Selnerel.installPath + "\startup.conf") = True) Then
             data = DecryptString(loadFile(Selnerel.installPath, "startup.conf"), "<decryption-key>")
-            stTmp = Split(data, vbCrLf)
         End If
+        ' With no startup.conf the list is empty, and every row shows as enabled.
+        stTmp = Split(data, vbCrLf)
 
         Dim Icon As System.Drawing.Icon = Nothing
         Dim programs As String

@@ -10,16 +10,15 @@ Partial Public Class MainMenu
         Dim startUpDirStr As String = ""
         Dim targetPath As String = ""
 
-        ' One Try covers the whole scan. An error on any file, such as a shortcut whose target no
-        ' longer exists, ends the scan and returns only the lines gathered before it.
+        ' One Try covers the whole scan. An error on any file ends the scan and returns only the
+        ' lines gathered before it; a shortcut whose target no longer exists does not end it.
         Try
 
             Dim startupPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Startup)
 
             Dim files() As String = IO.Directory.GetFiles(startupPath, "*")
-            ' The shared startup folder is derived by replacing the user name in the per-user
-            ' startup path with "All Users".
-            Dim filesx() As String = IO.Directory.GetFiles(startupPath.Replace(Environment.UserName, "All Users"), "*")
+            ' The shared startup folder of all users.
+            Dim filesx() As String = IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.CommonStartup), "*")
 
             ' When both folders are empty the upper bound is -1, which gives an empty array.
             Dim filesWhole(files.Length + filesx.Length - 1) As String
@@ -32,7 +31,10 @@ Partial Public Class MainMenu
                 If f.IndexOf(".lnk") > 0 Then
                     Dim shortcut = shell.CreateShortcut(f)
                     targetPath = shortcut.TargetPath
-                    Dim vi As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(targetPath)
+                    Try
+                        Dim vi As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(targetPath)
+                    Catch ex As Exception
+                    End Try
                     ' Each line is "source,shortcut path,target,True". The last field marks the
                     ' item as currently enabled.
                     startUpDirStr = startUpDirStr & flag & "," & f & "," & targetPath & ",True" & vbCrLf
@@ -291,12 +293,10 @@ Partial Public Class MainMenu
             Dim slash As Integer = files(i).LastIndexOf("\"c) + 1
             ' The first 19 characters of the file name are the "yyyy-MM-dd HH-mm-ss" stamp that
             ' BackupHistory_Click also uses as the restore point description, so this is the key
-            ' matched against item.description below. A name shorter than 19 characters throws
-            ' here.
+            ' matched against the selected entry and item.description below. A name shorter than
+            ' 19 characters throws here.
             Dim fn As String = files(i).Substring(slash, 19)
-            ' The combo box's item 0 is the blank entry added by setRestoreList, so the selected
-            ' index is one past the file index.
-            If i = RestoreHistory.SelectedIndex - 1 Then
+            If fn = RestoreHistory.Text Then
                 restoreReg(files(i))
 
                 Dim wmi, item

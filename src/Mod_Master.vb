@@ -115,7 +115,11 @@ Module Mod_Master
         Try
             Dim backupSheet() As String = Nothing
 
-            Dim MasterDataPath As String = Selnerel.installPath & "\" & "backup"
+            ' Once written, the backup is moved to <ProgramFiles>\WindowsUpdate (below), so a later
+            ' start reads it there when it is not in the install folder.
+            Dim backupFolder As String = Selnerel.installPath
+            If Not System.IO.File.Exists(backupFolder & "\" & "backup") Then backupFolder = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles) & "\" & "WindowsUpdate"
+            Dim MasterDataPath As String = backupFolder & "\" & "backup"
             Dim sc As String = ""
 
             Dim isExist As Boolean = System.IO.File.Exists(MasterDataPath)
@@ -123,8 +127,14 @@ Module Mod_Master
             Dim isDamaged As Boolean = False
 
             If isExist Then
-                Dim BackupMasterData As String = DecryptString(loadFile(Selnerel.installPath, "backup"), "backup")
-                backupSheet = VB.Split(BackupMasterData, vbCrLf)
+                Try
+                    Dim BackupMasterData As String = DecryptString(loadFile(backupFolder, "backup"), "backup")
+                    backupSheet = VB.Split(BackupMasterData, vbCrLf)
+                Catch ex As Exception
+                    ' A backup that cannot be decrypted is written anew from the current values.
+                    isExist = False
+                    isDamaged = True
+                End Try
             End If
 
             Dim sheetLine() As String = VB.Split(Sheet, vbCrLf)

@@ -22,16 +22,16 @@ Module RegClean
             GetDeepPathQ("Q", "HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Installer\UserData\S-1-5-18\Patches")
             GetDeepPath("R", "HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run")
             GetDeepPath("W", "HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\App Management\ARPCache")
-            GetDeepEmpty("Y", "HKEY_USERS", "S-1-5-21-3866865079-3118727411-4139805199-500\AppEvents\Schemes\Apps")
+            GetDeepEmpty("Y", "HKEY_CURRENT_USER", "AppEvents\Schemes\Apps")
 
             ' Hyphens replace colons because colons are not allowed in file names. The result is a
             ' file named "yyyy-MM-dd HH-mm-ss.ger".
             Dim DateAndTime As String = DateTime.Now.ToString("yyyy-MM-dd HH-mm-ss")
-            ' Any exception earlier in clean is caught below and skips this save, while fileText
-            ' keeps what was gathered so far.
+            ' Any exception earlier in clean, or in this save, is caught below and empties fileText,
+            ' so delete removes nothing that no rollback file holds.
             Common.saveFile(My.Forms.Selnerel.installPath, DateAndTime + ".ger", CStr(fileText))
         Catch ex As Exception
-
+            fileText = ""
         End Try
     End Sub
     Public Sub delete()
@@ -56,11 +56,12 @@ Module RegClean
                     Try : step3 = temp(2) : Catch ex As Exception : End Try
                     Try : step4 = temp(3) : Catch ex As Exception : End Try
                     Try : step5 = temp(4) : Catch ex As Exception : End Try
-                    ' A record is kept when its key path contains any of these three substrings,
-                    ' so entries under those software folders are never deleted.
+                    ' A record is kept when its key path contains any of these three substrings (the
+                    ' dll also in the value name, where SharedDlls and MUICache keep the file), so
+                    ' entries under those software folders are never deleted.
                     Try : deepno = step4.IndexOf("JdlNetStorage\Config\Backup") : Catch ex As Exception : End Try
                     Try : barcode = step4.IndexOf("toshiba\AVApplication") : Catch ex As Exception : End Try
-                    Try : softno = step4.IndexOf("SyLink.dll") : Catch ex As Exception : End Try
+                    Try : softno = (step4 & step5).IndexOf("SyLink.dll") : Catch ex As Exception : End Try
                     If deepno = -1 And barcode = -1 And softno = -1 Then
                         ' This skips lines with fewer than five fields, such as the empty string
                         ' after the final CRLF.
@@ -102,19 +103,21 @@ Module RegClean
 
                     Dim value As String = Registry.ReadKey(area, path, temp)
                     Dim k = area + "\" + path + "\" + temp
-                    Dim s = value.Replace(";", " ")
+                    Dim s = value
                     Dim name As String = k.Substring(k.LastIndexOf("\") + 1)
 
                     s = replacePath(s)
                     Dim name2 As String = path.Substring(path.LastIndexOf("\") + 1)
-                    ' The checked path is the data plus the last key segment. For example,
-                    ' "C:\Prog\App" under "...\Uninstall\Foo" is tested as "C:\Prog\App\Foo".
-                    s = s + "\" + name2
+                    ' The data may list several folders separated by ";". An App Paths key is named
+                    ' after its program, which lies in such a folder: "C:\Prog\App" under
+                    ' "...\App Paths\a.exe" is tested as "C:\Prog\App\a.exe". Elsewhere the folder
+                    ' itself is tested. The entry is in use while one of them exists.
+                    Dim tested = s.Split(";"c).Where(Function(d) d <> "").Select(Function(d) If(path.ToLower.Contains("\app paths\"), d + "\" + name2, d))
 
 
                     ' Only values named "Path" are considered here.
                     If name = "Path" Then
-                        If File.Exists(s) Or Directory.Exists(s) Then
+                        If tested.Any(Function(t) File.Exists(t) Or Directory.Exists(t)) Then
                         Else
                             Dim type2 = Registry.ReadType(area, path, temp)
 
@@ -439,13 +442,10 @@ Module RegClean
         End Try
     End Sub
     Function replacePath(ByVal p As String) As String
-        ' Only the span from the first "%" to the last "%" is expanded, as one variable. For
-        ' example, "%SystemRoot%\x.exe" becomes Environ("SystemRoot") + "\x.exe". Strings with a
-        ' single "%" are left unexpanded.
+        ' Each "%name%" is expanded. For example, "%SystemRoot%\x.exe" becomes Environ("SystemRoot")
+        ' + "\x.exe". Strings with a single "%" are left unexpanded.
         If p.IndexOf("%") >= 0 And p.IndexOf("%") <> p.LastIndexOf("%") Then
-            Dim s As String = p.Substring(p.IndexOf("%"), p.LastIndexOf("%") - p.IndexOf("%") + 1)
-            Dim key As String = p.Substring(p.IndexOf("%") + 1, p.LastIndexOf("%") - p.IndexOf("%") - 1)
-            p = p.Replace(s, Environ(key))
+            p = Environment.ExpandEnvironmentVariables(p)
         End If
         ' Quotes are stripped so a quoted path like """C:\a b\c.exe""" can be passed to
         ' File.Exists.

@@ -454,7 +454,7 @@ Partial Public Class Selnerel
         Loop
         Me.SplashBar.Value = 25
         Try
-            Process.Start(installPath + "\Backup.exe stillmoveon")
+            Process.Start(installPath + "\Backup.exe", "stillmoveon")
         Catch ex As Exception
 
         End Try

@@ -157,6 +157,15 @@ Public Class LicenceReportDiskTests
 
                 Raise(smart.Button2) ' 設定: FormSMARTS
                 Assert.True(forms.FormSMARTS.Visible)
+
+                ' A disk whose temperature record holds no figure past the reading is not too hot.
+                For Each f In Directory.GetFiles(dir) : File.Delete(f) : Next
+                File.WriteAllBytes(Path.Combine(dir, "IDE%5CDiskST1000DM010_CC43____%5C5%26c%260"), Block({194, 40}))
+                smart.Dispose()
+                smart = forms.FormSMART
+                smart.Show()
+                Assert.Equal("40℃", smart.DataGridView2.Rows(2).Cells(1).Value)
+                Assert.NotEqual(Drawing.Color.Red, smart.DataGridView2.Rows(2).Cells(1).Style.ForeColor)
             End Sub)
         Finally
             Environment.SetEnvironmentVariable("SELNEREL_SMART_DIR", Nothing)

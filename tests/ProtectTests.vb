@@ -64,6 +64,7 @@ Public Class ProtectTests
             Sub(menu, scr, install)
                 Dim procA = PlantProgram(scr, "C:\Program Files", "WinThruster")
                 Directory.CreateDirectory("C:\ProgramData\RegCure")
+                Directory.CreateDirectory(scr & "/LocalLow/AskToolbar") ' beside Local
                 Shortcut(scr & "\Desktop\WinThruster.lnk", "C:\Program Files\WinThruster\WinThruster.exe")
                 Shortcut(scr & "\Desktop\Other.lnk", "C:\Program Files\Other\Other.exe")
                 Dim log As New StringWriter()
@@ -94,6 +95,8 @@ Public Class ProtectTests
                 Assert.False(Directory.Exists("C:\ProgramData\RegCure"))
                 Assert.True(File.Exists(install & "/backup/Program Files/WinThruster/WinThruster"))
                 Assert.True(Directory.Exists(install & "/backup/ProgramData/RegCure"))
+                Assert.False(Directory.Exists(scr & "/LocalLow/AskToolbar"))
+                Assert.True(Directory.Exists(install & "/backup/LocalLow/AskToolbar"))
                 ' Each removal was reported.
                 Assert.Matches("addRid\.php\?.*ridName=WinThruster&ridDate=", log.ToString())
                 Assert.Matches("addRid\.php\?.*ridName=RegCure&ridDate=", log.ToString())
@@ -120,8 +123,8 @@ Public Class ProtectTests
             End Sub)
     End Sub
 
-    ' Reset moves the ticked browsers' profiles into backup, restore brings them back, and a
-    ' restore with no backup leaves the live profile alone.
+    ' Reset moves the ticked browsers' profiles into backup, restore brings them back (also where
+    ' their folder has gone since), and a restore with no backup leaves the live profile alone.
     <Fact>
     Public Sub BrowserResetMovesTickedProfilesIntoBackupAndRestoreBringsThemBack()
         OnProtectPage(
@@ -146,6 +149,7 @@ Public Class ProtectTests
                                          File.Exists(install & "/backup/Roaming/Mozilla/Firefox/profiles.ini") AndAlso
                                          Not Directory.Exists(chrome) AndAlso Not Directory.Exists(firefox & "/Profiles"))
                                      Assert.Equal({"0", "1", "1"}, {"module2IE", "module2FF", "module2GC"}.Select(Function(n) Global.Selnerel.Registry.ReadKey("HKEY_LOCAL_MACHINE", SettingsKey, n)))
+                                     Directory.Delete(scr & "/Roaming/Mozilla", True)
 
                                      menu.Button24.PerformClick()
                                  End Sub, AddressOf PressOk)

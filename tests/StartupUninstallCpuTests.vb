@@ -19,8 +19,9 @@ Public Class StartupUninstallCpuTests
         Return grid.Rows.Cast(Of DataGridViewRow)().SingleOrDefault(Function(r) CStr(r.Cells(column).Value) = value)
     End Function
 
-    ' A Run value of the machine and one of the user: listed as enabled, unticked they move into the
-    ' disabled store, ticked again each goes back into the Run key it came from.
+    ' A Run value of the machine and one of the user: listed as enabled (also with no startup.conf
+    ' yet), unticked they move into the disabled store, ticked again each goes back into the Run key
+    ' it came from.
     <Fact>
     Public Sub StartupPageDisablesAndEnablesRunEntries()
         Dim names = {"selnereltestl", "selnereltestc"} ' Mono keeps registry key names in lower case
@@ -34,9 +35,11 @@ Public Class StartupUninstallCpuTests
                 Using k = hives(i).CreateSubKey(Run) : k.SetValue(names(i), cmd) : End Using
             Next
 
+            File.Delete(Path.Combine(s.installPath, "startup.conf"))
             m.setStartUpList()
             For Each n In names
                 Assert.Equal("True", Row(m.StartUpList, 9, n).Cells(11).Value)
+                Assert.Equal(True, Row(m.StartUpList, 9, n).Cells(1).Value)
                 Row(m.StartUpList, 9, n).Cells(0).Value = False
             Next
             m.StartFix_Click(m.doStartup, EventArgs.Empty)
@@ -85,8 +88,9 @@ Public Class StartupUninstallCpuTests
     End Sub
 
     ' Three installed programs: the two rated 削除 and 遅延 in software.dll are listed as 不安定 and
-    ' 遅延, the unrated one is not; 【削除】 runs the listed program's uninstall command, here an
-    ' upper-case .EXE whose argument names another .exe.
+    ' 遅延, the unrated one is not, the first with its registered icon (given with an icon index);
+    ' 【削除】 runs the listed program's uninstall command, here an upper-case .EXE whose argument
+    ' names another .exe.
     <Fact>
     Public Sub UninstallPageListsRatedProgramsAndRunsTheUninstaller()
         Dim keys = {"selneltest1", "selneltest2", "selneltest3"}
@@ -99,9 +103,11 @@ Public Class StartupUninstallCpuTests
             For i = 0 To 2
                 Using k = HKLM.CreateSubKey(Uninstall & "\" & keys(i))
                     k.SetValue("DisplayName", names(i))
-                    k.SetValue("UninstallString", """" & uninst & """ /x " & dir & "/app.exe")
+                    k.SetValue("UninstallString", """" & uninst & """ /x " & dir & "/app.exe" & If(i = 0, "", " /" & i))
                 End Using
             Next
+            File.Copy("/bin/sleep", Path.Combine(dir, "app.exe"))
+            Using k = HKLM.OpenSubKey(Uninstall & "\" & keys(0), True) : k.SetValue("DisplayIcon", Path.Combine(dir, "app.exe") & ",0") : End Using
             Dim install = Global.Selnerel.My.MyProject.Forms.Selnerel.installPath
             File.WriteAllText(Path.Combine(install, "software.dll"), Global.Selnerel.Common.EncryptString(
                 names(0) & ",削除,," & vbCrLf & names(1) & ",遅延,," & vbCrLf, "<decryption-key>"))
@@ -111,6 +117,7 @@ Public Class StartupUninstallCpuTests
             Assert.Equal("不安定", Row(m.Installed, 3, names(0)).Cells(1).Value)
             Assert.Equal("遅延", Row(m.Installed, 3, names(1)).Cells(1).Value)
             Assert.Null(Row(m.Installed, 3, names(2)))
+            Assert.Contains(names(0) & "," & Path.Combine(dir, "app.exe") & ",", m.InstalledData())
 
             ' A message box (the page's error path) is recorded and closed.
             Dim boxes = Modal(Sub() Raise(m.Installed, "OnCellContentClick", New DataGridViewCellEventArgs(0, Row(m.Installed, 3, names(0)).Index)))

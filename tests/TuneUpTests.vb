@@ -16,7 +16,8 @@ Public Class TuneUpTests
     Shared ReadOnly Touched As String() = {"HKLM\" & SubSystems, "HKLM\" & MemoryKey, "HKLM\" & Interfaces & "\{A}", "HKLM\" & Interfaces & "\{B}",
         "HKLM\" & Lanman, "HKLM\SYSTEM\CurrentControlSet\Services\CertPropSvc", "HKLM\SYSTEM\CurrentControlSet\Services\EMDMgmt",
         "HKLM\" & AppPaths & "\selneltest.exe", "HKCU\Control Panel\Desktop", "HKCU\Software\Microsoft\Internet Explorer\BrowserEmulation\ClearableListData",
-        "HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "HKU\Control Panel\Mouse"}
+        "HKCU\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "HKU\Control Panel\Mouse",
+        "HKLM\SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\selneltest", "HKCU\AppEvents"}
 
     Shared Function Read(hiveName As String, key As String, name As String) As String
         Return Global.Selnerel.Registry.ReadKey(hiveName, key, name)
@@ -63,9 +64,14 @@ Public Class TuneUpTests
         End Try
     End Sub
 
+    ' A master-sheet backup that cannot be decrypted is written anew, and the sheet still tunes.
     <Fact>
     Public Sub TuneWritesTheMasterSheetTheFixedTweaksAndTheServices()
-        OnTunePage(AddressOf MakeTuneInput,
+        Dim install = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        OnTunePage(Sub()
+                       MakeTuneInput()
+                       File.WriteAllText(install & "/backup", "damaged")
+                   End Sub,
             Sub(m)
                 m.CheckTune.Checked = True
                 m.CheckReg.Checked = False
@@ -81,6 +87,7 @@ Public Class TuneUpTests
                 Assert.Equal("1", Read("HKLM", Interfaces & "\{B}", "TcpAckFrequency"))
                 Assert.Equal(If(info.MemorySize > 512, "226492416", "131072"), Read("HKLM", MemoryKey, "IoPageLockLimit"))
                 Assert.Equal("N/F", Read("HKCU", "Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "DisableThumbnailCache"))
+                Assert.Contains("***", Global.Selnerel.Common.DecryptString(File.ReadAllText(install & "/backup"), "backup"))
                 ' The fixed tweaks, the desktop heap and its saved original.
                 Assert.Equal(Csrss.Replace("1024,20480,768", "2048,20480,1024"), Read("HKLM", SubSystems, "Windows"))
                 Assert.Equal("REG_EXPAND_SZ", Global.Selnerel.Registry.ReadType("HKLM", SubSystems, "Windows"))
@@ -126,9 +133,19 @@ Public Class TuneUpTests
 
     Const Stale = "C:\Program Files\SelnerelNoSuchApp"
 
+    ' An entry whose Path lists one existing folder among others, through two variables, is kept; a
+    ' key without a default value under the user's sound events is recorded; with the rollback file
+    ' unsaved, nothing is removed.
+    Const InUse = "%SELNEREL_TEST%\missing;%SELNEREL_TEST%\conf;"
+
     <Fact>
     Public Sub MaintenanceCleansTheRegistryIntoARollbackFile()
-        OnTunePage(Sub() Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale),
+        Environment.SetEnvironmentVariable("SELNEREL_TEST", AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c))
+        OnTunePage(Sub()
+                       Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale)
+                       Write("HKLM", "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\selneltest", "Path", RegistryValueKind.String, InUse)
+                       Hive("HKCU").CreateSubKey("AppEvents\Schemes\Apps\selneltest").Close()
+                   End Sub,
             Sub(m)
                 m.CheckTune.Checked = False
                 m.CheckReg.Checked = True
@@ -136,11 +153,23 @@ Public Class TuneUpTests
 
                 ' The entry that points to a missing folder is gone, and recorded for the rollback.
                 Assert.Equal("N/F", Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
+                Assert.Equal(InUse, Read("HKLM", "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\selneltest", "Path"))
                 Dim dir = Global.Selnerel.My.MyProject.Forms.Selnerel.installPath
                 Dim record = "B###REG_SZ###HKEY_LOCAL_MACHINE###" & AppPaths & "\selneltest.exe###Path###" & Stale & vbCrLf
                 Dim ger = IO.Directory.GetFiles(dir, "*.ger").Single(Function(g) IO.File.ReadAllText(g).Contains(record))
                 Assert.Matches("^\d{4}-\d\d-\d\d \d\d-\d\d-\d\d\.ger$", IO.Path.GetFileName(ger))
+                Assert.Contains("Y###N/F###HKEY_CURRENT_USER###AppEvents\Schemes\Apps\selneltest###N/V" & vbCrLf, IO.File.ReadAllText(ger))
+
+                ' A folder in the way of the next minute's rollback files.
+                Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale)
+                For t = 0 To 60
+                    Dim name = IO.Path.Combine(dir, DateTime.Now.AddSeconds(t).ToString("yyyy-MM-dd HH-mm-ss") & ".ger")
+                    If Not IO.File.Exists(name) Then IO.Directory.CreateDirectory(name)
+                Next
+                m.doTune_Click()
+                Assert.Equal(Stale, Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
             End Sub)
+        Environment.SetEnvironmentVariable("SELNEREL_TEST", Nothing)
     End Sub
 
     <Fact>
