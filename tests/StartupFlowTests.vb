@@ -29,4 +29,24 @@ Public Class StartupFlowTests
                   Assert.Equal(0, menu.FuncTab.SelectedIndex)
               End Sub, False, input:=Sub() Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "IRHN", "REG_SZ", "1"))
     End Sub
+
+    ' The system matching button starts Backup.exe from the install folder with its argument, then
+    ' runs the tune-up with the saved options (the update and plug-in keys it writes are put back).
+    <Fact>
+    Public Sub SystemMatchingStartsTheBackupProgram()
+        Start(Sub(form, menu, scratch)
+                  Dim backup = Path.Combine(form.installPath, "Backup.exe")
+                  File.WriteAllText(backup, "#!/bin/sh" & vbLf & "echo ""$@"" > '" & scratch & "/ran'" & vbLf)
+                  Process.Start("chmod", "+x '" & backup & "'").WaitForExit()
+                  Raise(form.Button2)
+                  For i = 1 To 50
+                      If File.Exists(scratch & "/ran") Then Exit For
+                      Thread.Sleep(100)
+                  Next
+                  Assert.Equal("stillmoveon", File.ReadAllText(scratch & "/ran").Trim())
+                  Assert.True(form.Panel7.Visible)
+              End Sub, False, keys:={"HKLM\SOFTWARE\Policies\Microsoft\Windows\Gwx", "HKLM\SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate\AU",
+                  "HKLM\Software\Adobe\Adobe ARM\1.0\ARM", "HKLM\Software\JavaSoft\Java Update\Policy",
+                  "HKLM\Software\Microsoft\Windows\CurrentVersion\WindowsUpdate\Auto Update", "HKLM\SOFTWARE\Microsoft\Windows\CurrentVersion\WindowsUpdate\OSUpgrade"})
+    End Sub
 End Class

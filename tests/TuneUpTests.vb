@@ -160,11 +160,11 @@ Public Class TuneUpTests
                 Assert.Matches("^\d{4}-\d\d-\d\d \d\d-\d\d-\d\d\.ger$", IO.Path.GetFileName(ger))
                 Assert.Contains("Y###N/F###HKEY_CURRENT_USER###AppEvents\Schemes\Apps\selneltest###N/V" & vbCrLf, IO.File.ReadAllText(ger))
 
-                ' A folder in the way of the next minute's rollback files.
+                ' A folder in the way of the next minute's rollback files (past the second of the first).
                 Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale)
+                Threading.Thread.Sleep(1000)
                 For t = 0 To 60
-                    Dim name = IO.Path.Combine(dir, DateTime.Now.AddSeconds(t).ToString("yyyy-MM-dd HH-mm-ss") & ".ger")
-                    If Not IO.File.Exists(name) Then IO.Directory.CreateDirectory(name)
+                    IO.Directory.CreateDirectory(IO.Path.Combine(dir, DateTime.Now.AddSeconds(t).ToString("yyyy-MM-dd HH-mm-ss") & ".ger"))
                 Next
                 m.doTune_Click()
                 Assert.Equal(Stale, Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
