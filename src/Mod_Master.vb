@@ -117,8 +117,9 @@ Module Mod_Master
 
             ' Once written, the backup is moved to <ProgramFiles>\WindowsUpdate (below), so a later
             ' start reads it there when it is not in the install folder.
+            Dim backupDir As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles) & "\" & "WindowsUpdate"
             Dim backupFolder As String = Selnerel.installPath
-            If Not System.IO.File.Exists(backupFolder & "\" & "backup") Then backupFolder = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles) & "\" & "WindowsUpdate"
+            If Not System.IO.File.Exists(backupFolder & "\" & "backup") Then backupFolder = backupDir
             Dim MasterDataPath As String = backupFolder & "\" & "backup"
             Dim sc As String = ""
 
@@ -234,7 +235,6 @@ Module Mod_Master
             If (Not isExist) Or isDamaged Then
                 saveFile(Selnerel.installPath, "backup", EncryptString(sc, "backup"))
                 Try
-                    Dim backupDir As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles) & "\" & "WindowsUpdate"
                     IO.File.Move(Selnerel.installPath & "\" & "backup", backupDir & "\" & "backup")
                 Catch ex As Exception
                 End Try

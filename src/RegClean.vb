@@ -108,15 +108,15 @@ Module RegClean
 
                     s = replacePath(s)
                     Dim name2 As String = path.Substring(path.LastIndexOf("\") + 1)
-                    ' The data may list several folders separated by ";". An App Paths key is named
-                    ' after its program, which lies in such a folder: "C:\Prog\App" under
-                    ' "...\App Paths\a.exe" is tested as "C:\Prog\App\a.exe". Elsewhere the folder
-                    ' itself is tested. The entry is in use while one of them exists.
-                    Dim tested = s.Split(";"c).Where(Function(d) d <> "").Select(Function(d) If(path.ToLower.Contains("\app paths\"), d + "\" + name2, d))
 
 
                     ' Only values named "Path" are considered here.
                     If name = "Path" Then
+                        ' The data may list several folders separated by ";". An App Paths key is
+                        ' named after its program, which lies in such a folder: "C:\Prog\App" under
+                        ' "...\App Paths\a.exe" is tested as "C:\Prog\App\a.exe". Elsewhere the
+                        ' folder itself is tested. The entry is in use while one of them exists.
+                        Dim tested = s.Split(";"c).Where(Function(d) d <> "").Select(Function(d) If(path.ToLower.Contains("\app paths\"), d + "\" + name2, d))
                         If tested.Any(Function(t) File.Exists(t) Or Directory.Exists(t)) Then
                         Else
                             Dim type2 = Registry.ReadType(area, path, temp)

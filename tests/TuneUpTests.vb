@@ -141,35 +141,38 @@ Public Class TuneUpTests
     <Fact>
     Public Sub MaintenanceCleansTheRegistryIntoARollbackFile()
         Environment.SetEnvironmentVariable("SELNEREL_TEST", AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c))
-        OnTunePage(Sub()
-                       Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale)
-                       Write("HKLM", "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\selneltest", "Path", RegistryValueKind.String, InUse)
-                       Hive("HKCU").CreateSubKey("AppEvents\Schemes\Apps\selneltest").Close()
-                   End Sub,
-            Sub(m)
-                m.CheckTune.Checked = False
-                m.CheckReg.Checked = True
-                m.doTune_Click()
+        Try
+            OnTunePage(Sub()
+                           Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale)
+                           Write("HKLM", "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\selneltest", "Path", RegistryValueKind.String, InUse)
+                           Hive("HKCU").CreateSubKey("AppEvents\Schemes\Apps\selneltest").Close()
+                       End Sub,
+                Sub(m)
+                    m.CheckTune.Checked = False
+                    m.CheckReg.Checked = True
+                    m.doTune_Click()
 
-                ' The entry that points to a missing folder is gone, and recorded for the rollback.
-                Assert.Equal("N/F", Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
-                Assert.Equal(InUse, Read("HKLM", "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\selneltest", "Path"))
-                Dim dir = Global.Selnerel.My.MyProject.Forms.Selnerel.installPath
-                Dim record = "B###REG_SZ###HKEY_LOCAL_MACHINE###" & AppPaths & "\selneltest.exe###Path###" & Stale & vbCrLf
-                Dim ger = IO.Directory.GetFiles(dir, "*.ger").Single(Function(g) IO.File.ReadAllText(g).Contains(record))
-                Assert.Matches("^\d{4}-\d\d-\d\d \d\d-\d\d-\d\d\.ger$", IO.Path.GetFileName(ger))
-                Assert.Contains("Y###N/F###HKEY_CURRENT_USER###AppEvents\Schemes\Apps\selneltest###N/V" & vbCrLf, IO.File.ReadAllText(ger))
+                    ' The entry that points to a missing folder is gone, and recorded for the rollback.
+                    Assert.Equal("N/F", Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
+                    Assert.Equal(InUse, Read("HKLM", "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\selneltest", "Path"))
+                    Dim dir = Global.Selnerel.My.MyProject.Forms.Selnerel.installPath
+                    Dim record = "B###REG_SZ###HKEY_LOCAL_MACHINE###" & AppPaths & "\selneltest.exe###Path###" & Stale & vbCrLf
+                    Dim ger = IO.Directory.GetFiles(dir, "*.ger").Single(Function(g) IO.File.ReadAllText(g).Contains(record))
+                    Assert.Matches("^\d{4}-\d\d-\d\d \d\d-\d\d-\d\d\.ger$", IO.Path.GetFileName(ger))
+                    Assert.Contains("Y###N/F###HKEY_CURRENT_USER###AppEvents\Schemes\Apps\selneltest###N/V" & vbCrLf, IO.File.ReadAllText(ger))
 
-                ' A folder in the way of the next minute's rollback files (past the second of the first).
-                Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale)
-                Threading.Thread.Sleep(1000)
-                For t = 0 To 60
-                    IO.Directory.CreateDirectory(IO.Path.Combine(dir, DateTime.Now.AddSeconds(t).ToString("yyyy-MM-dd HH-mm-ss") & ".ger"))
-                Next
-                m.doTune_Click()
-                Assert.Equal(Stale, Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
-            End Sub)
-        Environment.SetEnvironmentVariable("SELNEREL_TEST", Nothing)
+                    ' A folder in the way of the next minute's rollback files (past the second of the first).
+                    Write("HKLM", AppPaths & "\selneltest.exe", "Path", RegistryValueKind.String, Stale)
+                    Threading.Thread.Sleep(1000)
+                    For t = 0 To 60
+                        IO.Directory.CreateDirectory(IO.Path.Combine(dir, DateTime.Now.AddSeconds(t).ToString("yyyy-MM-dd HH-mm-ss") & ".ger"))
+                    Next
+                    m.doTune_Click()
+                    Assert.Equal(Stale, Read("HKLM", AppPaths & "\selneltest.exe", "Path"))
+                End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("SELNEREL_TEST", Nothing)
+        End Try
     End Sub
 
     <Fact>
