@@ -1142,10 +1142,10 @@ Partial Class MainMenu
         Me.UID1.Name = "UID1"
         Me.UID1.Size = New System.Drawing.Size(137, 25)
         Me.UID1.TabIndex = 252
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
+        Me.InitializeGuidesMenuAndStartPage()
+        Me.InitializeStartAndTunePages()
+        Me.InitializeStartupToWindowsPages()
+        Me.InitializeSecureToInfoPages()
+        Me.InitializeProtectPagesAndSideMenu()
     End Sub
 End Class
