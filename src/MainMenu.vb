@@ -1,19 +1,11 @@
-#Region "Imports"
-#Region "Standard"
 Imports System.Drawing
-Imports Shell32
 Imports System.Management
 Imports Microsoft.Win32
-#End Region
-#Region "Extend"
-Imports sharedMethods
-#End Region
-#End Region
 
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class MainMenu
     Inherits System.Windows.Forms.Form
-#Region "Initialization Phase"
+#Region "Fields"
     'Designerとシェアされた変数
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Label10 As System.Windows.Forms.Label
