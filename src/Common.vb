@@ -274,7 +274,7 @@ Module Common
 #Region "Start-up checks"
     ' The two flags of these helpers, as Selnerel calls them ((True, True) at start, getPrimaryMAC
     ' (False, False) when only a value is wanted): when the answer cannot be had, the first shows
-    ' the user a message (for isInstalled, the folder dialog), and the second then raises it to the
+    ' the user a message (for getInstallPath, the folder dialog), and the second then raises it to the
     ' caller as an exception; with both False the helper quietly returns its fallback.
     Private Sub onFailure(ByVal showMessage As Boolean, ByVal raise As Boolean, ByVal message As String)
         If showMessage Then MsgBox(message)
@@ -295,7 +295,7 @@ Module Common
     ''' <summary>
     ''' The edition code: the OEM value under the settings key, "N/F" when absent.
     ''' </summary>
-    Public Function isOEM(ByVal showMessage As Boolean, ByVal raise As Boolean) As String
+    Public Function getOEM(ByVal showMessage As Boolean, ByVal raise As Boolean) As String
         Return checkKey("OEM")
     End Function
 
@@ -312,7 +312,7 @@ Module Common
     ''' The install folder without a trailing "\": the folder of the running program. If that cannot
     ''' be found, FormInstError lets the user choose it.
     ''' </summary>
-    Public Function isInstalled(ByVal showMessage As Boolean, ByVal raise As Boolean) As String
+    Public Function getInstallPath(ByVal showMessage As Boolean, ByVal raise As Boolean) As String
         Dim path As String = ""
         Try
             path = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
@@ -368,7 +368,7 @@ Module Common
         scaleFont(c)
     End Sub
 
-    Public Sub AutoScaleCkeckbox(ByVal c As CheckBox)
+    Public Sub AutoScaleCheckBox(ByVal c As CheckBox)
         scaleFont(c)
     End Sub
 

@@ -220,7 +220,7 @@ Partial Public Class MainMenu
         Dim tmpValue As String = ""
         Dim x As Integer
         Try
-            names = Registry.GetSubValueNames(area, key)
+            names = Registry.GetValueNames(area, key)
             For x = 0 To names.Length() - 1
                 tmpValue = Registry.ReadKey(area, key, names(x))
                 If tmpValue.IndexOf("BabylonToolbar") <> -1 Then

@@ -75,7 +75,7 @@ Partial Class MainMenu
     Friend WithEvents Dis3 As System.Windows.Forms.Label
     Friend WithEvents Dis2 As System.Windows.Forms.Label
     Friend WithEvents Dis1 As System.Windows.Forms.Label
-    Friend WithEvents GroupServise As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupService As System.Windows.Forms.GroupBox
     Friend WithEvents CheckReg As System.Windows.Forms.CheckBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents GroupModule As System.Windows.Forms.GroupBox

@@ -154,39 +154,39 @@ Partial Public Class MainMenu
         AutoScaleLabel(LabelStudy2)
 
 
-        AutoScaleCkeckbox(CheckIEAddon)
-        AutoScaleCkeckbox(CheckFFAddon)
-        AutoScaleCkeckbox(CheckGCAddon)
-        AutoScaleCkeckbox(CheckAdobe)
-        AutoScaleCkeckbox(CheckFFCookie)
-        AutoScaleCkeckbox(CheckFFHist)
-        AutoScaleCkeckbox(CheckFFTemp)
-        AutoScaleCkeckbox(CheckFile)
-        AutoScaleCkeckbox(CheckGCCookie)
-        AutoScaleCkeckbox(CheckGCHist)
-        AutoScaleCkeckbox(CheckGCTemp)
-        AutoScaleCkeckbox(CheckHomeL)
-        AutoScaleCkeckbox(CheckHomeP)
-        AutoScaleCkeckbox(CheckIECookie)
-        AutoScaleCkeckbox(CheckIEHist)
-        AutoScaleCkeckbox(CheckIETemp)
-        AutoScaleCkeckbox(CheckIP)
-        AutoScaleCkeckbox(CheckiTune)
-        AutoScaleCkeckbox(CheckMonitor)
-        AutoScaleCkeckbox(CheckOffice)
-        AutoScaleCkeckbox(CheckOptDrive)
-        AutoScaleCkeckbox(CheckPeer1)
-        AutoScaleCkeckbox(CheckPeer2)
-        AutoScaleCkeckbox(CheckPeer3)
-        AutoScaleCkeckbox(CheckPrinter)
-        AutoScaleCkeckbox(CheckQuick)
-        AutoScaleCkeckbox(CheckReal)
-        AutoScaleCkeckbox(CheckReg)
-        AutoScaleCkeckbox(CheckTune)
-        AutoScaleCkeckbox(CheckWinDef)
-        AutoScaleCkeckbox(CheckWinSearch)
-        AutoScaleCkeckbox(CheckWMP)
-        AutoScaleCkeckbox(CheckWebClient)
+        AutoScaleCheckBox(CheckIEAddon)
+        AutoScaleCheckBox(CheckFFAddon)
+        AutoScaleCheckBox(CheckGCAddon)
+        AutoScaleCheckBox(CheckAdobe)
+        AutoScaleCheckBox(CheckFFCookie)
+        AutoScaleCheckBox(CheckFFHist)
+        AutoScaleCheckBox(CheckFFTemp)
+        AutoScaleCheckBox(CheckFile)
+        AutoScaleCheckBox(CheckGCCookie)
+        AutoScaleCheckBox(CheckGCHist)
+        AutoScaleCheckBox(CheckGCTemp)
+        AutoScaleCheckBox(CheckHomeL)
+        AutoScaleCheckBox(CheckHomeP)
+        AutoScaleCheckBox(CheckIECookie)
+        AutoScaleCheckBox(CheckIEHist)
+        AutoScaleCheckBox(CheckIETemp)
+        AutoScaleCheckBox(CheckIP)
+        AutoScaleCheckBox(CheckiTune)
+        AutoScaleCheckBox(CheckMonitor)
+        AutoScaleCheckBox(CheckOffice)
+        AutoScaleCheckBox(CheckOptDrive)
+        AutoScaleCheckBox(CheckPeer1)
+        AutoScaleCheckBox(CheckPeer2)
+        AutoScaleCheckBox(CheckPeer3)
+        AutoScaleCheckBox(CheckPrinter)
+        AutoScaleCheckBox(CheckQuick)
+        AutoScaleCheckBox(CheckReal)
+        AutoScaleCheckBox(CheckReg)
+        AutoScaleCheckBox(CheckTune)
+        AutoScaleCheckBox(CheckWinDef)
+        AutoScaleCheckBox(CheckWinSearch)
+        AutoScaleCheckBox(CheckWMP)
+        AutoScaleCheckBox(CheckWebClient)
 
         AutoScaleCombobox(CheckWinUpdate)
         AutoScaleCombobox(CheckWinVersion)
@@ -253,7 +253,7 @@ Partial Public Class MainMenu
         AutoScaleGroup(GroupBrowser)
         AutoScaleGroup(GroupClean)
         AutoScaleGroup(GroupModule)
-        AutoScaleGroup(GroupServise)
+        AutoScaleGroup(GroupService)
         AutoScaleGroup(GroupUpdate)
         AutoScaleGroup(GroupStudy1)
         AutoScaleGroup(GroupStudy2)
@@ -271,16 +271,16 @@ Partial Public Class MainMenu
     ''' "XP" swaps the UAC panel for the IME panel. The fixed positions and sizes below apply on
     ''' every OS.
     ''' </summary>
-    Public Sub initPosision()
+    Public Sub initPosition()
 
         If Selnerel.info.OSText = "8(32)" Or Selnerel.info.OSText = "8(64)" Then
-            GroupServise.Height = 254
+            GroupService.Height = 254
         ElseIf Selnerel.info.OSText = "XP" Then
-            GroupServise.Height = 113
+            GroupService.Height = 113
             PanelUAC.Visible = False
             PanelIME.Visible = True
         Else
-            GroupServise.Height = 113
+            GroupService.Height = 113
         End If
 
         PanelIME.Location = New Point(5, 36)

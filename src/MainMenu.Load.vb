@@ -62,7 +62,7 @@ Partial Public Class MainMenu
         setImage(0)
         setreport()
         Common.loadCustomSetting()
-        initPosision()
+        initPosition()
         scaling()
         ' This resets the progress bar to 0 out of 100.
         ProgressBar3.Maximum = 100

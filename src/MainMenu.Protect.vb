@@ -328,26 +328,26 @@ Partial Public Class MainMenu
         protection = True
         ' Each argument is a Chrome extension folder name under the profile's Extensions
         ' directory.
-        deleteextention("epfdmjiafaachinlbnfenehjeandnoib")
-        deleteextention("fmgebhpdkcbbpfedmdgedpaifjifkgnn")
-        deleteextention("nmhhinlghojjiodlhndfnobnmhfnnmnm")
-        deleteextention("glenojdoollfjgdngcfnefeakkkbimfm")
-        deleteextention("bbmlkmfceaifdeehcdonbbmcclkaamfn")
-        deleteextention("nmbfajakikocjokokbbmnhlnkembjpfb")
-        deleteextention("jljcjkdjhgmblijiagkehdhfjglpllbm")
-        deleteextention("bhnfhbncbmphlifejocjmbgpfkiggebi")
-        deleteextention("hjdpeepgddaoofeillnapijhbngemcko")
-        deleteextention("aaaaagfgdnjcdkncmfkfinnjaiapdblg")
-        deleteextention("aaaaahaeginbdcckocjkhbciadcafnep")
-        deleteextention("khkiloalhbddkkmkaibgcfdcepnkhifm")
-        deleteextention("laeoegahkfbdkbnflojgkfbofjbeicjg")
-        deleteextention("hoebgaopkioeocplbjpgpeplnfcmhmia")
-        deleteextention("aehecggjjeknagklgmlmmcjpjaeadikf")
-        deleteextention("ekbpbamnnhgpfkpgbnnaceehebghjdao")
-        deleteextention("gbdabnfmdemcjjadpkpjibhhacggangd")
-        deleteextention("cgenhbfaalgclnmpgajphofddjijppkl")
-        deleteextention("hoidflomjnnnbiemmkjdjkkialmhbago")
-        deleteextention("jfkgkgpaboodamhhmmmlipfhmcdfofkb")
+        deleteExtension("epfdmjiafaachinlbnfenehjeandnoib")
+        deleteExtension("fmgebhpdkcbbpfedmdgedpaifjifkgnn")
+        deleteExtension("nmhhinlghojjiodlhndfnobnmhfnnmnm")
+        deleteExtension("glenojdoollfjgdngcfnefeakkkbimfm")
+        deleteExtension("bbmlkmfceaifdeehcdonbbmcclkaamfn")
+        deleteExtension("nmbfajakikocjokokbbmnhlnkembjpfb")
+        deleteExtension("jljcjkdjhgmblijiagkehdhfjglpllbm")
+        deleteExtension("bhnfhbncbmphlifejocjmbgpfkiggebi")
+        deleteExtension("hjdpeepgddaoofeillnapijhbngemcko")
+        deleteExtension("aaaaagfgdnjcdkncmfkfinnjaiapdblg")
+        deleteExtension("aaaaahaeginbdcckocjkhbciadcafnep")
+        deleteExtension("khkiloalhbddkkmkaibgcfdcepnkhifm")
+        deleteExtension("laeoegahkfbdkbnflojgkfbofjbeicjg")
+        deleteExtension("hoebgaopkioeocplbjpgpeplnfcmhmia")
+        deleteExtension("aehecggjjeknagklgmlmmcjpjaeadikf")
+        deleteExtension("ekbpbamnnhgpfkpgbnnaceehebghjdao")
+        deleteExtension("gbdabnfmdemcjjadpkpjibhhacggangd")
+        deleteExtension("cgenhbfaalgclnmpgajphofddjijppkl")
+        deleteExtension("hoidflomjnnnbiemmkjdjkkialmhbago")
+        deleteExtension("jfkgkgpaboodamhhmmmlipfhmcdfofkb")
     End Sub
 
     ''' <summary>
@@ -355,7 +355,7 @@ Partial Public Class MainMenu
     ''' profiles are left alone. The parameter has no declared type and is joined into the path as
     ''' given.
     ''' </summary>
-    Public Sub deleteextention(ByVal dir)
+    Public Sub deleteExtension(ByVal dir)
         ' LocalApplicationData is the folder of the user running the process.
         Dim appData As String = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
         Try

@@ -223,7 +223,7 @@ Partial Class MainMenu
         Me.Func01.Controls.Add(Me.GroupBrowser)
         Me.Func01.Controls.Add(Me.Panel2)
         Me.Func01.Controls.Add(Me.GroupModule)
-        Me.Func01.Controls.Add(Me.GroupServise)
+        Me.Func01.Controls.Add(Me.GroupService)
         Me.Func01.Controls.Add(Me.GroupClean)
         Me.Func01.Controls.Add(Me.Button3)
         Me.Func01.Controls.Add(Me.doTune)
@@ -801,29 +801,29 @@ Partial Class MainMenu
         Me.CheckTune.Text = "高速安定化の実行"
         Me.CheckTune.UseVisualStyleBackColor = True
         '
-        'GroupServise
+        'GroupService
         '
-        Me.GroupServise.Controls.Add(Me.CheckWebClient)
-        Me.GroupServise.Controls.Add(Me.CheckWinDef)
-        Me.GroupServise.Controls.Add(Me.CheckWinSearch)
-        Me.GroupServise.Controls.Add(Me.CheckIP)
-        Me.GroupServise.Controls.Add(Me.CheckHomeP)
-        Me.GroupServise.Controls.Add(Me.CheckHomeL)
-        Me.GroupServise.Controls.Add(Me.CheckPeer3)
-        Me.GroupServise.Controls.Add(Me.CheckPeer2)
-        Me.GroupServise.Controls.Add(Me.CheckPeer1)
-        Me.GroupServise.Controls.Add(Me.CheckWMP)
-        Me.GroupServise.Controls.Add(Me.CheckReal)
-        Me.GroupServise.Controls.Add(Me.CheckQuick)
-        Me.GroupServise.Controls.Add(Me.CheckiTune)
-        Me.GroupServise.Location = New System.Drawing.Point(234, 133)
-        Me.GroupServise.Margin = New System.Windows.Forms.Padding(0)
-        Me.GroupServise.Name = "GroupServise"
-        Me.GroupServise.Padding = New System.Windows.Forms.Padding(0)
-        Me.GroupServise.Size = New System.Drawing.Size(421, 254)
-        Me.GroupServise.TabIndex = 18
-        Me.GroupServise.TabStop = False
-        Me.GroupServise.Text = "動作遅延の原因になるサービスの停止"
+        Me.GroupService.Controls.Add(Me.CheckWebClient)
+        Me.GroupService.Controls.Add(Me.CheckWinDef)
+        Me.GroupService.Controls.Add(Me.CheckWinSearch)
+        Me.GroupService.Controls.Add(Me.CheckIP)
+        Me.GroupService.Controls.Add(Me.CheckHomeP)
+        Me.GroupService.Controls.Add(Me.CheckHomeL)
+        Me.GroupService.Controls.Add(Me.CheckPeer3)
+        Me.GroupService.Controls.Add(Me.CheckPeer2)
+        Me.GroupService.Controls.Add(Me.CheckPeer1)
+        Me.GroupService.Controls.Add(Me.CheckWMP)
+        Me.GroupService.Controls.Add(Me.CheckReal)
+        Me.GroupService.Controls.Add(Me.CheckQuick)
+        Me.GroupService.Controls.Add(Me.CheckiTune)
+        Me.GroupService.Location = New System.Drawing.Point(234, 133)
+        Me.GroupService.Margin = New System.Windows.Forms.Padding(0)
+        Me.GroupService.Name = "GroupService"
+        Me.GroupService.Padding = New System.Windows.Forms.Padding(0)
+        Me.GroupService.Size = New System.Drawing.Size(421, 254)
+        Me.GroupService.TabIndex = 18
+        Me.GroupService.TabStop = False
+        Me.GroupService.Text = "動作遅延の原因になるサービスの停止"
         '
         'CheckWebClient
         '

@@ -47,7 +47,7 @@ Partial Public Class MainMenu
 
     End Function
 
-    Public Function getStartUpListFromDisenableReg() As String
+    Public Function getStartUpListFromDisabledReg() As String
 
         Dim str As String = ""
         Dim targetPath As String = ""
@@ -75,7 +75,7 @@ Partial Public Class MainMenu
 
     End Function
 
-    Public Function getStartUpListFromDisenableFile() As String
+    Public Function getStartUpListFromDisabledFile() As String
 
         Dim str As String = ""
         Dim targetPath As String = ""
@@ -125,7 +125,7 @@ Partial Public Class MainMenu
             If currentValue = "True" And orgnl = "False" Then
                 enableStartup(type, disc, path)
             ElseIf currentValue = "False" And orgnl = "True" Then
-                disenableStartup(type, disc, path)
+                disableStartup(type, disc, path)
             End If
 
             count = count + 1
@@ -158,7 +158,7 @@ Partial Public Class MainMenu
                     shortcut.Save()
 
                     ' Registry key names cannot contain "\", so the shortcut path is stored with
-                    ' "^" in its place, as getStartUpListFromDisenableFile expects.
+                    ' "^" in its place, as getStartUpListFromDisabledFile expects.
                     disc = disc.Replace("\", "^")
 
                     ' The record is removed only after the shortcut is saved. If saving throws,
@@ -183,7 +183,7 @@ Partial Public Class MainMenu
 
     End Sub
 
-    Public Sub disenableStartup(ByVal type As String, ByVal disc As String, ByVal path As String)
+    Public Sub disableStartup(ByVal type As String, ByVal disc As String, ByVal path As String)
 
         Try
             Select Case type

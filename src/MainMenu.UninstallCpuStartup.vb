@@ -403,8 +403,8 @@ Partial Public Class MainMenu
             programs = programs + getStartUpListFromDir("S")    ' Service
             programs = programs + getStartUpListFromReg("HKEY_CURRENT_USER", "C")
             programs = programs + getStartUpListFromReg("HKEY_LOCAL_MACHINE", "L")
-            programs = programs + getStartUpListFromDisenableReg()
-            programs = programs + getStartUpListFromDisenableFile()
+            programs = programs + getStartUpListFromDisabledReg()
+            programs = programs + getStartUpListFromDisabledFile()
 
         Catch ex As Exception
         End Try
@@ -544,7 +544,7 @@ Partial Public Class MainMenu
         Dim fileName() As String
 
         Try
-            fileName = GetSubValueNames(area, "Software\Microsoft\Windows\CurrentVersion\Run\")
+            fileName = GetValueNames(area, "Software\Microsoft\Windows\CurrentVersion\Run\")
             For i = 0 To fileName.Length - 1
                 item = ReadKey(area, "Software\Microsoft\Windows\CurrentVersion\Run", fileName(i))
                 ' Each value under Run becomes "flag,valueName,command,True"; on an exception the

@@ -71,7 +71,7 @@ Partial Public Class MainMenu
 
         ' The profile keys live under HKEY_USERS, so the current user's code is used as the first
         ' part of the path instead of HKEY_CURRENT_USER.
-        Dim mySID As String = Registry.getUserCode()
+        Dim mySID As String = Registry.getUserSid()
         ' One language profile under the same TIP is disabled and the next line enables another.
         ' Both are written before the input settings panel opens, so the panel already shows the
         ' changed state.
@@ -118,7 +118,7 @@ Partial Public Class MainMenu
         End If
     End Sub
 
-    ' Hidden layout buttons: XP shows the IME panel in place of the UAC panel (see initPosision).
+    ' Hidden layout buttons: XP shows the IME panel in place of the UAC panel (see initPosition).
     Private Sub debugXP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles debugXP.Click
         PanelUAC.Visible = False
         PanelIME.Visible = True

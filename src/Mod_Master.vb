@@ -59,7 +59,7 @@ Module Mod_Master
                 Dim usercode As String = ""
 
                 Try
-                    usercode = Registry.getUserCode()
+                    usercode = Registry.getUserSid()
                 Catch ex As Exception
 
                 End Try
@@ -72,7 +72,7 @@ Module Mod_Master
                         Dim sheet_key() As String = VB.Split(sheet_line, ",")
 
                         Try
-                            ' If getUserCode failed, "[code]" is replaced with an empty string.
+                            ' If getUserSid failed, "[code]" is replaced with an empty string.
                             ' The Replace runs over the whole line, so the same text in other
                             ' fields changes too, which is why the line is split again.
                             If sheet_key(3).IndexOf("[code]") <> -1 Then

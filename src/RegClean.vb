@@ -97,7 +97,7 @@ Module RegClean
         Try
             Dim subkeyList As String()
             Dim valueKey As String()
-            valueKey = Registry.GetSubValueNames(area, path)
+            valueKey = Registry.GetValueNames(area, path)
             If TypeOf valueKey Is String() Then
                 For Each temp As String In valueKey
 
@@ -171,7 +171,7 @@ Module RegClean
         Try
             Dim subkeyList As String()
             Dim valueKey As String()
-            valueKey = Registry.GetSubValueNames(area, path)
+            valueKey = Registry.GetValueNames(area, path)
             If TypeOf valueKey Is String() Then
                 For Each temp As String In valueKey
 
@@ -225,7 +225,7 @@ Module RegClean
 
         Try
             Dim valueKey As String()
-            valueKey = Registry.GetSubValueNames(area, path)
+            valueKey = Registry.GetValueNames(area, path)
             If TypeOf valueKey Is String() Then
                 For Each temp As String In valueKey
 
@@ -273,7 +273,7 @@ Module RegClean
 
         Try
             Dim valueKey As String()
-            valueKey = Registry.GetSubValueNames(area, path)
+            valueKey = Registry.GetValueNames(area, path)
             If TypeOf valueKey Is String() Then
                 For Each temp As String In valueKey
 
@@ -307,7 +307,7 @@ Module RegClean
         Try
             Dim subkeyList As String()
             Dim valueKey As String()
-            valueKey = Registry.GetSubValueNames(area, path)
+            valueKey = Registry.GetValueNames(area, path)
             If TypeOf valueKey Is String() Then
                 For Each temp As String In valueKey
 
@@ -358,7 +358,7 @@ Module RegClean
         Try
             Dim subkeyList As String()
             Dim valueKey As String()
-            valueKey = Registry.GetSubValueNames(area, path)
+            valueKey = Registry.GetValueNames(area, path)
             If TypeOf valueKey Is String() Then
                 For Each temp As String In valueKey
 

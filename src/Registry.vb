@@ -140,7 +140,7 @@ Module Registry
     ''' <summary>
     ''' The names of the key's values; an empty array when the key does not exist.
     ''' </summary>
-    Public Function GetSubValueNames(ByVal hive As String, ByVal key As String) As String()
+    Public Function GetValueNames(ByVal hive As String, ByVal key As String) As String()
         Using k As Microsoft.Win32.RegistryKey = openKey(hive, key, False)
             If k Is Nothing Then Return New String() {}
             Return k.GetValueNames()
@@ -151,7 +151,7 @@ Module Registry
     ''' The current user's SID, as used under HKEY_USERS. It throws where the SID cannot be had
     ''' (under Mono); Mod_Master catches that.
     ''' </summary>
-    Public Function getUserCode() As String
+    Public Function getUserSid() As String
         Return System.Security.Principal.WindowsIdentity.GetCurrent().User.Value
     End Function
 

@@ -72,7 +72,7 @@ Partial Public Class Selnerel
             MainMenu.GroupModule.text = "Selnerel的操作"
             MainMenu.CheckMonitor.text = "按CPU優先順序"
             MainMenu.CheckTune.text = "加速優化運行"
-            MainMenu.GroupServise.text = "關閉導致操作緩慢的服務"
+            MainMenu.GroupService.text = "關閉導致操作緩慢的服務"
             ' The full-width (ideographic) spaces are part of the caption and pad it. Replacing
             ' them with ASCII spaces changes the caption's width.
             MainMenu.CheckWMP.text = "WMA　　　 (常用視頻播放)"
@@ -335,7 +335,7 @@ Partial Public Class Selnerel
             MainMenu.GroupModule.Text = "Preferences"
             MainMenu.CheckMonitor.Text = "CPU Priority Control"
             MainMenu.CheckTune.Text = "Performance/Stability Optimization"
-            MainMenu.GroupServise.Text = "Stop Services that harming performance"
+            MainMenu.GroupService.Text = "Stop Services that harming performance"
             MainMenu.CheckWMP.Text = "WMA (Resident Movie Player)"
             MainMenu.CheckReal.Text = "RealPlayer (Resident Movie Player)"
             MainMenu.CheckQuick.Text = "QuickTime (Resident Movie Player)"

@@ -46,7 +46,7 @@ Partial Public Class Selnerel
 
         ' oem is compared as a string. Any value that matches none of the branches below falls
         ' through to the default branding in Else.
-        oem = isOEM(True, True)
+        oem = getOEM(True, True)
 
         ' Every branch, including Else, sets the same window sizes, 488x355 here and 736x555 for
         ' MainMenu. A new branch should set them too.
@@ -458,7 +458,7 @@ Partial Public Class Selnerel
 
         ' installPath is reassigned here, after the branding block has already passed it to
         ' updateFile.
-        installPath = isInstalled(True, True)
+        installPath = getInstallPath(True, True)
         ' Writing under HKEY_LOCAL_MACHINE normally needs administrator rights. The uninstall
         ' command always points to repair.exe inside the path returned above.
         Registry.WriteKey("HKEY_LOCAL_MACHINE", "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\Selnerel", "UninstallString", "REG_SZ", installPath & "\repair.exe")

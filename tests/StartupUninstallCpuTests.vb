@@ -63,7 +63,7 @@ Public Class StartupUninstallCpuTests
     ' A shortcut the program moves into the disabled store is listed there; ticked, the program
     ' writes it back where it was through WScript.Shell, and it reads back with its target. (The
     ' startup folders themselves come from GetFolderPath, which is empty under Mono, so the
-    ' program lists no folder and the shortcut is disabled through the page's own disenableStartup.)
+    ' program lists no folder and the shortcut is disabled through the page's own disableStartup.)
     <Fact>
     Public Sub StartupPageMovesShortcutsIntoTheStoreAndBack()
         Start(Sub(s, m, dir)
@@ -74,7 +74,7 @@ Public Class StartupUninstallCpuTests
             Dim lnk = Path.Combine(dir, "startup", "app.lnk").Replace("/", "\")
             Shortcut(lnk, target)
 
-            m.disenableStartup("S", lnk, target)
+            m.disableStartup("S", lnk, target)
             Assert.False(File.Exists(lnk))
             m.setStartUpList()
             Dim r = Row(m.StartUpList, 9, lnk)
