@@ -1,4 +1,4 @@
-' The licence, report, Windows settings, version, PC information and disk check jobs of MainMenu,
+' MainMenu's licence, report, Windows settings (printer tile) and disk check pages,
 ' run through their own handlers against the stand-in server (which refuses every licence).
 Public Class LicenceReportDiskTests
 

@@ -1,4 +1,4 @@
-' The rules of the shared modules that the jobs rest on: registry kinds and sentinels, the
+' The rules of the shared modules that the pages rest on: registry kinds and sentinels, the
 ' encryption and its wrong-key failure, service start values.
 Public Class SharedRulesTests
 

@@ -1,5 +1,5 @@
 ' The tune-up page (doTune_Click: Tune, Detune, doMaint) and the rollback page (setRestoreList,
-' restoreReg). The licence server refuses, so each test starts at the job's own code, after the
+' restoreReg). The licence server refuses, so each test starts at the page's own code, after the
 ' program's forms were loaded as the program loads them (start-up form, its Form_SP_Load with the
 ' master sheet, the main menu and the tune-up page). The OS is Windows 10 (64-bit) through the WMI
 ' stand-in; the registry values are made for each test and put back afterwards.
