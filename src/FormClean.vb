@@ -1,5 +1,5 @@
 Public Class FormClean
-    Private Sub FormClean_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+    Private Sub FormClean_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
 
         ' Every close opens the page when the UTM flag is 1; when it is 0, only the buttons open
         ' it.
@@ -12,7 +12,7 @@ Public Class FormClean
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Disabled first so the removal runs only once, 500 ms after Load enables the timer.
         Timer1.Enabled = False
-        Dim Index1 As Integer
+        Dim lineIndex As Integer
         ' Removal runs only when Label1 holds exactly this text; any other wording skips it.
         If Label1.Text = "アドウェアが検出されました。駆除しています・・・" Then
             Me.Cursor = Cursors.WaitCursor
@@ -20,8 +20,8 @@ Public Class FormClean
 
             ' Stops one line short. For example, "a\r\nb\r\n" gives Lines {"a","b",""}, so only
             ' "a" and "b" are deleted. An empty box deletes nothing.
-            For Index1 = 0 To Me.TextBox1.Lines.Length - 2
-                MainMenu.deleteProgram(Me.TextBox1.Lines(Index1))
+            For lineIndex = 0 To Me.TextBox1.Lines.Length - 2
+                MainMenu.deleteProgram(Me.TextBox1.Lines(lineIndex))
             Next
 
             MainMenu.ProgressBar3.Value = 100

@@ -1,14 +1,13 @@
 Public Class FormSMART
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormSMART_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim ErrFlag As Boolean = False
-        Dim Attributes As Integer
-        Dim startCount As Integer
-        Dim temp As Integer
-        Dim times As Double
+        Dim attributeId As Integer
+        Dim byteOffset As Integer
+        Dim powerOnHours As Double
         Dim temperature As Integer
-        Dim starts As Double
+        Dim powerCycleCount As Double
         Dim aryDrive As System.IO.DriveInfo()
         Dim driveInfo As System.IO.DriveInfo
 
@@ -20,13 +19,11 @@ Public Class FormSMART
 
         Dim StrDrive As String = ""
         Dim StrModel As String = ""
-        Dim HDO As String
 
         i = 0
-        temp = 0
-        Attributes = 0
+        byteOffset = 0
+        attributeId = 0
 
-        ' ConnectServer with no server name connects to the local machine.
         objLocator = CreateObject("WbemScripting.SWbemLocator")
         objWMI = objLocator.ConnectServer(, "Root\WMI")
         SMARTDatas = objWMI.ExecQuery("Select * From MSStorageDriver_FailurePredictData")
@@ -47,29 +44,25 @@ Public Class FormSMART
         DataGridView2.Rows(2).Cells(0).Value = "温度"
 
 
-        HDO = "SSD"
         aryDrive = System.IO.DriveInfo.GetDrives()
-        Dim C As Integer = 0
+        Dim driveIndex As Integer = 0
 
         For Each SMARTData In SMARTDatas
 
             temperature = 0
-            starts = 0
-            times = 0
-            startCount = 0
+            powerCycleCount = 0
+            powerOnHours = 0
 
             Dim Temperature_Threshold As Integer = 100
-            ' This pairs the Nth WMI instance with the Nth entry from GetDrives by position. C
+            ' This pairs the Nth WMI instance with the Nth entry from GetDrives by position. driveIndex
             ' must grow once per instance in both branches. A disk past the last drive has no
             ' drive to pair with and is listed without a drive name.
-            driveInfo = If(C <= UBound(aryDrive), aryDrive(C), Nothing)
-
-            Dim AS_DataGridView2 As String = ""
+            driveInfo = If(driveIndex <= UBound(aryDrive), aryDrive(driveIndex), Nothing)
 
             ' Non-fixed drives only move the counter. They get no list entry and no values.
             If driveInfo IsNot Nothing AndAlso driveInfo.DriveType <> IO.DriveType.Fixed Then
 
-                C = C + 1
+                driveIndex = driveIndex + 1
 
             Else
 
@@ -108,52 +101,40 @@ Public Class FormSMART
 
                 For i = 1 To UBound(SMARTData.VendorSpecific)
 
-                    ' Attribute records are 12 bytes each and start at byte 2, so temp is the
-                    ' offset inside the current record. For example, i = 13 gives temp 0 and reads
-                    ' byte 14, the ID of the second record. temp 6 and 7 are the two lowest
+                    ' Attribute records are 12 bytes each and start at byte 2, so byteOffset is the
+                    ' offset inside the current record. For example, i = 13 gives byteOffset 0 and reads
+                    ' byte 14, the ID of the second record. byteOffset 6 and 7 are the two lowest
                     ' raw-value bytes.
-                    temp = ((i + 11) Mod 12)
+                    byteOffset = ((i + 11) Mod 12)
 
-                    If temp = 0 Then
-                        ' Attributes is set only at temp 0, so it carries over to the following
+                    If byteOffset = 0 Then
+                        ' attributeId is set only at byteOffset 0, so it carries over to the following
                         ' bytes of the record. It is not reset between drives.
-                        Attributes = SMARTData.VendorSpecific(i + 1)
+                        attributeId = SMARTData.VendorSpecific(i + 1)
                     End If
 
-                    If Attributes = 194 Then
-                        If temp = 6 Then temperature = SMARTData.VendorSpecific(i) '温度取得
-                        ' This is raw byte 2 of attribute 194. startCount is not shown anywhere.
-                        If temp = 8 Then startCount = SMARTData.VendorSpecific(i)
+                    If attributeId = 194 Then
+                        If byteOffset = 6 Then temperature = SMARTData.VendorSpecific(i) '温度取得
                         ' Raw byte 4 of attribute 194 is a recorded temperature (or 0), not a
                         ' limit, so the threshold stays at its default of 100.
 
                     End If
 
 
-                    If Attributes = 12 Then
-                        If temp = 6 Then starts = starts + SMARTData.VendorSpecific(i)
+                    If attributeId = 12 Then
+                        If byteOffset = 6 Then powerCycleCount = powerCycleCount + SMARTData.VendorSpecific(i)
                         ' Only the two lowest raw bytes count. For example, bytes 52 and 2 give 52
                         ' + 2 * 256 = 564.
-                        If temp = 7 Then starts = starts + SMARTData.VendorSpecific(i) * 256 'スタート数
+                        If byteOffset = 7 Then powerCycleCount = powerCycleCount + SMARTData.VendorSpecific(i) * 256 'スタート数
                     End If
 
 
-                    If Attributes = 9 Then
-                        If temp = 6 Then times = times + SMARTData.VendorSpecific(i)
-                        If temp = 7 Then times = times + SMARTData.VendorSpecific(i) * 256
+                    If attributeId = 9 Then
+                        If byteOffset = 6 Then powerOnHours = powerOnHours + SMARTData.VendorSpecific(i)
+                        If byteOffset = 7 Then powerOnHours = powerOnHours + SMARTData.VendorSpecific(i) * 256
                     End If
 
                 Next
-
-                If temperature <> 0 Then
-
-                    HDO = "HDD"
-
-                Else
-
-                    HDO = "SSD"
-
-                End If
 
 
                 ' These cells are overwritten for each fixed drive, so the grid ends up showing
@@ -176,17 +157,15 @@ Public Class FormSMART
 
                 End If
 
-                DataGridView2.Rows(0).Cells(1).Value = starts & "回"
-                DataGridView2.Rows(1).Cells(1).Value = times & "時間"
+                DataGridView2.Rows(0).Cells(1).Value = powerCycleCount & "回"
+                DataGridView2.Rows(1).Cells(1).Value = powerOnHours & "時間"
 
 
-                C = C + 1
+                driveIndex = driveIndex + 1
 
             End If
 
         Next
-
-        C = 0
 
         ' This second pass covers every instance, including non-fixed ones. Rows from all drives
         ' go into one grid with no drive column.
@@ -194,23 +173,21 @@ Public Class FormSMART
 
             '正常比故障確率データ
             For i = 1 To UBound(SMARTData.VendorSpecific)
-                temp = ((i + 11) Mod 12)
-                If temp = 0 Then
-                    Attributes = SMARTData.VendorSpecific(i + 1)
+                byteOffset = ((i + 11) Mod 12)
+                If byteOffset = 0 Then
+                    attributeId = SMARTData.VendorSpecific(i + 1)
                 End If
 
-                If Attributes = 7 Then
-                    If temp = 6 Then
+                If attributeId = 7 Then
+                    If byteOffset = 6 Then
                         ' Any raw low byte above 0 adds the row; values above 10 take the same
                         ' path. A drive that lists an attribute in more than one record adds a row
                         ' for each one.
                         If (SMARTData.VendorSpecific(i) > 10) Then
-                            'here insert row value  
                             DataGridView1.Rows.Add("07 シーク時エラー率", "異常", "40倍")
                             ErrFlag = True
                         Else
                             If (SMARTData.VendorSpecific(i) > 0) Then
-                                'here insert row value
                                 DataGridView1.Rows.Add("07 シーク時エラー率", "異常", "40倍")
                                 ErrFlag = True
                             End If
@@ -219,15 +196,13 @@ Public Class FormSMART
 
                 End If
 
-                If Attributes = 5 Then
-                    If temp = 6 Then
+                If attributeId = 5 Then
+                    If byteOffset = 6 Then
                         If (SMARTData.VendorSpecific(i) > 10) Then
-                            'here insert row value
                             DataGridView1.Rows.Add("05 領域故障回数", "異常", "14倍")
                             ErrFlag = True
                         Else
                             If (SMARTData.VendorSpecific(i) > 0) Then
-                                'here insert row value
                                 DataGridView1.Rows.Add("05 領域故障回数", "異常", "14倍")
                                 ErrFlag = True
                             End If
@@ -235,15 +210,13 @@ Public Class FormSMART
                     End If
                 End If
 
-                If Attributes = 198 Then
-                    If temp = 6 Then
+                If attributeId = 198 Then
+                    If byteOffset = 6 Then
                         If (SMARTData.VendorSpecific(i) > 10) Then
-                            'here insert row value
                             DataGridView1.Rows.Add("C6 不良領域", "異常", "20倍")
                             ErrFlag = True
                         Else
                             If (SMARTData.VendorSpecific(i) > 0) Then
-                                'here insert row value
                                 DataGridView1.Rows.Add("C6 不良領域", "異常", "20倍")
                                 ErrFlag = True
                             End If
@@ -253,15 +226,13 @@ Public Class FormSMART
                 End If
 
 
-                If Attributes = 197 Then
-                    If temp = 6 Then
+                If attributeId = 197 Then
+                    If byteOffset = 6 Then
                         If (SMARTData.VendorSpecific(i) > 10) Then
-                            'here insert row value
                             DataGridView1.Rows.Add("C5 不良判定保留領域", "異常", "16倍")
                             ErrFlag = True
                         Else
                             If (SMARTData.VendorSpecific(i) > 0) Then
-                                'here insert row value
                                 DataGridView1.Rows.Add("C5 不良判定保留領域", "異常", "16倍")
                                 ErrFlag = True
                             End If
@@ -270,15 +241,13 @@ Public Class FormSMART
                 End If
 
 
-                If Attributes = 171 Then
-                    If temp = 6 Then
+                If attributeId = 171 Then
+                    If byteOffset = 6 Then
                         If (SMARTData.VendorSpecific(i) > 10) Then
-                            'here insert row value
                             DataGridView1.Rows.Add("AB 書込失敗", "異常", "")
                             ErrFlag = True
                         Else
                             If (SMARTData.VendorSpecific(i) > 0) Then
-                                'here insert row value
                                 DataGridView1.Rows.Add("AB 書込失敗", "異常", "")
                                 ErrFlag = True
                             End If
@@ -286,15 +255,13 @@ Public Class FormSMART
                     End If
                 End If
 
-                If Attributes = 172 Then
-                    If temp = 6 Then
+                If attributeId = 172 Then
+                    If byteOffset = 6 Then
                         If (SMARTData.VendorSpecific(i) > 10) Then
-                            'here insert row value
                             DataGridView1.Rows.Add("AC 消去失敗", "異常", "")
                             ErrFlag = True
                         Else
                             If (SMARTData.VendorSpecific(i) > 0) Then
-                                'here insert row value
                                 DataGridView1.Rows.Add("AC 消去失敗", "異常", "")
                                 ErrFlag = True
                             End If
@@ -302,15 +269,13 @@ Public Class FormSMART
                     End If
                 End If
 
-                If Attributes = 184 Then
-                    If temp = 6 Then
+                If attributeId = 184 Then
+                    If byteOffset = 6 Then
                         If (SMARTData.VendorSpecific(i) > 10) Then
-                            'here insert row value
                             DataGridView1.Rows.Add("B8 誤り検出", "異常", "")
                             ErrFlag = True
                         Else
                             If (SMARTData.VendorSpecific(i) > 0) Then
-                                'here insert row value
                                 DataGridView1.Rows.Add("B8 誤り検出", "異常", "")
                                 ErrFlag = True
                             End If
@@ -318,15 +283,13 @@ Public Class FormSMART
                     End If
                 End If
 
-                If Attributes = 233 Then
-                    If temp = 6 Then
+                If attributeId = 233 Then
+                    If byteOffset = 6 Then
                         If (SMARTData.VendorSpecific(i) > 10) Then
-                            'here insert row value
                             DataGridView1.Rows.Add("E9 消耗指数", "異常", "")
                             ErrFlag = True
                         Else
                             If (SMARTData.VendorSpecific(i) > 0) Then
-                                'here insert row value
                                 DataGridView1.Rows.Add("E9 消耗指数", "異常", "")
                                 ErrFlag = True
                             End If
@@ -336,15 +299,7 @@ Public Class FormSMART
 
             Next
 
-            C = C + 1
-
         Next
-
-        Try
-
-        Catch e_1 As Exception
-
-        End Try
 
         DataGridView1.Update()
         DataGridView2.Update()
@@ -362,9 +317,9 @@ Public Class FormSMART
             Panel3.BackgroundImage = My.Resources.HDD02
             Me.BackColor = Color.Red
             Label3.ForeColor = Color.Yellow
-            Label3.Text = "ハードディスクが" & Chr(13) & Chr(10) & "故障する危険があります"
+            Label3.Text = "ハードディスクが" & vbCrLf & "故障する危険があります"
             Label2.ForeColor = Color.White
-            Label2.Text = "早急に修理・診断する必要があります。" & Chr(13) & Chr(10) & "すぐに交換をお勧めします。"
+            Label2.Text = "早急に修理・診断する必要があります。" & vbCrLf & "すぐに交換をお勧めします。"
             '故障危険
 
         Else
@@ -377,26 +332,25 @@ Public Class FormSMART
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelClose.Click
+    Private Sub PanelClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelClose.Click
         Me.Close()
     End Sub
 
     Private IsDragging As Boolean
     Private DiffPoint As Point
 
-    Private Sub Button1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseUp
+    Private Sub PanelTitle_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseUp
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             IsDragging = False
         End If
     End Sub
 
-    Private Sub Button1_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseMove
+    Private Sub PanelTitle_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseMove
         If IsDragging Then
             ' Moving by the cursor's offset from DiffPoint keeps the grab point under the cursor.
             ' For example, grabbed at (20,10) with the mouse now at (25,12), the form shifts by
             ' (5,2).
-            Dim sub1 As Point = New Point(Me.Location.X + e.X - DiffPoint.X, Me.Location.Y + e.Y - DiffPoint.Y)
-            Me.Location = sub1
+            Me.Location = New Point(Me.Location.X + e.X - DiffPoint.X, Me.Location.Y + e.Y - DiffPoint.Y)
         End If
     End Sub
 
@@ -404,14 +358,14 @@ Public Class FormSMART
     ''' DiffPoint is where the title panel was grabbed. The form has no border, so this panel is the
     ''' only drag handle.
     ''' </summary>
-    Private Sub Button1_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseDown
+    Private Sub PanelTitle_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseDown
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             IsDragging = True
             DiffPoint = New Point(e.X, e.Y)
         End If
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' The detail form gets the selected list text as its caption.
         My.Forms.FormSMARTD.Text = ComboBox1.Text
         My.Forms.FormSMARTD.Show()

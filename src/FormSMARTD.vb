@@ -7,21 +7,19 @@ Public Class FormSMARTD
     ''' </summary>
     Private Sub FormSMARTD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' These objects are untyped and used late bound, which needs Option Strict Off.
-        Dim objWMIDrive
+        Dim objLocator
         Dim objItem
         Dim objItems
-        Dim objDevices
+        Dim objWMI
         Dim i, j, k As Integer
-        Dim value As Integer
+        Dim attributeId As Integer
 
         k = 0
         j = 0
-        value = 0
-        objWMIDrive = CreateObject("WbemScripting.SWbemLocator")
-        ' With the server omitted, the locator connects to the local machine, in the Root\WMI
-        ' namespace that holds the queried class.
-        objDevices = objWMIDrive.ConnectServer(, "Root\WMI")
-        objItems = objDevices.ExecQuery("Select * From MSStorageDriver_FailurePredictData")
+        attributeId = 0
+        objLocator = CreateObject("WbemScripting.SWbemLocator")
+        objWMI = objLocator.ConnectServer(, "Root\WMI")
+        objItems = objWMI.ExecQuery("Select * From MSStorageDriver_FailurePredictData")
 
         DataGridView1.Rows.Clear()
 
@@ -90,72 +88,72 @@ Public Class FormSMARTD
                     k = (j + 11) Mod 12
                     If k = 0 Then
                         ' At the start of each block, the byte one place further on is read as the
-                        ' attribute code. It stays in value until the next block, so k = 6 and k =
+                        ' attribute code. It stays in attributeId until the next block, so k = 6 and k =
                         ' 7 apply to that code.
-                        value = objItem.VendorSpecific((j + 1))
+                        attributeId = objItem.VendorSpecific((j + 1))
                     End If
                     ' A code not listed below changes no cell, and a listed code absent from the
                     ' data leaves its row blank.
-                    If value = 1 Then
+                    If attributeId = 1 Then
                         If k = 6 Then DataGridView1.Rows(0).Cells(2).Value = objItem.VendorSpecific(j)
                         ' The bytes at k = 6 and k = 7 are joined low byte first, so 44 and 1 show
                         ' as 44 + 1 * 256 = 300. Only these two bytes are read, so the shown value
                         ' stays within 0 to 65535.
                         If k = 7 Then DataGridView1.Rows(0).Cells(2).Value = DataGridView1.Rows(0).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 3 Then
+                    If attributeId = 3 Then
                         If k = 6 Then DataGridView1.Rows(1).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(1).Cells(2).Value = DataGridView1.Rows(1).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 4 Then
+                    If attributeId = 4 Then
                         If k = 6 Then DataGridView1.Rows(2).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(2).Cells(2).Value = DataGridView1.Rows(2).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 5 Then
+                    If attributeId = 5 Then
                         If k = 6 Then DataGridView1.Rows(3).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(3).Cells(2).Value = DataGridView1.Rows(3).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 7 Then
+                    If attributeId = 7 Then
                         If k = 6 Then DataGridView1.Rows(4).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(4).Cells(2).Value = DataGridView1.Rows(4).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 9 Then
+                    If attributeId = 9 Then
                         If k = 6 Then DataGridView1.Rows(5).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(5).Cells(2).Value = DataGridView1.Rows(5).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 10 Then
+                    If attributeId = 10 Then
                         If k = 6 Then DataGridView1.Rows(6).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(6).Cells(2).Value = DataGridView1.Rows(6).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 12 Then
+                    If attributeId = 12 Then
                         If k = 6 Then DataGridView1.Rows(7).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(7).Cells(2).Value = DataGridView1.Rows(7).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 194 Then
+                    If attributeId = 194 Then
                         If k = 6 Then DataGridView1.Rows(8).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(8).Cells(2).Value = DataGridView1.Rows(8).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 195 Then
+                    If attributeId = 195 Then
                         If k = 6 Then DataGridView1.Rows(9).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(9).Cells(2).Value = DataGridView1.Rows(9).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 197 Then
+                    If attributeId = 197 Then
                         If k = 6 Then DataGridView1.Rows(10).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(10).Cells(2).Value = DataGridView1.Rows(10).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 198 Then
+                    If attributeId = 198 Then
                         If k = 6 Then DataGridView1.Rows(11).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(11).Cells(2).Value = DataGridView1.Rows(11).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 199 Then
+                    If attributeId = 199 Then
                         If k = 6 Then DataGridView1.Rows(12).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(12).Cells(2).Value = DataGridView1.Rows(12).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 200 Then
+                    If attributeId = 200 Then
                         If k = 6 Then DataGridView1.Rows(13).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(13).Cells(2).Value = DataGridView1.Rows(13).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If
-                    If value = 202 Then
+                    If attributeId = 202 Then
                         If k = 6 Then DataGridView1.Rows(14).Cells(2).Value = objItem.VendorSpecific(j)
                         If k = 7 Then DataGridView1.Rows(14).Cells(2).Value = DataGridView1.Rows(14).Cells(2).Value + (objItem.VendorSpecific(j) * 256)
                     End If

@@ -9,7 +9,7 @@ Public Class Form_Install
     ''' </summary>
     Private stRec() As String = Nothing
     Public Function InstalledData() As String
-        Dim stinput As String = ""
+        Dim result As String = ""
         Try
             Dim stRawData As String()
             stRawData = Registry.GetSubKeyNames("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\")
@@ -17,7 +17,7 @@ Public Class Form_Install
             ' compares equal to "" and so the second loop passes over it.
             Dim stName(stRawData.Length) As String
             Dim stImage(stRawData.Length) As String
-            Dim stEXE(stRawData.Length) As String
+            Dim commandKeys(stRawData.Length) As String
             Dim stCMD(stRawData.Length) As String
             Dim stGuid(stRawData.Length) As String
             Dim stFolder(stRawData.Length) As String
@@ -27,64 +27,61 @@ Public Class Form_Install
                 End If
                 ' Commas become "###" because records are joined with commas below. InstalledList
                 ' turns them back into commas for fields 0 to 2.
-                Dim sP = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\" + stRawData(i), "DisplayName").Replace(",", "###")
-                Dim sI = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\" + stRawData(i), "DisplayIcon").Replace(",", "###")
-                Dim sP1 = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\" + stRawData(i), "UninstallPath").Replace(",", "###")
-                Dim sP2 = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\" + stRawData(i), "UninstallString").Replace(",", "###")
+                Dim displayName = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\" + stRawData(i), "DisplayName").Replace(",", "###")
+                Dim displayIcon = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\" + stRawData(i), "DisplayIcon").Replace(",", "###")
+                Dim uninstallPath = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\" + stRawData(i), "UninstallPath").Replace(",", "###")
+                Dim uninstallString = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\" + stRawData(i), "UninstallString").Replace(",", "###")
                 Dim sFolder = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Uninstall\" + stRawData(i), "InstallLocation").Replace(",", "###")
                 ' "N/F" is how this code reads an absent value. Unnamed entries, updates, hotfixes
                 ' and language packs are left out.
-                If sP = "N/F" Or sP.Contains("Update for") Or sP.Contains("Hotfix for") Or sP.Contains("Language Pack") Or sP.Contains("(KB") Then
+                If displayName = "N/F" Or displayName.Contains("Update for") Or displayName.Contains("Hotfix for") Or displayName.Contains("Language Pack") Or displayName.Contains("(KB") Then
                     Continue For
                 End If
-                Dim sP3 As String = ""
+                Dim uninstallCommand As String = ""
                 ' An entry with neither uninstall value is dropped. UninstallPath wins over
                 ' UninstallString.
-                If sP1 = "N/F" And sP2 = "N/F" Then
+                If uninstallPath = "N/F" And uninstallString = "N/F" Then
                     Continue For
                 Else
-                    If Not sP1 = "N/F" Then
-                        sP3 = sP1
-                    ElseIf Not sP2 = "N/F" Then
-                        sP3 = sP2
+                    If Not uninstallPath = "N/F" Then
+                        uninstallCommand = uninstallPath
+                    ElseIf Not uninstallString = "N/F" Then
+                        uninstallCommand = uninstallString
                     End If
                 End If
-                Dim newRow As New DataGridViewRow()
-                newRow.CreateCells(Installed)
-                Dim iExe As String = ""
-                If Not sI = "N/F" Then
+                Dim iconPath As String = ""
+                If Not displayIcon = "N/F" Then
                     ' The icon index after the comma, read above as "###", is cut off.
-                    If sI.LastIndexOf("###") > 0 Then
-                        sI = sI.Substring(0, sI.LastIndexOf("###"))
+                    If displayIcon.LastIndexOf("###") > 0 Then
+                        displayIcon = displayIcon.Substring(0, displayIcon.LastIndexOf("###"))
                     End If
-                    If Not Hardware.getExeIcon(sI) Is Nothing Then
-                        iExe = sI
+                    If Not Hardware.getExeIcon(displayIcon) Is Nothing Then
+                        iconPath = displayIcon
                     End If
                 End If
-                If iExe = "" Then
-                    If Array.IndexOf(stName, sP) >= 0 Then
+                If iconPath = "" Then
+                    If Array.IndexOf(stName, displayName) >= 0 Then
                         Continue For
                     End If
-                    If Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", "")) >= 0 Then
+                    If Array.IndexOf(commandKeys, uninstallCommand.ToUpper.Replace(" ", "")) >= 0 Then
                         Continue For
                     End If
                 Else
-                    If Array.IndexOf(stName, sP) >= 0 Then
-                        stName(Array.IndexOf(stName, sP)) = ""
+                    If Array.IndexOf(stName, displayName) >= 0 Then
+                        stName(Array.IndexOf(stName, displayName)) = ""
                     End If
-                    If Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", "")) >= 0 Then
-                        stName(Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", ""))) = ""
-                        stEXE(Array.IndexOf(stEXE, sP3.ToUpper.Replace(" ", ""))) = ""
+                    If Array.IndexOf(commandKeys, uninstallCommand.ToUpper.Replace(" ", "")) >= 0 Then
+                        stName(Array.IndexOf(commandKeys, uninstallCommand.ToUpper.Replace(" ", ""))) = ""
+                        commandKeys(Array.IndexOf(commandKeys, uninstallCommand.ToUpper.Replace(" ", ""))) = ""
                     End If
                 End If
-                stName(i) = sP
-                stImage(i) = iExe
-                stEXE(i) = sP3.ToUpper.Replace(" ", "")
-                stCMD(i) = sP3
+                stName(i) = displayName
+                stImage(i) = iconPath
+                commandKeys(i) = uninstallCommand.ToUpper.Replace(" ", "")
+                stCMD(i) = uninstallCommand
                 stGuid(i) = stRawData(i)
                 stFolder(i) = sFolder
             Next
-            'stImage
             For j = 0 To stName.Length - 1
                 If stName(j) = "" Then
                     Continue For
@@ -117,25 +114,25 @@ Public Class Form_Install
                     Next
                 End If
                 If stImage(j) = "" And Not stCMD(j) = "" Then
-                    Dim e As String = stCMD(j)
+                    Dim exePath As String = stCMD(j)
                     If stCMD(j).IndexOf("""") >= 0 And Not stCMD(j).IndexOf("""") = stCMD(j).LastIndexOf("""") Then
-                        e = stCMD(j).Substring(stCMD(j).IndexOf("""") + 1, stCMD(j).LastIndexOf("""") - stCMD(j).IndexOf("""") - 1)
+                        exePath = stCMD(j).Substring(stCMD(j).IndexOf("""") + 1, stCMD(j).LastIndexOf("""") - stCMD(j).IndexOf("""") - 1)
                     ElseIf stCMD(j).IndexOf(" ") > 0 Then
-                        e = stCMD(j).Substring(0, stCMD(j).LastIndexOf(" "))
+                        exePath = stCMD(j).Substring(0, stCMD(j).LastIndexOf(" "))
                     End If
-                    If Not Hardware.getExeIcon(e) Is Nothing Then
-                        stImage(j) = e
+                    If Not Hardware.getExeIcon(exePath) Is Nothing Then
+                        stImage(j) = exePath
                     End If
 
                 End If
                 ' One CRLF line per program: name,icon,command,uninstall key. Any exception in the
                 ' outer Try returns the lines built so far.
-                stinput = stinput + Trim(stName(j)) + "," + stImage(j) + "," + stCMD(j) + "," + stGuid(j) + vbCrLf
+                result = result + Trim(stName(j)) + "," + stImage(j) + "," + stCMD(j) + "," + stGuid(j) + vbCrLf
             Next
         Catch ex As Exception
 
         End Try
-        Return stinput
+        Return result
     End Function
 
     Public Sub InstalledList()
@@ -143,43 +140,41 @@ Public Class Form_Install
         For r = 0 To Installed.RowCount - 1
             Installed.Rows.RemoveAt(0)
         Next
-        Dim stData As String = InstalledData()
-        Dim rec As String() = Split(stData, vbCrLf)
+        Dim rec As String() = Split(InstalledData(), vbCrLf)
         For Each record In rec
             If Not record = "" Then
                 Try
-                    Dim filds As String() = record.Split(","c)
-                    filds(0) = filds(0).Replace("###", ",")
-                    filds(1) = filds(1).Replace("###", ",")
-                    filds(2) = filds(2).Replace("###", ",")
+                    Dim programFields As String() = record.Split(","c)
+                    programFields(0) = programFields(0).Replace("###", ",")
+                    programFields(1) = programFields(1).Replace("###", ",")
+                    programFields(2) = programFields(2).Replace("###", ",")
                     Dim newRow As New DataGridViewRow()
                     newRow.CreateCells(Installed)
-                    If Not filds(1) = "" Then
-                        newRow.Cells(2).Value = Hardware.getExeIcon(filds(1)).ToBitmap
+                    If Not programFields(1) = "" Then
+                        newRow.Cells(2).Value = Hardware.getExeIcon(programFields(1)).ToBitmap
                     End If
-                    Dim bFlag As Boolean = False
-                    Dim tmpEnable As String = ""
+                    Dim rating As String = ""
                     Dim tmpInfo As String = ""
                     Dim tmpReason As String = ""
                     ' The first master line whose name equals the display name exactly supplies
                     ' the rating and texts. Info and reason go to columns 4 and 5.
                     For i = 0 To stRec.Length - 1
                         If Not stRec(i) = "" Then
-                            Dim fields As String() = Split(stRec(i), ",")
-                            If filds(0) = fields(0) Then
-                                tmpEnable = fields(1)
-                                tmpInfo = fields(2)
-                                tmpReason = fields(3)
+                            Dim masterFields As String() = Split(stRec(i), ",")
+                            If programFields(0) = masterFields(0) Then
+                                rating = masterFields(1)
+                                tmpInfo = masterFields(2)
+                                tmpReason = masterFields(3)
                                 Exit For
                             End If
                         End If
                     Next
-                    If tmpEnable = "削除" Then
+                    If rating = "削除" Then
                         newRow.Cells(0).Value = "【削除】"
                         newRow.Cells(1).Value = "不安定"
                         newRow.Cells(1).Style.ForeColor = Color.Red
                         newRow.Cells(1).Style.SelectionForeColor = Color.Red
-                    ElseIf tmpEnable = "遅延" Then
+                    ElseIf rating = "遅延" Then
                         newRow.Cells(0).Value = "【削除】"
                         newRow.Cells(1).Value = "遅延"
                         newRow.Cells(1).Style.ForeColor = Color.Orange
@@ -187,7 +182,7 @@ Public Class Form_Install
                     Else
                         ' Essential programs are never listed, so they cannot be uninstalled from
                         ' here.
-                        If tmpEnable = "重要" Then
+                        If rating = "重要" Then
                             newRow.Cells(1).Value = "重要"
                             newRow.Cells(1).Style.ForeColor = Color.Blue
                             newRow.Cells(1).Style.SelectionForeColor = Color.Blue
@@ -199,10 +194,10 @@ Public Class Form_Install
                             newRow.Cells(1).Style.SelectionForeColor = Color.Green
                         End If
                     End If
-                    newRow.Cells(3).Value = filds(0)
+                    newRow.Cells(3).Value = programFields(0)
                     newRow.Cells(4).Value = tmpInfo
                     newRow.Cells(5).Value = tmpReason
-                    newRow.Cells(6).Value = filds(2)
+                    newRow.Cells(6).Value = programFields(2)
                     ' Rows rated 安定 are built but not added, so only 不安定 and 遅延 rows appear.
                     If newRow.Cells(1).Value <> "安定" Then
                         Installed.Rows.Add(newRow)
@@ -217,7 +212,7 @@ Public Class Form_Install
         Installed.Sort(Installed.Columns(1), System.ComponentModel.ListSortDirection.Descending)
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Installed.CellContentClick
+    Private Sub Installed_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Installed.CellContentClick
         Dim dgv As DataGridView = CType(sender, DataGridView)
         Try
             ' Header clicks (row -1) and clicks outside the button column are ignored.
@@ -275,14 +270,13 @@ Public Class Form_Install
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Reload2.Click
+    Private Sub Reload2_Click(sender As System.Object, e As System.EventArgs) Handles Reload2.Click
         InstalledList()
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Dim t As System.Diagnostics.Process
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' appwiz.cpl opens the Windows Programs and Features panel.
-        t = System.Diagnostics.Process.Start("appwiz.cpl")
+        System.Diagnostics.Process.Start("appwiz.cpl")
     End Sub
 
     Private Sub NextButton_Click(sender As System.Object, e As System.EventArgs) Handles NextButton.Click
