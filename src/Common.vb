@@ -118,14 +118,14 @@ Module Common
     ''' service that does not exist is skipped. The change takes effect from the next start.
     ''' </summary>
     Public Sub enableService(ByVal serviceName As String)
-        setServiceStart(serviceName, 2)
+        setServiceStart(serviceName, ServiceProcess.ServiceStartMode.Automatic)
     End Sub
 
     ''' <summary>
     ''' Disables the service (Start = 4), found as in enableService.
     ''' </summary>
     Public Sub disableService(ByVal serviceName As String)
-        setServiceStart(serviceName, 4)
+        setServiceStart(serviceName, ServiceProcess.ServiceStartMode.Disabled)
     End Sub
 
     Private Sub setServiceStart(ByVal serviceName As String, ByVal start As Integer)
@@ -226,11 +226,8 @@ Module Common
 
 #Region "Processes and network"
     Public Sub killProcessByName(ByVal name As String)
-        Dim processes() As Process
-        Dim proc As Process
         Try
-            processes = Process.GetProcessesByName(name)
-            For Each proc In processes
+            For Each proc As Process In Process.GetProcessesByName(name)
                 proc.Kill()
                 proc.WaitForExit()
             Next
@@ -347,15 +344,15 @@ Module Common
     ''' themselves pass their controls to the helpers below, which scale the font by it, so text
     ''' keeps its 96-DPI pixel size over the fixed artwork.
     ''' </summary>
-    Public factor As Double = 1
+    Public dpiFactor As Double = 1
 
     ' The fonts made here. A control whose font is one of them, its own or inherited from a scaled
     ' group or tab, is already scaled and is left alone, so scaling twice changes nothing.
     Private scaledFonts As New HashSet(Of Font)
 
     Private Sub scaleFont(ByVal c As Control)
-        If factor = 1 OrElse scaledFonts.Contains(c.Font) Then Return
-        Dim f As New Font(c.Font.FontFamily, CSng(c.Font.Size * factor), c.Font.Style, c.Font.Unit, c.Font.GdiCharSet)
+        If dpiFactor = 1 OrElse scaledFonts.Contains(c.Font) Then Return
+        Dim f As New Font(c.Font.FontFamily, CSng(c.Font.Size * dpiFactor), c.Font.Style, c.Font.Unit, c.Font.GdiCharSet)
         scaledFonts.Add(f)
         c.Font = f
     End Sub

@@ -59,8 +59,6 @@ Partial Public Class Selnerel
             MainMenu.LabelMenu02.text = "謹慎選擇Windows開機啟動程式，改善效能"
             MainMenu.LabelMenu01.text = "選擇最佳選項，發揮系統最大效能"
 
-            ' MainMenu.Label1 to MainMenu.Label5 are controls of MainMenu, separate from Me.Label1
-            ' to Me.Label5 above, so these assignments do not collide.
             MainMenu.Label1.text = "加速工具 通過設定來實現最高效能"
             MainMenu.GroupUpdate.text = "自動更新設定"
             MainMenu.GroupBrowser.text = "維護瀏覽器"
@@ -90,8 +88,6 @@ Partial Public Class Selnerel
             ' carry none. Line breaks therefore differ between the two languages.
             MainMenu.Label31.text = "在Windows啟動后，登錄到自動啟動的程式將會自動開始運行。" & vbCrLf & "通過關閉沒有必要或是使用頻率較低的程式，可以達到優化Windows并提高其操作速度的效果。" & vbCrLf & "請盡量不要關閉推薦設定為✔的程式"
             MainMenu.doStartup.text = "運行"
-            ' HeaderText changes only the column's header caption in the grid. Cell values and
-            ' column names stay as they are.
             MainMenu.enable.HeaderText = "開啟關閉"
             MainMenu.Recommend.HeaderText = "推薦設定"
             MainMenu.StartupName.HeaderText = "名稱"
@@ -161,8 +157,6 @@ Partial Public Class Selnerel
             MainMenu.doUpdate.text = "▶手動下載更新檔案"
 
             MainMenu.GroupBox3.text = "網路資訊"
-            ' MainMenu.GroupBox1 and MainMenu.GroupBox2 belong to MainMenu, not to this form.
-            ' Their captions are independent of Me.GroupBox1 and Me.GroupBox2 set near the top.
             MainMenu.GroupBox2.text = "註冊碼資訊"
             MainMenu.Label53.text = "種類"
             MainMenu.Label52.text = "有效期限"
@@ -275,8 +269,6 @@ Partial Public Class Selnerel
 
             '註冊碼申請的アラート表示
             FormConfLic.Label1.text = "確定嗎？"
-            ' Text on the form itself is the dialog's title bar, and Label1 is the question shown
-            ' inside it.
             FormConfLic.Text = "註冊碼的應用（延長使用期限）"
 
             FormInstError.Button1.Text = "更改"
@@ -385,8 +377,6 @@ Partial Public Class Selnerel
             MainMenu.doWinPrinter.Text = "Run"
             MainMenu.Label61.Text = "Registering multiple printers can decrease Windows performance.  Tuning up Windows by deleting unnecessary printer settings."
             MainMenu.doWinPower.Text = "Run"
-            ' A doubled quote inside a VB string literal yields a single quote character in the
-            ' caption.
             MainMenu.Label60.Text = "If you set ""Power Saver"" for battery life settings on Windows, it can diminish system performance. Setting the configuration to maximize system performance will provide smooth movie playing/graphic experience."
             MainMenu.Label58.Text = "If UAC(User Account Control) is enabled, Windows shows confirmation dialogs every time downloading/executing programs. Disabling UAC can suppress dialogs."
             MainMenu.Label59.Text = "(Please install Anti-virus software before disabling this function)"

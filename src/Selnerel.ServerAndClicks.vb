@@ -493,16 +493,14 @@ Partial Public Class Selnerel
         Me.Button5.Visible = False
 
         Try
-            Dim p As Process = Process.Start("UserAccountControlSettings.exe")
             ' Process が開かれるまで待つ
-            p.WaitForInputIdle()
+            Process.Start("UserAccountControlSettings.exe").WaitForInputIdle()
         Catch ex As Exception
             Try
-                Dim info As New System.Diagnostics.ProcessStartInfo()
-                info.FileName = "control.exe"
-                info.Arguments = "userpasswords"
-                Dim p2 As System.Diagnostics.Process = System.Diagnostics.Process.Start(info)
-                p2.WaitForInputIdle()
+                Dim startInfo As New System.Diagnostics.ProcessStartInfo()
+                startInfo.FileName = "control.exe"
+                startInfo.Arguments = "userpasswords"
+                System.Diagnostics.Process.Start(startInfo).WaitForInputIdle()
             Catch ex2 As Exception
                 MsgBox("UACが開けませんでした")
             End Try
@@ -512,18 +510,17 @@ Partial Public Class Selnerel
         Me.Button4.Visible = False
         Try
 
-            Dim info As New System.Diagnostics.ProcessStartInfo()
-            info.FileName = "control.exe"
-            info.Arguments = "userpasswords"
+            Dim startInfo As New System.Diagnostics.ProcessStartInfo()
+            startInfo.FileName = "control.exe"
+            startInfo.Arguments = "userpasswords"
 
-            Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(info)
-            p.WaitForInputIdle()
+            System.Diagnostics.Process.Start(startInfo).WaitForInputIdle()
         Catch ex As Exception
             MsgBox("UACが開けませんでした")
         End Try
     End Sub
 
-    Private Sub UID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserID.Click, SpecMac.Click
+    Private Sub UserID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserID.Click, SpecMac.Click
         Clipboard.SetText(sender.Text)
 
     End Sub

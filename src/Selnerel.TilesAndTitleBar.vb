@@ -106,14 +106,14 @@ Partial Public Class Selnerel
     ''' The form has no title bar of its own, so PanelTitle is the drag handle: a left press starts
     ''' the drag that MouseMove follows and MouseUp ends.
     ''' </summary>
-    Private Sub Button1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseDown
+    Private Sub PanelTitle_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseDown
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             IsDragging = True
             DiffPoint = New Point(e.X, e.Y)
         End If
     End Sub
 
-    Private Sub Button1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseUp
+    Private Sub PanelTitle_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseUp
         ' Releasing any other button leaves a drag in progress.
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             ' マウスを離したときの処理
@@ -122,7 +122,7 @@ Partial Public Class Selnerel
         End If
     End Sub
 
-    Private Sub Button1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseMove
+    Private Sub PanelTitle_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseMove
         If IsDragging Then
             ' e is relative to the title bar, which moves with the form, so its offset from
             ' DiffPoint is the distance to shift. Example: form at (100, 50), DiffPoint (10, 5)

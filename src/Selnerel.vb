@@ -13,9 +13,8 @@ Partial Public Class Selnerel
         If loaded Then Return
         loaded = True
 
-        '使用言語を設定
-        factor = 96 / My.Forms.Form_Master.CurrentAutoScaleDimensions.Width
-        ' The factor is the 96-DPI baseline divided by the master form's current scale width. At
+        dpiFactor = 96 / My.Forms.Form_Master.CurrentAutoScaleDimensions.Width
+        ' dpiFactor is the 96-DPI baseline divided by the master form's current scale width. At
         ' 120 DPI it is 96 / 120 = 0.8, and at 96 DPI it is 1.
         scaling()
 
@@ -474,7 +473,6 @@ Partial Public Class Selnerel
 
         End Try
 
-        ' This is set whether or not the Try above succeeded.
         SplashBar.Value = 5
 
         Try
@@ -499,7 +497,7 @@ Partial Public Class Selnerel
 
             ' This runs after the timers are enabled, so their first ticks may come after it
             ' returns.
-            addTachikaze()
+            startTachikaze()
 
         Catch ex As Exception
 
@@ -558,7 +556,7 @@ Partial Public Class Selnerel
     ''' <summary>
     ''' Starts the resident helper Tachikaze.exe from the install folder unless it already runs.
     ''' </summary>
-    Sub addTachikaze()
+    Sub startTachikaze()
         Try
             If Not Common.checkProcessByName("Tachikaze") Then
                 System.Diagnostics.Process.Start(installPath & "\Tachikaze.exe")
