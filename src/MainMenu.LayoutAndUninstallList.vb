@@ -315,48 +315,48 @@ Partial Public Class MainMenu
 
         ' The two constants are passed to the Registry helper as the hive name and the key path;
         ' the path's trailing backslash lets a subkey name be appended directly.
-        Const MainPath As String = "HKEY_LOCAL_MACHINE"
-        Const DstPath As String = "Software\Microsoft\Windows\CurrentVersion\Uninstall\"
-        Dim Icon As String
+        Const hiveName As String = "HKEY_LOCAL_MACHINE"
+        Const uninstallKey As String = "Software\Microsoft\Windows\CurrentVersion\Uninstall\"
+        Dim iconPath As String
         Dim InstFolder As String
 
 
         ' An exception in the first loop returns an empty string. An exception in the second loop
         ' returns only the lines built so far.
         Try
-            Dim GUIDList As String()
+            Dim subKeyNames As String()
 
-            GUIDList = Registry.GetSubKeyNames(MainPath, DstPath)
+            subKeyNames = Registry.GetSubKeyNames(hiveName, uninstallKey)
 
             Dim DispName As String
 
-            ' VB array bounds are upper indexes, so each array has GUIDList.Length + 1 slots. Slot
-            ' i always belongs to subkey i, which keeps Str1 to Str6 aligned. Skipped subkeys
-            ' leave their slots Nothing.
-            Dim Str1(GUIDList.Length) As String
+            ' VB array bounds are upper indexes, so each array has subKeyNames.Length + 1
+            ' slots. Slot i always belongs to subkey i, which keeps installLocations to subKeys
+            ' aligned. Skipped subkeys leave their slots Nothing.
+            Dim installLocations(subKeyNames.Length) As String
 
-            Dim Str2(GUIDList.Length) As String
-            Dim Str3(GUIDList.Length) As String
-            Dim Str4(GUIDList.Length) As String
-            Dim Str5(GUIDList.Length) As String
-            Dim Str6(GUIDList.Length) As String
+            Dim displayNames(subKeyNames.Length) As String
+            Dim iconPaths(subKeyNames.Length) As String
+            Dim normalizedPaths(subKeyNames.Length) As String
+            Dim uninstallPaths(subKeyNames.Length) As String
+            Dim subKeys(subKeyNames.Length) As String
 
-            For i As Integer = 0 To GUIDList.Length - 1
+            For i As Integer = 0 To subKeyNames.Length - 1
                 ' Substring(0, 2) needs a subkey name of at least two characters. Subkeys starting
                 ' with "KB" are skipped before any value is read.
-                If GUIDList(i).Substring(0, 2) = "KB" Then Continue For
-                DispName = Registry.ReadKey(MainPath, DstPath & GUIDList(i), "DisplayName").Replace(",", "###")
-                Icon = Registry.ReadKey(MainPath, DstPath & GUIDList(i), "DisplayIcon").Replace(",", "###")
-                Dim UninstallFolder As String = Registry.ReadKey(MainPath, DstPath & GUIDList(i), "UninstallPath").Replace(",", "###")
-                Dim UninstallExec As String = Registry.ReadKey(MainPath, DstPath & GUIDList(i), "UninstallString").Replace(",", "###")
-                InstFolder = Registry.ReadKey(MainPath, DstPath & GUIDList(i), "InstallLocation").Replace(",", "###")
+                If subKeyNames(i).Substring(0, 2) = "KB" Then Continue For
+                DispName = Registry.ReadKey(hiveName, uninstallKey & subKeyNames(i), "DisplayName").Replace(",", "###")
+                iconPath = Registry.ReadKey(hiveName, uninstallKey & subKeyNames(i), "DisplayIcon").Replace(",", "###")
+                Dim UninstallFolder As String = Registry.ReadKey(hiveName, uninstallKey & subKeyNames(i), "UninstallPath").Replace(",", "###")
+                Dim UninstallExec As String = Registry.ReadKey(hiveName, uninstallKey & subKeyNames(i), "UninstallString").Replace(",", "###")
+                InstFolder = Registry.ReadKey(hiveName, uninstallKey & subKeyNames(i), "InstallLocation").Replace(",", "###")
 
                 ' "N/F" is treated as the marker for a value that is not set. Entries with no
                 ' DisplayName, and update, hotfix and language pack entries, are dropped.
                 If DispName = "N/F" Or DispName.Contains("Update for") Or DispName.Contains("Hotfix for") Or DispName.Contains("Language Pack") Or DispName.Contains("(KB") Then Continue For
 
 
-                Dim AppFolder As String = ""
+                Dim uninstallCommand As String = ""
 
                 ' An entry needs UninstallPath or UninstallString to be listed. UninstallPath wins
                 ' when both are set.
@@ -364,26 +364,23 @@ Partial Public Class MainMenu
                     Continue For
                 Else
                     If UninstallFolder <> "N/F" Then
-                        AppFolder = UninstallFolder
+                        uninstallCommand = UninstallFolder
                     ElseIf UninstallExec <> "N/F" Then
-                        AppFolder = UninstallExec
+                        uninstallCommand = UninstallExec
                     End If
                 End If
 
-                Dim DataGridViewRow1 As New DataGridViewRow
-                DataGridViewRow1.CreateCells(Installed)
+                Dim foundIconPath As String = ""
 
-                Dim InstIconCheck As String = ""
-
-                If Icon <> "N/F" Then
+                If iconPath <> "N/F" Then
                     ' The icon index after the comma, read above as "###", is cut off.
-                    If Icon.LastIndexOf("###") > 0 Then
-                        Icon = Icon.Substring(0, Icon.LastIndexOf("###"))
+                    If iconPath.LastIndexOf("###") > 0 Then
+                        iconPath = iconPath.Substring(0, iconPath.LastIndexOf("###"))
                     End If
                     ' The icon path is kept only when getExeIcon yields an Icon for it. Otherwise
                     ' the later searches try to find one.
-                    If TypeOf getExeIcon(Icon) Is Icon Then
-                        InstIconCheck = Icon
+                    If TypeOf getExeIcon(iconPath) Is Icon Then
+                        foundIconPath = iconPath
                     End If
                 End If
 
@@ -392,49 +389,49 @@ Partial Public Class MainMenu
                 ' "C:\PROGRAMFILES\FOO". A duplicate without an icon is dropped. A duplicate with
                 ' an icon blanks the earlier slot instead, so the entry that has an icon is the
                 ' one listed.
-                If InstIconCheck = "" Then
-                    If Array.IndexOf(Str2, DispName) >= 0 Then Continue For
-                    If Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", "")) >= 0 Then
+                If foundIconPath = "" Then
+                    If Array.IndexOf(displayNames, DispName) >= 0 Then Continue For
+                    If Array.IndexOf(normalizedPaths, uninstallCommand.ToUpper.Replace(" ", "")) >= 0 Then
                         Continue For
                     End If
                 Else
-                    If Array.IndexOf(Str2, DispName) >= 0 Then
-                        Str2(Array.IndexOf(Str2, DispName)) = ""
+                    If Array.IndexOf(displayNames, DispName) >= 0 Then
+                        displayNames(Array.IndexOf(displayNames, DispName)) = ""
                     End If
 
-                    If Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", "")) >= 0 Then
-                        Str2(Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", ""))) = ""
-                        Str4(Array.IndexOf(Str4, AppFolder.ToUpper.Replace(" ", ""))) = ""
+                    If Array.IndexOf(normalizedPaths, uninstallCommand.ToUpper.Replace(" ", "")) >= 0 Then
+                        displayNames(Array.IndexOf(normalizedPaths, uninstallCommand.ToUpper.Replace(" ", ""))) = ""
+                        normalizedPaths(Array.IndexOf(normalizedPaths, uninstallCommand.ToUpper.Replace(" ", ""))) = ""
                     End If
                 End If
 
-                Str2(i) = DispName
-                Str3(i) = InstIconCheck
-                Str4(i) = AppFolder.ToUpper.Replace(" ", "")
-                Str5(i) = AppFolder
-                Str6(i) = GUIDList(i)
-                Str1(i) = InstFolder
+                displayNames(i) = DispName
+                iconPaths(i) = foundIconPath
+                normalizedPaths(i) = uninstallCommand.ToUpper.Replace(" ", "")
+                uninstallPaths(i) = uninstallCommand
+                subKeys(i) = subKeyNames(i)
+                installLocations(i) = InstFolder
 
             Next
 
             ' In VB a Nothing string compares equal to "", so slots from skipped or blanked
             ' entries are passed over here.
-            For i As Integer = 0 To Str2.Length - 1
-                If Str2(i) = "" Then Continue For
+            For i As Integer = 0 To displayNames.Length - 1
+                If displayNames(i) = "" Then Continue For
 
                 ' Icon fallback order is: the top-level .exe and .ico files under the Installer
                 ' folder named after the subkey, then the top-level .exe files in InstallLocation,
                 ' then the uninstall path itself. Each step runs only while no icon has been
                 ' found.
-                If Str3(i) = "" And Directory.Exists("C:\WINDOWS\Installer\" & Str6(i)) Then
+                If iconPaths(i) = "" And Directory.Exists("C:\WINDOWS\Installer\" & subKeys(i)) Then
                     For Each FileEntry As String In My.Computer.FileSystem.FindInFiles( _
-                        "C:\WINDOWS\Installer\" & Str6(i), "", False, FileIO.SearchOption.SearchTopLevelOnly, _
+                        "C:\WINDOWS\Installer\" & subKeys(i), "", False, FileIO.SearchOption.SearchTopLevelOnly, _
                         "*.exe", "*.ico")
 
                         If File.Exists(FileEntry) Then
                             Try
                                 If TypeOf getExeIcon(FileEntry) Is Icon Then
-                                    Str3(i) = FileEntry
+                                    iconPaths(i) = FileEntry
                                     ' The search stops at the first file that yields an Icon. A
                                     ' file whose icon read throws is skipped.
                                     GoTo SkipSearch
@@ -447,15 +444,15 @@ Partial Public Class MainMenu
                 End If
 SkipSearch:
 
-                If Str3(i) = "" And Not Str1(i) = "" And Directory.Exists(Str1(i)) Then
+                If iconPaths(i) = "" And Not installLocations(i) = "" And Directory.Exists(installLocations(i)) Then
                     For Each FileEntry As String In My.Computer.FileSystem.FindInFiles( _
-                        Str1(i), "", False, FileIO.SearchOption.SearchTopLevelOnly, _
+                        installLocations(i), "", False, FileIO.SearchOption.SearchTopLevelOnly, _
                         "*.exe")
 
                         If File.Exists(FileEntry) Then
                             Try
                                 If TypeOf getExeIcon(FileEntry) Is Icon Then
-                                    Str3(i) = FileEntry
+                                    iconPaths(i) = FileEntry
                                     GoTo SkipSearch2
                                 End If
                             Catch ex As Exception
@@ -465,20 +462,20 @@ SkipSearch:
                 End If
 SkipSearch2:
 
-                If Str3(i) = "" And Not Str5(i) = "" Then
-                    Dim ValIcon As String = Str5(i)
-                    If Str5(i).IndexOf("""") >= 0 And Not Str5(i).IndexOf("""") = Str5(i).LastIndexOf("""") Then
-                        ValIcon = Str5(i).Substring(Str5(i).IndexOf("""") + 1, Str5(i).LastIndexOf("""") - Str5(i).IndexOf("""") - 1)
-                    ElseIf Str5(i).IndexOf(" ") > 0 Then
-                        ValIcon = Str5(i).Substring(0, Str5(i).LastIndexOf(" "))
+                If iconPaths(i) = "" And Not uninstallPaths(i) = "" Then
+                    Dim uninstallExe As String = uninstallPaths(i)
+                    If uninstallPaths(i).IndexOf("""") >= 0 And Not uninstallPaths(i).IndexOf("""") = uninstallPaths(i).LastIndexOf("""") Then
+                        uninstallExe = uninstallPaths(i).Substring(uninstallPaths(i).IndexOf("""") + 1, uninstallPaths(i).LastIndexOf("""") - uninstallPaths(i).IndexOf("""") - 1)
+                    ElseIf uninstallPaths(i).IndexOf(" ") > 0 Then
+                        uninstallExe = uninstallPaths(i).Substring(0, uninstallPaths(i).LastIndexOf(" "))
                     End If
 
-                    If TypeOf getExeIcon(ValIcon) Is Icon Then Str3(i) = ValIcon
+                    If TypeOf getExeIcon(uninstallExe) Is Icon Then iconPaths(i) = uninstallExe
                 End If
 
                 ' Only the name is trimmed. The fourth field, the subkey, is not read by
                 ' InstalledList.
-                RetString = RetString & Trim(Str2(i)) & "," & Str3(i) & "," & Str5(i) & "," & Str6(i) & vbCrLf
+                RetString = RetString & Trim(displayNames(i)) & "," & iconPaths(i) & "," & uninstallPaths(i) & "," & subKeys(i) & vbCrLf
             Next
 
         Catch ex As Exception
@@ -496,9 +493,8 @@ SkipSearch2:
     Public Sub InstalledList()
 
         ' Fallback icon, used when reading a program's own icon throws.
-        Dim WinExe As Icon = getExeIcon(Environment.GetFolderPath(Environment.SpecialFolder.System) & "\command.com")
+        Dim fallbackIcon As Icon = getExeIcon(Environment.GetFolderPath(Environment.SpecialFolder.System) & "\command.com")
         Dim Cnt As Integer
-        Dim InstalledStr As String
         Dim InstalledArr As String()
 
         ' The loop bound is evaluated once, so removing row 0 RowCount times clears the grid.
@@ -507,9 +503,7 @@ SkipSearch2:
         Next
 
 
-        InstalledStr = InstalledData()
-
-        InstalledArr = Split(InstalledStr, vbCrLf)
+        InstalledArr = Split(InstalledData(), vbCrLf)
 
         For Each LineStr As String In InstalledArr
 
@@ -531,22 +525,22 @@ SkipSearch2:
                             DataGridViewRow1.Cells(2).Value = getExeIcon(LineArray(1).Replace("""", "")).ToBitmap()
                         End If
                     Catch ex As Exception
-                        DataGridViewRow1.Cells(2).Value = WinExe.ToBitmap()
+                        DataGridViewRow1.Cells(2).Value = fallbackIcon.ToBitmap()
                     End Try
 
                     '安定性の取得
-                    Dim stableVal As String = ""
+                    Dim rating As String = ""
                     Dim stRegName As String = ""
                     Dim stGUIDName As String = ""
 
-                    ' Each stRec line is "name,rating,reg name,GUID name" and is matched on the
-                    ' exact display name; the first match wins. A matching line with fewer than
-                    ' four fields throws, and the outer Try then drops the program.
-                    For i As Integer = 0 To stRec.Length - 1
-                        If stRec(i) <> "" Then
-                            Dim StArray As String() = Split(stRec(i), ",")
+                    ' Each softwareRatings line is "name,rating,reg name,GUID name" and is matched
+                    ' on the exact display name; the first match wins. A matching line with fewer
+                    ' than four fields throws, and the outer Try then drops the program.
+                    For i As Integer = 0 To softwareRatings.Length - 1
+                        If softwareRatings(i) <> "" Then
+                            Dim StArray As String() = Split(softwareRatings(i), ",")
                             If LineArray(0) = StArray(0) Then
-                                stableVal = StArray(1)
+                                rating = StArray(1)
                                 stRegName = StArray(2)
                                 stGUIDName = StArray(3)
                                 Exit For
@@ -556,17 +550,17 @@ SkipSearch2:
 
                     ' "削除" is shown as unstable in red, and "遅延" as slow in orange. Both are
                     ' offered for removal.
-                    If stableVal = "削除" Then
+                    If rating = "削除" Then
                         DataGridViewRow1.Cells(0).Value = "【削除】"
                         DataGridViewRow1.Cells(1).Value = "不安定"
                         DataGridViewRow1.Cells(1).Style.ForeColor = Color.Red
                         DataGridViewRow1.Cells(1).Style.SelectionForeColor = Color.Red
-                    ElseIf stableVal = "遅延" Then
+                    ElseIf rating = "遅延" Then
                         DataGridViewRow1.Cells(0).Value = "【削除】"
                         DataGridViewRow1.Cells(1).Value = "遅延"
                         DataGridViewRow1.Cells(1).Style.ForeColor = Color.Orange
                         DataGridViewRow1.Cells(1).Style.SelectionForeColor = Color.Orange
-                    ElseIf stableVal = "重要" Then
+                    ElseIf rating = "重要" Then
                         DataGridViewRow1.Cells(1).Value = "重要"
                         DataGridViewRow1.Cells(1).Style.ForeColor = Color.Blue
                         DataGridViewRow1.Cells(1).Style.SelectionForeColor = Color.Blue

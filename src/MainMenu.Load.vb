@@ -11,8 +11,6 @@ Partial Public Class MainMenu
     ''' </summary>
     Public Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Selnerel.parentID = LabelParent.Text
-        Dim sFilePath = System.Environment.GetFolderPath( _
-           System.Environment.SpecialFolder.ProgramFiles)
         ' With licence type 0, features are disabled unless the OEM is 17, 18 or 19. The empty
         ' Then branch keeps them enabled for those three.
         If Selnerel.licType = 0 Then
@@ -100,20 +98,18 @@ Partial Public Class MainMenu
         End If
     End Sub
 
-    Private Sub Button1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseUp
+    Private Sub PanelTitle_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseUp
         ' Dragging stops only when the left button is released.
         If e.Button = Windows.Forms.MouseButtons.Left Then
             IsDragging = False
         End If
     End Sub
-    Private Sub Button1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseMove
+    Private Sub PanelTitle_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseMove
         If (IsDragging) Then
             Dim pos As Point = Me.Location
             ' New position = form position + cursor offset − DiffPoint. For example, a form at
             ' (100,100), cursor at (30,10) and DiffPoint (20,5) gives (110,105).
-            Dim x As Integer = pos.X + e.X - DiffPoint.X 'フォーム移動
-            Dim y As Integer = pos.Y + e.Y - DiffPoint.Y
-            Me.Location = New Point(x, y)
+            Me.Location = New Point(pos.X + e.X - DiffPoint.X, pos.Y + e.Y - DiffPoint.Y) 'フォーム移動
         End If
     End Sub
     Private Sub PanelTitle_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelTitle.MouseDown

@@ -14,25 +14,23 @@ Partial Public Class MainMenu
         ' lines gathered before it; a shortcut whose target no longer exists does not end it.
         Try
 
-            Dim startupPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Startup)
-
-            Dim files() As String = IO.Directory.GetFiles(startupPath, "*")
+            Dim userFiles() As String = IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Startup), "*")
             ' The shared startup folder of all users.
-            Dim filesx() As String = IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.CommonStartup), "*")
+            Dim commonFiles() As String = IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.CommonStartup), "*")
 
             ' When both folders are empty the upper bound is -1, which gives an empty array.
-            Dim filesWhole(files.Length + filesx.Length - 1) As String
-            Array.Copy(files, filesWhole, files.Length)
-            Array.Copy(filesx, 0, filesWhole, files.Length, filesx.Length)
+            Dim allFiles(userFiles.Length + commonFiles.Length - 1) As String
+            Array.Copy(userFiles, allFiles, userFiles.Length)
+            Array.Copy(commonFiles, 0, allFiles, userFiles.Length, commonFiles.Length)
 
             Dim shell = CreateObject("Wscript.Shell")
 
-            For Each f As String In filesWhole
+            For Each f As String In allFiles
                 If f.IndexOf(".lnk") > 0 Then
                     Dim shortcut = shell.CreateShortcut(f)
                     targetPath = shortcut.TargetPath
                     Try
-                        Dim vi As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(targetPath)
+                        System.Diagnostics.FileVersionInfo.GetVersionInfo(targetPath)
                     Catch ex As Exception
                     End Try
                     ' Each line is "source,shortcut path,target,True". The last field marks the
@@ -86,9 +84,9 @@ Partial Public Class MainMenu
             For i As Integer = 0 To names.Length - 1
                 ' This turns the "^" back into "\" to rebuild the full shortcut path that
                 ' enableStartup recreates.
-                Dim disc As String = names(i).Replace("^", "\")
+                Dim shortcutPath As String = names(i).Replace("^", "\")
                 targetPath = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" & names(i), "command")
-                str = str & "S," & disc & "," & targetPath & ",False" & vbCrLf
+                str = str & "S," & shortcutPath & "," & targetPath & ",False" & vbCrLf
 
             Next
         Catch ex As Exception
@@ -98,60 +96,60 @@ Partial Public Class MainMenu
 
     End Function
 
-    Public Function getChangeOnStartup(ByVal sender As DataGridView) As String
-        Dim r As String = String.Empty
-        Dim e As DataGridViewDataErrorContexts
+    Public Function getChangeOnStartup(ByVal grid As DataGridView) As String
+        Dim log As String = String.Empty
+        Dim context As DataGridViewDataErrorContexts
         Dim count As Integer = 0
         ' Row processing fills 0 to 80 of the bar, and StartFix_Click sets the rest. For example,
         ' with 40 rows each row adds 2. With 3 rows each adds 26.67 and the last row rounds to 80.
-        Dim per As Double = 80 / sender.RowCount
+        Dim progressPerRow As Double = 80 / grid.RowCount
 
-        For Each rw As DataGridViewRow In sender.Rows
+        For Each rw As DataGridViewRow In grid.Rows
 
             ' The edited value is read so a checkbox the user has just clicked counts even before
             ' the edit is committed. It comes back as "True" or "False".
-            Dim currentValue As String = rw.Cells(0).GetEditedFormattedValue(count, e)
+            Dim currentValue As String = rw.Cells(0).GetEditedFormattedValue(count, context)
             ' Columns 8 to 11 hold the source letter, the identifier (shortcut path or value
             ' name), the command and the original state.
-            Dim type As String = rw.Cells(8).Value
-            Dim disc As String = rw.Cells(9).Value
+            Dim source As String = rw.Cells(8).Value
+            Dim entry As String = rw.Cells(9).Value
             Dim path As String = rw.Cells(10).Value
-            Dim orgnl As String = rw.Cells(11).Value
+            Dim originalState As String = rw.Cells(11).Value
 
-            r = r & currentValue & "," & type & "," & disc & "," & path & vbCrLf
+            log = log & currentValue & "," & source & "," & entry & "," & path & vbCrLf
 
             ' Only rows whose check state differs from column 11, the state when the list was
-            ' loaded, touch the system. Unchanged rows are only logged in r.
-            If currentValue = "True" And orgnl = "False" Then
-                enableStartup(type, disc, path)
-            ElseIf currentValue = "False" And orgnl = "True" Then
-                disableStartup(type, disc, path)
+            ' loaded, touch the system. Unchanged rows are only added to log.
+            If currentValue = "True" And originalState = "False" Then
+                enableStartup(source, entry, path)
+            ElseIf currentValue = "False" And originalState = "True" Then
+                disableStartup(source, entry, path)
             End If
 
             count = count + 1
 
             System.Threading.Thread.Sleep(100)
 
-            ProgressBar2.Value = count * per
+            ProgressBar2.Value = count * progressPerRow
         Next
 
 
-        Return r
+        Return log
     End Function
 
-    Public Sub enableStartup(ByVal type As String, ByVal disc As String, ByVal path As String)
+    Public Sub enableStartup(ByVal source As String, ByVal entry As String, ByVal path As String)
 
         Try
 
 
-            Select Case type
+            Select Case source
 
 
                 Case "S"
                     ''ショートカットを作成'''
                     Dim shell = CreateObject("Wscript.Shell")
 
-                    Dim shortcut = shell.CreateShortcut(disc)
+                    Dim shortcut = shell.CreateShortcut(entry)
 
                     shortcut.TargetPath = path
 
@@ -159,22 +157,22 @@ Partial Public Class MainMenu
 
                     ' Registry key names cannot contain "\", so the shortcut path is stored with
                     ' "^" in its place, as getStartUpListFromDisabledFile expects.
-                    disc = disc.Replace("\", "^")
+                    entry = entry.Replace("\", "^")
 
                     ' The record is removed only after the shortcut is saved. If saving throws,
                     ' the Catch skips this line and the item still shows as disabled.
-                    Registry.DeleteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder", disc)
+                    Registry.DeleteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder", entry)
 
 
                 Case "L"
 
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run", disc, "REG_SZ", path)
-                    Registry.DeleteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg", disc)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run", entry, "REG_SZ", path)
+                    Registry.DeleteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg", entry)
 
                 Case "C"
 
-                    Registry.WriteKey("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run", disc, "REG_SZ", path)
-                    Registry.DeleteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg", disc)
+                    Registry.WriteKey("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run", entry, "REG_SZ", path)
+                    Registry.DeleteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg", entry)
 
             End Select
 
@@ -183,52 +181,52 @@ Partial Public Class MainMenu
 
     End Sub
 
-    Public Sub disableStartup(ByVal type As String, ByVal disc As String, ByVal path As String)
+    Public Sub disableStartup(ByVal source As String, ByVal entry As String, ByVal path As String)
 
         Try
-            Select Case type
+            Select Case source
 
                 Case "S"
 
                     ''ショートカットを削除''
-                    If System.IO.File.Exists(disc) Then
-                        System.IO.File.Delete(disc)
+                    If System.IO.File.Exists(entry) Then
+                        System.IO.File.Delete(entry)
                     End If
 
-                    Dim f As String = disc.Replace("\", "^")
+                    Dim keyName As String = entry.Replace("\", "^")
 
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "backup", "REG_SZ", path)
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "command", "REG_SZ", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + keyName, "backup", "REG_SZ", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + keyName, "command", "REG_SZ", path)
                     ' This keeps only the file name of the target, for example "C:\Tools\app.exe"
                     ' gives "app.exe". A path with no "\" gives LastIndexOf -1, so the whole
                     ' string is kept.
                     Dim itemName As String = path.Substring(path.LastIndexOf("\"c) + 1)
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "item", "REG_SZ", itemName)
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "location", "REG_SZ", "Startup")
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + f, "path", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + keyName, "item", "REG_SZ", itemName)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + keyName, "location", "REG_SZ", "Startup")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupfolder\" + keyName, "path", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
 
                 Case "L"
 
                     ' The Run value is removed before the disabled record is written. If the
                     ' removal throws, no record is written and the item stays enabled.
-                    Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run", disc)
+                    Registry.DeleteValue("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run", entry)
 
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "command", "REG_SZ", path)
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "hkey", "REG_SZ", "HKLM")
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "inimapping", "REG_SZ", "0")
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "item", "REG_SZ", disc)
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "key", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "command", "REG_SZ", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "hkey", "REG_SZ", "HKLM")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "inimapping", "REG_SZ", "0")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "item", "REG_SZ", entry)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "key", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
 
 
                 Case "C"
 
-                    Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run", disc)
+                    Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run", entry)
 
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "command", "REG_SZ", path)
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "hkey", "REG_SZ", "HKCU")
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "inimapping", "REG_SZ", "0")
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "item", "REG_SZ", disc)
-                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + disc, "key", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "command", "REG_SZ", path)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "hkey", "REG_SZ", "HKCU")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "inimapping", "REG_SZ", "0")
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "item", "REG_SZ", entry)
+                    Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Microsoft\Shared Tools\MSConfig\startupreg\" + entry, "key", "REG_SZ", "SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
 
 
             End Select
@@ -259,18 +257,16 @@ Partial Public Class MainMenu
         Try
 
 
-            Dim his As String = Common.loadFile(My.Forms.Selnerel.installPath, RestoreHistory.Text + ".ger")
-
-            For Each his1 As String In Split(his, vbCrLf)
+            For Each line As String In Split(Common.loadFile(My.Forms.Selnerel.installPath, RestoreHistory.Text + ".ger"), vbCrLf)
 
                 ' Fields are split on "###": 1 is the value type, 2 the hive, 3 the key, 4 the
                 ' value name and 5 the data. Field 0 is not used.
-                Dim hisArray As String() = Split(his1, "###")
+                Dim fields As String() = Split(line, "###")
 
                 ' Each line has its own Try, so a short or blank line, such as the one after a
                 ' trailing CrLf, is skipped and the remaining lines are still written.
                 Try
-                    Registry.WriteKey(hisArray(2), hisArray(3), hisArray(4), hisArray(1), hisArray(5))
+                    Registry.WriteKey(fields(2), fields(3), fields(4), fields(1), fields(5))
                 Catch ex As Exception
                 End Try
 
@@ -286,10 +282,8 @@ Partial Public Class MainMenu
     Public Sub RestoreHistory_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim files() As String = IO.Directory.GetFiles(My.Forms.Selnerel.installPath, "*.reg")
-        Dim FileStr = ""
 
         For i As Integer = 0 To files.Length - 1
-            FileStr = FileStr & files(i) & vbCrLf
             Dim slash As Integer = files(i).LastIndexOf("\"c) + 1
             ' The first 19 characters of the file name are the "yyyy-MM-dd HH-mm-ss" stamp that
             ' BackupHistory_Click also uses as the restore point description, so this is the key
@@ -317,8 +311,7 @@ Partial Public Class MainMenu
                             psi.Arguments = "-r"
                             psi.CreateNoWindow = True
                             MsgBox("リストアが完了しました。再起動します")
-                            Dim p As System.Diagnostics.Process
-                            p = System.Diagnostics.Process.Start(psi)
+                            System.Diagnostics.Process.Start(psi)
                         End If
                     End If
                 Next
@@ -335,15 +328,13 @@ Partial Public Class MainMenu
             ' The path is quoted so that install paths containing spaces reach regedit as one
             ' argument.
             psi.Arguments = "/i " & """" & path & """"
-            Dim p As System.Diagnostics.Process
-            p = System.Diagnostics.Process.Start(psi)
+            System.Diagnostics.Process.Start(psi)
         End If
     End Sub
 
     Public Sub setRestoreList()
 
         Dim files() As String = IO.Directory.GetFiles(My.Forms.Selnerel.installPath, "*.ger")
-        Dim FileStr = ""
 
         RestoreHistory.Items.Clear()
         ' The blank first entry means index 0 selects no backup. The other handlers rely on this
@@ -355,7 +346,6 @@ Partial Public Class MainMenu
             Try
                 Dim fi As New System.IO.FileInfo(files(i))
                 If fi.Length > 10 Or True Then
-                    FileStr = FileStr & files(i) & vbCrLf
                     ' The folder is cut off with the system's own separator ("/" under Mono).
                     files(i) = IO.Path.GetFileName(files(i))
                     Dim slash As Integer = files(i).LastIndexOf("\"c) + 1
@@ -376,11 +366,9 @@ Partial Public Class MainMenu
     Public Sub BackupHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
 
-        Dim sn As DateTime
-        sn = DateTime.Now
         ' Hyphens replace the colons because colons are not allowed in file names. This
         ' 19-character stamp is both the export file name and the restore point description.
-        Dim dateStr As String = sn.ToString("yyyy-MM-dd HH-mm-ss")
+        Dim dateStr As String = DateTime.Now.ToString("yyyy-MM-dd HH-mm-ss")
 
         Dim files() As String = IO.Directory.GetFiles(My.Forms.Selnerel.installPath, "*.reg")
         Dim upper = 5
@@ -414,8 +402,7 @@ Partial Public Class MainMenu
         psi.UseShellExecute = True
         psi.CreateNoWindow = False
         psi.Arguments = "/e " & """" & path & """"
-        Dim p As System.Diagnostics.Process
-        p = System.Diagnostics.Process.Start(psi)
+        System.Diagnostics.Process.Start(psi)
     End Sub
 
     Private Sub InitDisable()

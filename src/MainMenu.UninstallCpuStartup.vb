@@ -7,7 +7,7 @@ Partial Public Class MainMenu
         Try
             If (dg.Columns(e.ColumnIndex).Name = "Column1") Then
                 ' Quotes are removed first so the ".exe" split below yields a bare file name.
-                Dim path As String = CStr(dg.Rows(e.RowIndex).Cells(6).Value).Replace(Chr(34), "")
+                Dim path As String = CStr(dg.Rows(e.RowIndex).Cells(6).Value).Replace(ControlChars.Quote, "")
                 Dim exe As String = path.Substring(0, path.ToLower.IndexOf(".exe") + 4)  ' 実行ファイル名
                 Dim arg As String = path.Substring(path.ToLower.IndexOf(".exe") + 4, path.Length - path.ToLower.IndexOf(".exe") - 4)
                 ' 重要 rows are never run, 通常 rows need confirmation, and any other value runs the
@@ -16,13 +16,13 @@ Partial Public Class MainMenu
                     MsgBox("Windowsの動作に必要ソフトは削除できません")
                 Else
                     If (dg.Rows(e.RowIndex).Cells(1).Value = "通常") Then
-                        Dim msg As String = "このソフトは" + Chr(13) + Chr(10)
+                        Dim msg As String = "このソフトは" + vbCrLf
                         If (dg.Rows(e.RowIndex).Cells(4).Value <> "") Then
                             msg &= dg.Rows(e.RowIndex).Cells(4).Value
                         Else
                             msg &= dg.Rows(e.RowIndex).Cells(3).Value
                         End If
-                        msg += Chr(13) + Chr(10) + "です。本当に削除しますか？"
+                        msg += vbCrLf + "です。本当に削除しますか？"
 
                         '本当に実行しますか？のメッセージを表示
                         Confirm.Message.Text = msg
@@ -65,9 +65,9 @@ Partial Public Class MainMenu
         '新しいデータを読み込む
         If (System.IO.File.Exists(Selnerel.installPath + "\software.dll") = True) Then
             data = DecryptString(loadFile(Selnerel.installPath, "software.dll"), "<decryption-key>")
-            ' stRec is replaced only when software.dll exists; otherwise it keeps its previous
-            ' value.
-            stRec = Split(data, vbCrLf)
+            ' softwareRatings is replaced only when software.dll exists; otherwise it keeps its
+            ' previous value.
+            softwareRatings = Split(data, vbCrLf)
         End If
 
     End Sub
@@ -77,9 +77,8 @@ Partial Public Class MainMenu
     End Sub
 
 
-    Private Sub UninstallBtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UninstallBtn.Click
-        Dim MyProcess As System.Diagnostics.Process
-        MyProcess = System.Diagnostics.Process.Start("appwiz.cpl")
+    Private Sub UninstallBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UninstallBtn.Click
+        System.Diagnostics.Process.Start("appwiz.cpl")
     End Sub
 
     Public Sub setreport()
@@ -131,36 +130,36 @@ Partial Public Class MainMenu
     Public Sub setProcessList()
         ProcessList.Rows.Clear()
 
-        Dim Os As String = ""
-        Dim dummy As System.Drawing.Icon = getExeIcon("C:\Windows\system32\command.com")
+        Dim listedExes As String = ""
+        Dim fallbackIcon As System.Drawing.Icon = getExeIcon("C:\Windows\system32\command.com")
 
-        Dim p() As System.Diagnostics.Process
-        p = System.Diagnostics.Process.GetProcesses()
+        Dim processes() As System.Diagnostics.Process
+        processes = System.Diagnostics.Process.GetProcesses()
         Dim winDir As String = Environment.GetFolderPath(Environment.SpecialFolder.System).ToLower
 
-        For i = 0 To p.Length - 1
+        For i = 0 To processes.Length - 1
             Dim rw As New DataGridViewRow
             Dim exe As String = ""
-            Dim pri As String = ""
+            Dim priorityName As String = ""
             rw.CreateCells(ProcessList)
 
             Try
-                rw.Cells(2).Value = p(i).ProcessName
+                rw.Cells(2).Value = processes(i).ProcessName
             Catch ex As InvalidOperationException
                 ' The process has ended since the list was taken (Mono reads the name only now).
                 Continue For
             End Try
             ' The Idle process is skipped before any module or priority lookup.
-            If p(i).ProcessName = "Idle" Then
+            If processes(i).ProcessName = "Idle" Then
                 Continue For
             End If
 
             Try
-                Dim pss As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(p(i).Id)
+                Dim proc As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessById(processes(i).Id)
 
                 ' 実行ファイル名取得
                 Try
-                    exe = pss.MainModule.FileName
+                    exe = proc.MainModule.FileName
                     ' Trims anything before the drive letter, e.g. "\??\C:\a.exe" has ':' at index
                     ' 5 and becomes "C:\a.exe".
                     If (exe.IndexOf(":") > 1) Then
@@ -172,14 +171,14 @@ Partial Public Class MainMenu
 
                 ' 優先度読み込み
                 Try
-                    pri = pss.PriorityClass.ToString
+                    priorityName = proc.PriorityClass.ToString
                 Catch e As System.ComponentModel.Win32Exception
                     ' A process whose priority cannot be read is left out of the list entirely.
                     Continue For
                 End Try
 
                 Try
-                    Select Case pri
+                    Select Case priorityName
                         ' RealTime is shown as 高 like High, so saving such a row writes 128
                         ' (High).
                         Case "RealTime"
@@ -204,9 +203,9 @@ Partial Public Class MainMenu
                 ' 実行ファイル名をもとにアイコンと企業名を取得
                 rw.Cells(3).Value = exe
                 If getExeIcon(exe) IsNot Nothing Then
-                    rw.Cells(1).Value = getExeIcon(exe.Replace(Chr(34), "")).ToBitmap
+                    rw.Cells(1).Value = getExeIcon(exe.Replace(ControlChars.Quote, "")).ToBitmap
                 Else
-                    rw.Cells(1).Value = dummy.ToBitmap
+                    rw.Cells(1).Value = fallbackIcon.ToBitmap
                 End If
 
                 If exe = "" Then
@@ -214,7 +213,7 @@ Partial Public Class MainMenu
                 Else
                     Dim AppVersion As FileVersionInfo = FileVersionInfo.GetVersionInfo(exe)
 
-                    Dim ProcName As String = pss.ProcessName
+                    Dim ProcName As String = proc.ProcessName
                     If AppVersion.FileDescription <> "" Then ProcName = AppVersion.FileDescription
                     rw.Cells(2).Value = ProcName
                     rw.Cells(4).Value = AppVersion.CompanyName
@@ -225,13 +224,13 @@ Partial Public Class MainMenu
             End Try
 
             ' 重複の回避
-            If Os.IndexOf(exe) = -1 Then
+            If listedExes.IndexOf(exe) = -1 Then
                 ' An unknown system folder (GetFolderPath gives "" under Mono) leaves nothing out.
                 If winDir <> "" And exe.ToLower.IndexOf(winDir) >= 0 Then
 
                 Else
                     ProcessList.Rows.Add(rw)
-                    Os = Os + exe + vbCrLf
+                    listedExes = listedExes + exe + vbCrLf
                 End If
             End If
 
@@ -240,44 +239,44 @@ Partial Public Class MainMenu
 
     End Sub
 
-    Public Function getChangeOnProcess(ByVal sender As DataGridView) As String
-        Dim stret As String = String.Empty
+    Public Function getChangeOnProcess(ByVal grid As DataGridView) As String
+        Dim result As String = String.Empty
         Dim intRowCount As Integer = 0
-        Dim strTmp As String = ""
-        Dim itmData() As String = Nothing
+        Dim savedConf As String = ""
+        Dim savedLines() As String = Nothing
         If (System.IO.File.Exists(Selnerel.installPath + "\process.conf") = True) Then
-            strTmp = loadFile(Selnerel.installPath, "process.conf")
-            itmData = Split(strTmp, vbCrLf)
+            savedConf = loadFile(Selnerel.installPath, "process.conf")
+            savedLines = Split(savedConf, vbCrLf)
         End If
-        For Each Line As DataGridViewRow In sender.Rows
+        For Each row As DataGridViewRow In grid.Rows
             ' Reads the value now in the cell editor, so a priority chosen but not yet committed
             ' is still saved.
-            Dim strTmp2 As String = Line.Cells(0).GetEditedFormattedValue(intRowCount, Nothing)
-            Dim exe As String = Line.Cells(3).Value    '実行ファイル名
+            Dim priorityText As String = row.Cells(0).GetEditedFormattedValue(intRowCount, Nothing)
+            Dim exe As String = row.Cells(3).Value    '実行ファイル名
             Dim prio As Integer = 0
-            ' These numbers are the Win32 priority-class values that ProcessPriorityClass uses
+            ' prio gets the Win32 priority-class values that ProcessPriorityClass uses
             ' (256 RealTime, 128 High, 32768 AboveNormal, 32 Normal, 16384 BelowNormal, 64 Idle),
             ' so setPriority can assign prio directly. A row whose text matches no case gets 0.
-            Select Case strTmp2
+            Select Case priorityText
                 Case "リアルタイム"
-                    prio = 256
+                    prio = ProcessPriorityClass.RealTime
                 Case "高"
-                    prio = 128
+                    prio = ProcessPriorityClass.High
                 Case "通常以上"
-                    prio = 32768
+                    prio = ProcessPriorityClass.AboveNormal
                 Case "通常"
-                    prio = 32
+                    prio = ProcessPriorityClass.Normal
                 Case "通常以下"
-                    prio = 16384
+                    prio = ProcessPriorityClass.BelowNormal
                 Case "低"
-                    prio = 64
+                    prio = ProcessPriorityClass.Idle
             End Select
             ' With no saved process.conf, no priority is changed on this call; the rows are only
             ' returned for saving.
-            If strTmp <> "" Then
-                For i As Integer = 0 To itmData.Length - 1
-                    If itmData(i) <> "" Then
-                        Dim detail() As String = Split(itmData(i), ",")
+            If savedConf <> "" Then
+                For i As Integer = 0 To savedLines.Length - 1
+                    If savedLines(i) <> "" Then
+                        Dim detail() As String = Split(savedLines(i), ",")
                         ' Each saved line is "priority,path" as built below; only a process whose
                         ' saved value differs from the grid is changed.
                         If exe = detail(1) And prio <> CDbl(detail(0)) Then
@@ -288,16 +287,15 @@ Partial Public Class MainMenu
                 Next
             End If
             ' One line per grid row, e.g. "32,C:\App\app.exe".
-            stret = stret & prio & "," & exe & vbCrLf
+            result = result & prio & "," & exe & vbCrLf
             intRowCount += 1
         Next
 
-        Return stret
+        Return result
     End Function
 
     Sub setPriority(ByVal path As String, ByVal priority As Integer)
-        Dim plist() As Process = Process.GetProcesses()
-        For Each p As Process In plist
+        For Each p As Process In Process.GetProcesses()
             Try
                 ' Matches by exact full path as a string; processes whose module cannot be read
                 ' are skipped by the catch.
@@ -323,7 +321,7 @@ Partial Public Class MainMenu
         setProcessList()
     End Sub
 
-    Private Sub Path_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indexExe.Click, Button34.Click
+    Private Sub AddProgram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indexExe.Click, Button34.Click
         Dim ofDialog As New OpenFileDialog()
 
         'はじめのファイル名を指定する
@@ -340,11 +338,10 @@ Partial Public Class MainMenu
         ofDialog.Title = "優先度を変更するソフトウエアを選択してください"
 
         If ofDialog.ShowDialog() = DialogResult.OK Then
-            Dim dummy As System.Drawing.Icon = getExeIcon("C:\Windows\system32\command.com")
+            Dim fallbackIcon As System.Drawing.Icon = getExeIcon("C:\Windows\system32\command.com")
 
             Dim filepath As String = ofDialog.FileName
             Dim rw As New DataGridViewRow
-            Dim exe As String = ""
             rw.CreateCells(ProcessList)
 
             ' A file added by hand starts at 通常 and is not checked against rows already in the
@@ -354,9 +351,9 @@ Partial Public Class MainMenu
             ' 実行ファイル名をもとにアイコンと企業名を取得
             rw.Cells(3).Value = filepath
             If getExeIcon(filepath) IsNot Nothing Then
-                rw.Cells(1).Value = getExeIcon(filepath.Replace(Chr(34), "")).ToBitmap
+                rw.Cells(1).Value = getExeIcon(filepath.Replace(ControlChars.Quote, "")).ToBitmap
             Else
-                rw.Cells(1).Value = dummy.ToBitmap
+                rw.Cells(1).Value = fallbackIcon.ToBitmap
             End If
 
             Dim AppVersion As FileVersionInfo = FileVersionInfo.GetVersionInfo(filepath)
@@ -381,26 +378,26 @@ Partial Public Class MainMenu
         StartUpList.Visible = False
         StartUpList.Rows.Clear()
 
-        Dim pass(), stTmp() As String
+        Dim entries(), savedStates() As String
         Dim data As String = ""
         '新しいデータを読み込む
         If (System.IO.File.Exists(Selnerel.installPath + "\startup.conf") = True) Then
             data = DecryptString(loadFile(Selnerel.installPath, "startup.conf"), "<decryption-key>")
         End If
         ' With no startup.conf the list is empty, and every row shows as enabled.
-        stTmp = Split(data, vbCrLf)
+        savedStates = Split(data, vbCrLf)
 
-        Dim Icon As System.Drawing.Icon = Nothing
+        Dim fallbackIcon As System.Drawing.Icon = Nothing
         Dim programs As String
         Dim winDir As String = ""
         programs = ""
         Try
-            Icon = getExeIcon(Environment.GetFolderPath(Environment.SpecialFolder.System) & "\command.com")
+            fallbackIcon = getExeIcon(Environment.GetFolderPath(Environment.SpecialFolder.System) & "\command.com")
             winDir = Environment.GetFolderPath(Environment.SpecialFolder.System).ToLower
 
 
             ' レジストリから
-            programs = programs + getStartUpListFromDir("S")    ' Service
+            programs = programs + getStartUpListFromDir("S")    ' Startup folders
             programs = programs + getStartUpListFromReg("HKEY_CURRENT_USER", "C")
             programs = programs + getStartUpListFromReg("HKEY_LOCAL_MACHINE", "L")
             programs = programs + getStartUpListFromDisabledReg()
@@ -411,30 +408,30 @@ Partial Public Class MainMenu
 
         ' Splitting on CR alone leaves the LF at the start of every piece after the first, e.g.
         ' "\nC,...", which is why a two-character flag is cut to its last character below.
-        pass = programs.Split(Chr(13))
+        entries = programs.Split(ControlChars.Cr)
 
-        For Each str As String In pass
+        For Each str As String In entries
             Try
-                Dim prg() As String = str.Split(",")
+                Dim fields() As String = str.Split(",")
                 ' A command that contains a comma yields more than four fields, and the trailing
                 ' empty piece yields one; both are skipped.
-                If prg.Length = 4 Then
+                If fields.Length = 4 Then
 
-                    Dim flag As String = prg(0)
-                    Dim exename As String = prg(1)
-                    Dim path As String = prg(2)
+                    Dim flag As String = fields(0)
+                    Dim exename As String = fields(1)
+                    Dim path As String = fields(2)
 
                     '"を削除してからの処理
-                    Dim ch As Integer = path.LastIndexOf("\"c)
-                    If ch > 0 Then
-                        If path.IndexOf(" ", ch) > 0 Then
-                            path = path.Substring(0, path.IndexOf(" ", ch))
+                    Dim lastBackslash As Integer = path.LastIndexOf("\"c)
+                    If lastBackslash > 0 Then
+                        If path.IndexOf(" ", lastBackslash) > 0 Then
+                            path = path.Substring(0, path.IndexOf(" ", lastBackslash))
                         End If
                     End If
 
                     Try
                         ' 存在しないものは除く
-                        path = path.Replace(Chr(34), "")
+                        path = path.Replace(ControlChars.Quote, "")
                         ' Entries whose file no longer exists are not listed.
                         If System.IO.File.Exists(path) = False Then
                             Continue For
@@ -454,11 +451,11 @@ Partial Public Class MainMenu
                             Try
                                 ' 表示登録
                                 rw.CreateCells(StartUpList)
-                                rw.Cells(0).Value = prg(3)
+                                rw.Cells(0).Value = fields(3)
                                 If getExeIcon(path) IsNot Nothing Then
                                     rw.Cells(2).Value = getExeIcon(path).ToBitmap
                                 Else
-                                    rw.Cells(2).Value = Icon.ToBitmap
+                                    rw.Cells(2).Value = fallbackIcon.ToBitmap
                                 End If
                                 Dim AppVersion As FileVersionInfo = FileVersionInfo.GetVersionInfo(path)
                                 rw.Cells(3).Value = exename
@@ -471,18 +468,18 @@ Partial Public Class MainMenu
                                 rw.Cells(7).Value = AppVersion.CompanyName
                                 rw.Cells(8).Value = flag
                                 rw.Cells(9).Value = exename
-                                rw.Cells(10).Value = prg(2)
-                                rw.Cells(11).Value = prg(3)
+                                rw.Cells(10).Value = fields(2)
+                                rw.Cells(11).Value = fields(3)
                             Catch exx As Exception
 
                             End Try
 
-                            Dim flg As Boolean = False
+                            Dim found As Boolean = False
                             Try
                                 ' 表示初期化
-                                For i As Integer = 0 To stTmp.Length - 1
-                                    If stTmp(i) <> "" Then
-                                        Dim itmData() As String = Split(stTmp(i), ",")
+                                For i As Integer = 0 To savedStates.Length - 1
+                                    If savedStates(i) <> "" Then
+                                        Dim itmData() As String = Split(savedStates(i), ",")
                                         If rw.Cells(3).Value = itmData(0) Then
                                             If itmData(1) = "有効" Then
                                                 rw.Cells(1).Value = True
@@ -491,12 +488,12 @@ Partial Public Class MainMenu
                                             End If
                                             rw.Cells(4).Value = itmData(2)
                                             rw.Cells(5).Value = itmData(3)
-                                            flg = True
+                                            found = True
                                         End If
                                     End If
                                     ' A row with no matching entry in startup.conf is shown as
                                     ' enabled.
-                                    If flg = False Then rw.Cells(1).Value = True
+                                    If found = False Then rw.Cells(1).Value = True
                                     rw.Cells(1).ReadOnly = True
                                 Next
                             Catch exx As Exception
@@ -537,25 +534,25 @@ Partial Public Class MainMenu
         StartUpList.Visible = True
     End Sub
 
-    Public Function getStartUpListFromReg(ByVal area As String, ByVal flag As String) As String
+    Public Function getStartUpListFromReg(ByVal hive As String, ByVal flag As String) As String
         ' スタートアップデータ読み込み
-        Dim registables As String = ""
-        Dim item As String = ""
-        Dim fileName() As String
+        Dim lines As String = ""
+        Dim runCommand As String = ""
+        Dim valueNames() As String
 
         Try
-            fileName = GetValueNames(area, "Software\Microsoft\Windows\CurrentVersion\Run\")
-            For i = 0 To fileName.Length - 1
-                item = ReadKey(area, "Software\Microsoft\Windows\CurrentVersion\Run", fileName(i))
+            valueNames = GetValueNames(hive, "Software\Microsoft\Windows\CurrentVersion\Run\")
+            For i = 0 To valueNames.Length - 1
+                runCommand = ReadKey(hive, "Software\Microsoft\Windows\CurrentVersion\Run", valueNames(i))
                 ' Each value under Run becomes "flag,valueName,command,True"; on an exception the
                 ' lines gathered so far are returned.
-                registables += flag + "," + fileName(i) + "," + item + ",True" + vbCrLf
+                lines += flag + "," + valueNames(i) + "," + runCommand + ",True" + vbCrLf
             Next
         Catch ex As Exception
 
         End Try
 
-        Return registables
+        Return lines
 
     End Function
 

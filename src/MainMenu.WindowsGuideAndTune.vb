@@ -20,26 +20,24 @@ Partial Public Class MainMenu
         InstPrinter.Visible = True
         ' This is left untyped so the shell window's members below are late-bound. That needs
         ' Option Strict Off in this file.
-        Dim objShellWindows
+        Dim shellWindow
         Try
             ' This opens a new shell window as a COM object through the "new:" moniker. If
             ' creating it or any property set below throws, the Catch opens the printers panel
             ' through control.exe instead, without sizing or placing it.
-            objShellWindows = GetObject("new:C08AFD90-F2A1-11D1-8455-00A0C91F3880")
+            shellWindow = GetObject("new:C08AFD90-F2A1-11D1-8455-00A0C91F3880")
             ' The GUID path is a shell namespace folder rather than a file path, so Navigate2 is
             ' used.
-            objShellWindows.Navigate2("::{2227A280-3AEA-1069-A2DE-08002B30309D}") 'プリンタと FAX
-            objShellWindows.Width = 500
-            objShellWindows.Height = 600
+            shellWindow.Navigate2("::{2227A280-3AEA-1069-A2DE-08002B30309D}") 'プリンタと FAX
+            shellWindow.Width = 500
+            shellWindow.Height = 600
             ' The window is 500 by 600 pixels with its left edge at 613, so it sits beside the
             ' form rather than over it.
-            objShellWindows.Left = 613
-            objShellWindows.Top = 1
-            objShellWindows.Visible = True
+            shellWindow.Left = 613
+            shellWindow.Top = 1
+            shellWindow.Visible = True
         Catch ex As Exception
-            ' The process handle is not used. The panel runs independently of this form.
-            Dim p As System.Diagnostics.Process = _
-             System.Diagnostics.Process.Start("control.exe", "printers")
+            System.Diagnostics.Process.Start("control.exe", "printers")
         End Try
 
     End Sub
@@ -55,8 +53,7 @@ Partial Public Class MainMenu
         InstPrinter.Visible = False
         ' powercfg.cpl is started by file association rather than through control.exe as the other
         ' two panels are.
-        Dim p As System.Diagnostics.Process = _
-  System.Diagnostics.Process.Start("powercfg.cpl")
+        System.Diagnostics.Process.Start("powercfg.cpl")
     End Sub
 
     ' IME
@@ -69,7 +66,7 @@ Partial Public Class MainMenu
         InstPower.Visible = False
         InstPrinter.Visible = False
 
-        ' The profile keys live under HKEY_USERS, so the current user's code is used as the first
+        ' The profile keys live under HKEY_USERS, so the current user's SID is used as the first
         ' part of the path instead of HKEY_CURRENT_USER.
         Dim mySID As String = Registry.getUserSid()
         ' One language profile under the same TIP is disabled and the next line enables another.
@@ -79,7 +76,7 @@ Partial Public Class MainMenu
         Registry.WriteKey("HKEY_USERS", mySID & "\Software\Microsoft\CTF\TIP\{B3209488-CB34-4017-8E13-10CFCA2519FE}\LanguageProfile\0x00000411\{DAF93FA4-C39D-4AD8-BE61-16A1DFA3A1DA}", "Enable", "REG_DWORD", "1")
 
 
-        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("control.exe", "input.dll")
+        System.Diagnostics.Process.Start("control.exe", "input.dll")
 
 
     End Sub
@@ -94,7 +91,7 @@ Partial Public Class MainMenu
         InstPower.Visible = False
         InstPrinter.Visible = False
         ' The user accounts panel holds the UAC setting the instruction panel walks through.
-        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("control.exe", "/name Microsoft.UserAccounts")
+        System.Diagnostics.Process.Start("control.exe", "/name Microsoft.UserAccounts")
     End Sub
 
     ''' <summary>
@@ -147,12 +144,12 @@ Partial Public Class MainMenu
     End Sub
 
     'PRINT Hover
-    Private Sub WinPrint_ON(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinPrinter.MouseHover
+    Private Sub WinPrinter_ON(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinPrinter.MouseHover
         WinPrinter.BackgroundImage = My.Resources.青PRI
     End Sub
 
     'PRINT Leave
-    Private Sub WinPrint_OFF(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinPrinter.MouseLeave
+    Private Sub WinPrinter_OFF(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinPrinter.MouseLeave
         ' Same green/red rule as the UAC button, keyed on "Printer".
         If WinNow.Text = "Printer" Then
             WinPrinter.BackgroundImage = My.Resources.緑PRI
@@ -161,13 +158,13 @@ Partial Public Class MainMenu
         End If
     End Sub
 
-    'AC Hover
-    Private Sub WinAC_ON(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinPower.MouseHover
+    'Power Hover
+    Private Sub WinPower_ON(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinPower.MouseHover
         WinPower.BackgroundImage = My.Resources.青BAT
     End Sub
 
-    'AC Leave
-    Private Sub WinAC_OFF(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinPower.MouseLeave
+    'Power Leave
+    Private Sub WinPower_OFF(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WinPower.MouseLeave
         ' Same green/red rule, keyed on "Power".
         If WinNow.Text = "Power" Then
             WinPower.BackgroundImage = My.Resources.緑BAT
@@ -194,7 +191,7 @@ Partial Public Class MainMenu
 
 #Region " Update Process "
     'アップデート
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles doUpdate.Click
+    Private Sub doUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles doUpdate.Click
 
         ' Tachikaze is ended before the repair page opens and before this application exits.
         killProcessByName("Tachikaze")

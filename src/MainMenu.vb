@@ -48,9 +48,6 @@ Partial Public Class MainMenu
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Navi02 As System.Windows.Forms.Button
     Friend WithEvents MenuItemProtect As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Same commit rule as the enable column.
-    ''' </summary>
     Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -68,29 +65,18 @@ Partial Public Class MainMenu
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents CheckWinVersion As System.Windows.Forms.ComboBox
     Friend WithEvents DiskCheck As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Same empty-selection rule as RestoreHistory: -1 and Nothing until an item is picked.
-    ''' </summary>
     Friend WithEvents DiskList As System.Windows.Forms.ComboBox
     Friend WithEvents Label55 As System.Windows.Forms.Label
 
     'Private変数
-    Private stRec() As String
+    Private softwareRatings() As String
     ''' <summary>
     ''' Typed As Object, so every member call on it is late-bound and only compiles with Option
     ''' Strict Off. A misspelt member, or a call while it still holds Nothing, fails at run time
     ''' rather than at build time. It holds Nothing until something is assigned.
     ''' </summary>
     Private list As Object
-    ''' <summary>
-    ''' A Boolean field starts False and keeps that value until code sets it.
-    ''' </summary>
     Private IsDragging As Boolean
-    ''' <summary>
-    ''' Point is a structure, so this field starts at (0, 0) and every assignment copies it.
-    ''' Changing a copy leaves this field as it was. The unqualified Point type resolves through the
-    ''' System.Drawing import at the top of the file.
-    ''' </summary>
     Private DiffPoint As Point
 
     'Publicな変数
