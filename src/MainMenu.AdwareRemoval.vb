@@ -7,17 +7,11 @@ Partial Public Class MainMenu
     Inherits System.Windows.Forms.Form
 
     Public Sub deleteAsk()
-        Dim a, desktop, programfileX, programfileX86, comstartup, zz, appdataL, user, system, xx, localDataLow As String
-        programfileX = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
-        appdataL = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
-        localDataLow = appdataL.Substring(0, appdataL.LastIndexOf("\"))
-        comstartup = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData)
-        ' user and xx hold the same parent path as localDataLow. These Substring calls run before
-        ' the Try, so a path with no backslash (LastIndexOf returns -1) throws to the caller
-        ' instead of reaching the message box.
-        user = appdataL.Substring(0, appdataL.LastIndexOf("\"))
-        system = Environment.GetFolderPath(Environment.SpecialFolder.System)
-        xx = appdataL.Substring(0, appdataL.LastIndexOf("\"))
+        Dim localAppData, appDataFolder As String
+        localAppData = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        appDataFolder = localAppData.Substring(0, localAppData.LastIndexOf("\"))
+        ' This Substring call runs before the Try, so a path with no backslash (LastIndexOf
+        ' returns -1) throws to the caller instead of reaching the message box.
         Try
             'keys
             Try
@@ -56,25 +50,25 @@ Partial Public Class MainMenu
             Try
                 ' True moves the items away; False puts previously moved items back. Both branches
                 ' must list the same folder and name pairs so each move has a matching restore.
-                ' appdataL & "Low\" is the LocalLow folder beside Local.
+                ' localAppData & "Low\" is the LocalLow folder beside Local.
                 If protection Then
                     'VNT
-                    moveFile(localDataLow, "\VNT\", "vntldr.exe")
-                    moveFile(xx, "\Tasks\", "Scheduled Update for Ask Toolbar")
-                    moveDirectory(appdataL, "Low\", "AskToolbar", False)
-                    moveDirectory(appdataL, "\Google\Chrome\User Data\Default\Extensions\", "aaaaojmikegpiepcfdkkjaplodkpfmlo", False)
-                    moveDirectory(user, "\", "Ask", False)
-                    moveDirectory(user, "\", "APN", False)
-                    moveDirectory(user, "\", "AskPartnerNetwork", False)
+                    moveFile(appDataFolder, "\VNT\", "vntldr.exe")
+                    moveFile(appDataFolder, "\Tasks\", "Scheduled Update for Ask Toolbar")
+                    moveDirectory(localAppData, "Low\", "AskToolbar", False)
+                    moveDirectory(localAppData, "\Google\Chrome\User Data\Default\Extensions\", "aaaaojmikegpiepcfdkkjaplodkpfmlo", False)
+                    moveDirectory(appDataFolder, "\", "Ask", False)
+                    moveDirectory(appDataFolder, "\", "APN", False)
+                    moveDirectory(appDataFolder, "\", "AskPartnerNetwork", False)
                 Else
                     'VNT
-                    restoreFile(localDataLow, "\VNT\", "vntldr.exe")
-                    restoreFile(xx, "\Tasks\", "Scheduled Update for Ask Toolbar")
-                    restoreDirectory(appdataL, "Low\", "AskToolbar")
-                    restoreDirectory(appdataL, "\Google\Chrome\User Data\Default\Extensions\", "aaaaojmikegpiepcfdkkjaplodkpfmlo")
-                    restoreDirectory(user, "\", "Ask")
-                    restoreDirectory(user, "\", "APN")
-                    restoreDirectory(user, "\", "AskPartnerNetwork")
+                    restoreFile(appDataFolder, "\VNT\", "vntldr.exe")
+                    restoreFile(appDataFolder, "\Tasks\", "Scheduled Update for Ask Toolbar")
+                    restoreDirectory(localAppData, "Low\", "AskToolbar")
+                    restoreDirectory(localAppData, "\Google\Chrome\User Data\Default\Extensions\", "aaaaojmikegpiepcfdkkjaplodkpfmlo")
+                    restoreDirectory(appDataFolder, "\", "Ask")
+                    restoreDirectory(appDataFolder, "\", "APN")
+                    restoreDirectory(appDataFolder, "\", "AskPartnerNetwork")
                 End If
 
             Catch ex As Exception
@@ -87,10 +81,9 @@ Partial Public Class MainMenu
 
 
     Public Sub deleteBabylon()
-        Dim a, desktop, programfileX, programfileX86, comstartup, zz, xx As String
-        programfileX = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
-        comstartup = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
-        desktop = comstartup.Substring(0, comstartup.LastIndexOf("\"))
+        Dim desktopFolder, profileFolder As String
+        desktopFolder = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        profileFolder = desktopFolder.Substring(0, desktopFolder.LastIndexOf("\"))
         Try
 
             'keys
@@ -111,8 +104,8 @@ Partial Public Class MainMenu
             Try
                 ' Removes Run entries whose command mentions BabylonToolbar, first for the current
                 ' user and then for the machine.
-                deleteStartup("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run\")
-                deleteStartup("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run\")
+                deleteBabylonRunValues("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run\")
+                deleteBabylonRunValues("HKEY_LOCAL_MACHINE", "Software\Microsoft\Windows\CurrentVersion\Run\")
 
             Catch ex As Exception
             End Try
@@ -139,10 +132,9 @@ Partial Public Class MainMenu
     End Sub
 
     Public Sub deleteHao()
-        Dim a, desktop, programfileX, programfileX86, comstartup, zz, xx As String
-        programfileX = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
-        comstartup = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
-        desktop = comstartup.Substring(0, comstartup.LastIndexOf("\"))
+        Dim desktopFolder, profileFolder As String
+        desktopFolder = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        profileFolder = desktopFolder.Substring(0, desktopFolder.LastIndexOf("\"))
         ' Unlike deleteAsk and deleteBabylon, the outer catch here is empty, so no error from this
         ' routine is ever shown to the user.
         Try
@@ -177,13 +169,13 @@ Partial Public Class MainMenu
             'files and folders
             Try
                 If protection Then
-                    moveDirectory(desktop, "\Application Data\", "baidu", False)
+                    moveDirectory(profileFolder, "\Application Data\", "baidu", False)
                     ' The folder name contains Japanese characters, so the source file must stay
                     ' in a Unicode encoding or this name will not match.
-                    moveDirectory(desktop, "\Start Menu\Programs\", "日本hao123", False)
+                    moveDirectory(profileFolder, "\Start Menu\Programs\", "日本hao123", False)
                 Else
-                    restoreDirectory(desktop, "\Application Data\", "baidu")
-                    restoreDirectory(desktop, "\Start Menu\Programs\", "日本hao123")
+                    restoreDirectory(profileFolder, "\Application Data\", "baidu")
+                    restoreDirectory(profileFolder, "\Start Menu\Programs\", "日本hao123")
                 End If
 
             Catch ex As Exception
@@ -193,13 +185,13 @@ Partial Public Class MainMenu
             Try
                 ' Kept apart from the folder step so a failure there does not stop the file moves.
                 If protection Then
-                    moveFile(desktop, "\Desktop\", "hao123.lnk")
-                    moveFile(desktop, "\Local Settings\Temp\", "bdg1.tmp")
-                    moveFile(desktop, "\Local Settings\Temp\", "bdg2.tmp")
+                    moveFile(profileFolder, "\Desktop\", "hao123.lnk")
+                    moveFile(profileFolder, "\Local Settings\Temp\", "bdg1.tmp")
+                    moveFile(profileFolder, "\Local Settings\Temp\", "bdg2.tmp")
                 Else
-                    restoreFile(desktop, "\Desktop\", "hao123.lnk")
-                    restoreFile(desktop, "\Local Settings\Temp\", "bdg1.tmp")
-                    restoreFile(desktop, "\Local Settings\Temp\", "bdg2.tmp")
+                    restoreFile(profileFolder, "\Desktop\", "hao123.lnk")
+                    restoreFile(profileFolder, "\Local Settings\Temp\", "bdg1.tmp")
+                    restoreFile(profileFolder, "\Local Settings\Temp\", "bdg2.tmp")
                 End If
             Catch ex As Exception
             End Try
@@ -214,16 +206,13 @@ Partial Public Class MainMenu
     ''' case-sensitively. The names are read before the loop, so deleting inside it does not disturb
     ''' the iteration. Any exception ends the scan and leaves later values unchecked.
     ''' </summary>
-    Public Sub deleteStartup(ByVal area As String, ByVal key As String)
+    Public Sub deleteBabylonRunValues(ByVal area As String, ByVal key As String)
         Dim names() As String
-        Dim tmpStr As String = ""
-        Dim tmpValue As String = ""
         Dim x As Integer
         Try
             names = Registry.GetValueNames(area, key)
             For x = 0 To names.Length() - 1
-                tmpValue = Registry.ReadKey(area, key, names(x))
-                If tmpValue.IndexOf("BabylonToolbar") <> -1 Then
+                If Registry.ReadKey(area, key, names(x)).IndexOf("BabylonToolbar") <> -1 Then
                     Registry.DeleteValue(area, key, names(x))
                 End If
             Next
@@ -249,19 +238,15 @@ Partial Public Class MainMenu
     End Sub
 
     ''' <summary>
-    ''' Ends every process whose full executable path contains p, matched case-sensitively, so a
-    ''' short p can match unrelated programs. Unlike killProcessByName, it does not wait for the
+    ''' Ends every process whose full executable path contains pathPart, matched case-sensitively, so a
+    ''' short pathPart can match unrelated programs. Unlike killProcessByName, it does not wait for the
     ''' process to exit.
     ''' </summary>
-    Public Sub stopProcess(ByVal p As String)
-        Dim processName As String = ""
+    Public Sub stopProcess(ByVal pathPart As String)
         Dim processes() As Process = Process.GetProcesses
-        Dim systemFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.System).ToLower
         Dim filePath As String
         Dim i As Integer
-        Dim p1 As Process
-        Dim e1 As System.ComponentModel.Win32Exception
-        Dim otherEx As Exception
+        Dim proc As Process
         For i = 0 To processes.Length - 1
             filePath = ""
             ' Idle has no executable module, so reading its path would only fail.
@@ -271,20 +256,18 @@ Partial Public Class MainMenu
             Try
                 ' Re-opening by Id throws if the process exited after the snapshot above. That
                 ' case is caught and the loop moves on.
-                p1 = Process.GetProcessById(processes(i).Id)
+                proc = Process.GetProcessById(processes(i).Id)
                 Try
                     ' MainModule throws Win32Exception for processes this one cannot inspect, such
                     ' as protected system processes or 64-bit processes seen from a 32-bit one.
                     ' Those are skipped and the loop continues.
-                    filePath = p1.MainModule.FileName
-                    If filePath.IndexOf(p) <> -1 Then
-                        p1.Kill()
+                    filePath = proc.MainModule.FileName
+                    If filePath.IndexOf(pathPart) <> -1 Then
+                        proc.Kill()
                     End If
                 Catch ex As System.ComponentModel.Win32Exception
-                    e1 = ex
                 End Try
             Catch e As Exception
-                otherEx = e
             End Try
         Next
     End Sub

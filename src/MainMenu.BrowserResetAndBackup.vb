@@ -100,10 +100,10 @@ Partial Public Class MainMenu
 
 
                 'ie　babylon
-                Dim asi As String = Registry.ReadKey("HKEY_CURRENT_USER", "Software\Microsoft\Internet Explorer\Search", "SearchAssistant")
+                Dim searchAssistant As String = Registry.ReadKey("HKEY_CURRENT_USER", "Software\Microsoft\Internet Explorer\Search", "SearchAssistant")
                 ' IndexOf here is case-sensitive, so only the lowercase text matches. An exception
                 ' in this block only shows "2:", because the deletes above have already run.
-                If asi.IndexOf("babylon") <> -1 Then
+                If searchAssistant.IndexOf("babylon") <> -1 Then
                     Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Microsoft\Internet Explorer\Search", "SearchAssistant")
                     Registry.DeleteKey("HKEY_CURRENT_USER", "Software\Microsoft\Internet Explorer\Search", "SearchAssistant")
                 End If
@@ -160,14 +160,12 @@ Partial Public Class MainMenu
         End Try
         'appdata　ローカル
         Dim appData As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData)
-        'パスフォルダ
-        Dim path As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles)
         'デスクトップ
         Dim desktop As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory)
         'ユーザー
         Dim userPath As String = desktop.Substring(0, desktop.LastIndexOf("\"))
         'chrome　ユーザーフォルダー
-        'appdata　ローカル/Google/Chrome/Userdataの中のdefaultを削除
+        'appdata　ローカル/Google/Chrome/Userdataの中のdefaultをバックアップへ移動（または復元）
         Try
             ' Only the Default profile is moved; other Chrome profiles under User Data are left
             ' alone.
@@ -180,7 +178,7 @@ Partial Public Class MainMenu
             MsgBox(ex.Message)
         End Try
         Try
-            'レジストリから検索設定を消去
+            'Google Update の自動起動（Run）をレジストリから消去
             Registry.DeleteValue("HKEY_CURRENT_USER", "Software\Microsoft\Windows\CurrentVersion\Run\", "Google Update")
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -196,12 +194,8 @@ Partial Public Class MainMenu
         Dim appData As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData)
         'デスクトップ
         Dim desktop As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory)
-        'パスフォルダ
-        Dim path As String
         'ユーザー
         Dim userPath As String = desktop.Substring(0, desktop.LastIndexOf("\"))
-        'ファイルフォルダ
-        path = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles)
         'プロファイル　ローアミング>mozilla>ファイル　profiles
         Try
             If protection = True Then
@@ -223,15 +217,15 @@ Partial Public Class MainMenu
     ''' One line is added for each root where the folder exists. A program present in both Program
     ''' Files folders is listed twice.
     ''' </summary>
-    Public Sub checkProgram(path As String)
-        If System.IO.Directory.Exists("C:\Program Files\" & path) Then
-            FormClean.TextBox1.Text += path & vbNewLine
+    Public Sub checkProgram(programName As String)
+        If System.IO.Directory.Exists("C:\Program Files\" & programName) Then
+            FormClean.TextBox1.Text += programName & vbNewLine
         End If
-        If System.IO.Directory.Exists("C:\Program Files (x86)\" & path) Then
-            FormClean.TextBox1.Text += path & vbNewLine
+        If System.IO.Directory.Exists("C:\Program Files (x86)\" & programName) Then
+            FormClean.TextBox1.Text += programName & vbNewLine
         End If
-        If System.IO.Directory.Exists("C:\ProgramData\" & path) Then
-            FormClean.TextBox1.Text += path & vbNewLine
+        If System.IO.Directory.Exists("C:\ProgramData\" & programName) Then
+            FormClean.TextBox1.Text += programName & vbNewLine
         End If
     End Sub
 
@@ -240,12 +234,12 @@ Partial Public Class MainMenu
     ''' Order: stop the program, remove its shortcuts, then move or restore its folder under each
     ''' root.
     ''' </summary>
-    Public Sub deleteProgram(path As String)
+    Public Sub deleteProgram(programName As String)
         'パスフォルダ
-        Dim pathh As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles)
+        Dim root As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles)
         'プログラムを一旦止める
         Try
-            stopProcess(path)
+            stopProcess(programName)
         Catch ex As Exception
 
         End Try
@@ -253,19 +247,16 @@ Partial Public Class MainMenu
         'ショートカット削除
         Try
             'ショートカット　デスクトップ
-            Dim fpath As String() = IO.Directory.GetFiles(System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory),
+            Dim shortcutFiles As String() = IO.Directory.GetFiles(System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory),
                             "*.lnk", IO.SearchOption.AllDirectories)
             Dim objShell = CreateObject("Wscript.Shell")
-            For Each LnkName As String In fpath
+            For Each LnkName As String In shortcutFiles
 
 
                 ' Opening an existing .lnk through CreateShortcut only reads its fields; nothing
                 ' is saved back.
-                Dim iShell = objShell.CreateShortcut(LnkName)
-                Dim targetPath = iShell.TargetPath
-                'ターゲットパスしてみるとブラウザの場合は
-                '"C:\Program Files (x86)\Norton\~" というのがあった
-                If targetPath.Contains(path) Then
+                Dim shortcut = objShell.CreateShortcut(LnkName)
+                If shortcut.TargetPath.Contains(programName) Then
                     IO.File.Delete(LnkName)
                 End If
             Next
@@ -276,17 +267,14 @@ Partial Public Class MainMenu
         If Selnerel.info.OSText <> "XP" Then
             Try
                 ' 探すフォルダ、拡張子、探索方法を指定する
-                Dim fpath As String() = IO.Directory.GetFiles("C:\Users\Public\Desktop",
+                Dim shortcutFiles As String() = IO.Directory.GetFiles("C:\Users\Public\Desktop",
                             "*.lnk", IO.SearchOption.AllDirectories)
                 Dim objShell = CreateObject("Wscript.Shell")
-                For Each LnkName As String In fpath
+                For Each LnkName As String In shortcutFiles
 
 
-                    Dim iShell = objShell.CreateShortcut(LnkName)
-                    Dim targetPath = iShell.TargetPath
-                    'ターゲットパスしてみるとブラウザの場合は
-                    '"C:\Program Files (x86)\Norton\~" というのがあった
-                    If targetPath.Contains(path) Then
+                    Dim shortcut = objShell.CreateShortcut(LnkName)
+                    If shortcut.TargetPath.Contains(programName) Then
                         IO.File.Delete(LnkName)
                     End If
                 Next
@@ -300,9 +288,9 @@ Partial Public Class MainMenu
                 ' overWrite is True, so each call replaces the older program backup. If the
                 ' special folder and the fixed root below are the same folder, the second call
                 ' finds the source already moved and does nothing.
-                moveDirectory(pathh, "\", path, True)
+                moveDirectory(root, "\", programName, True)
             Else
-                restoreDirectory(pathh, "\", path)
+                restoreDirectory(root, "\", programName)
             End If
         Catch ex As Exception
 
@@ -310,66 +298,66 @@ Partial Public Class MainMenu
 
         ' The root is reassigned for each fixed location. The delete check below uses the current
         ' value.
-        pathh = "C:\Program Files"
+        root = "C:\Program Files"
         '$--------プログラムファイル else
         Try
             If protection Then
-                moveDirectory(pathh, "\", path, True)
+                moveDirectory(root, "\", programName, True)
             Else
-                restoreDirectory(pathh, "\", path)
+                restoreDirectory(root, "\", programName)
             End If
         Catch ex As Exception
 
         End Try
 
-        'フォルダ物　削除
+        '同名のファイル　削除
         Try
             ' File.Exists is true only for a file, so the moved folder is unaffected. A file with
             ' this name is deleted outright without a backup, and this runs in both modes.
-            If IO.File.Exists(pathh & "\" & path) Then
-                IO.File.Delete(pathh & "\" & path)
+            If IO.File.Exists(root & "\" & programName) Then
+                IO.File.Delete(root & "\" & programName)
             End If
         Catch ex As Exception
 
         End Try
 
-        pathh = "C:\Program Files (x86)"
+        root = "C:\Program Files (x86)"
         '$--------プログラムファイル else
         Try
             If protection Then
-                moveDirectory(pathh, "\", path, True)
+                moveDirectory(root, "\", programName, True)
             Else
-                restoreDirectory(pathh, "\", path)
+                restoreDirectory(root, "\", programName)
             End If
         Catch ex As Exception
 
         End Try
 
-        'フォルダ物　削除
+        '同名のファイル　削除
         Try
-            If IO.File.Exists(pathh & "\" & path) Then
-                IO.File.Delete(pathh & "\" & path)
+            If IO.File.Exists(root & "\" & programName) Then
+                IO.File.Delete(root & "\" & programName)
             End If
         Catch ex As Exception
 
         End Try
 
-        pathh = "C:\ProgramData"
+        root = "C:\ProgramData"
         '$--------プログラムファイル else
         Try
             If protection Then
-                moveDirectory(pathh, "\", path, True)
+                moveDirectory(root, "\", programName, True)
             Else
-                restoreDirectory(pathh, "\", path)
+                restoreDirectory(root, "\", programName)
             End If
         Catch ex As Exception
 
         End Try
 
-        'フォルダ物　削除
+        '同名のファイル　削除
         Try
-            If IO.File.Exists(pathh & "\" & path) Then
-                IO.File.Delete(pathh & "\" & path)
+            If IO.File.Exists(root & "\" & programName) Then
+                IO.File.Delete(root & "\" & programName)
             End If
         Catch ex As Exception
 
@@ -383,19 +371,18 @@ Partial Public Class MainMenu
             ' "C:\Program Files" gives "\Program Files", and the backup goes to
             ' installPath\backup\Program Files plus dir and target. Roots with the same last
             ' folder name share one backup location.
-            Dim sefpath = path.Substring(path.LastIndexOf("\"))
-            '""Applcation　ローアミング　のフォルダー
+            Dim rootFolderName = path.Substring(path.LastIndexOf("\"))
             If IO.Directory.Exists(path & dir & target) Then
 
                 ' The move runs only when overWrite is set or no backup exists yet. Browser
                 ' profiles are called without overWrite, so an existing backup is never replaced
                 ' and the live folder then stays where it is.
-                If overWrite Or Not IO.Directory.Exists(Selnerel.installPath & "\backup" & sefpath & dir & target) Then
+                If overWrite Or Not IO.Directory.Exists(Selnerel.installPath & "\backup" & rootFolderName & dir & target) Then
                     'データが古かったら削除してから追加
                     Try
                         ' Directory.Move throws if the destination exists, so the old backup is
                         ' removed first.
-                        IO.Directory.Delete(Selnerel.installPath & "\backup" & sefpath & dir & target, True)
+                        IO.Directory.Delete(Selnerel.installPath & "\backup" & rootFolderName & dir & target, True)
                     Catch ex As Exception
 
                     End Try
@@ -403,7 +390,7 @@ Partial Public Class MainMenu
                     Try
                         ' Only the parent is created. Move needs the parent to exist and the
                         ' destination itself to be absent.
-                        IO.Directory.CreateDirectory(Selnerel.installPath & "\backup" & sefpath & dir)
+                        IO.Directory.CreateDirectory(Selnerel.installPath & "\backup" & rootFolderName & dir)
                     Catch ex As Exception
 
                     End Try
@@ -421,7 +408,7 @@ Partial Public Class MainMenu
                     Try
                         ' Directory.Move cannot cross volumes. If installPath is on another drive,
                         ' the exception is swallowed and the source stays in place.
-                        IO.Directory.Move(path & dir & target, Selnerel.installPath & "\backup" & sefpath & dir & target)
+                        IO.Directory.Move(path & dir & target, Selnerel.installPath & "\backup" & rootFolderName & dir & target)
                     Catch ex As Exception
 
                     End Try
@@ -435,11 +422,10 @@ Partial Public Class MainMenu
     Public Sub restoreDirectory(path As String, dir As String, target As String)
         Try
 
-            '------------------ローカルデータ （デスクトップ）
-            Dim sefpath = path.Substring(path.LastIndexOf("\"))
+            Dim rootFolderName = path.Substring(path.LastIndexOf("\"))
 
             ' With no backup there is nothing to restore, and the live folder stays.
-            If Not IO.Directory.Exists(Selnerel.installPath & "\backup" & sefpath & dir & target) Then Exit Sub
+            If Not IO.Directory.Exists(Selnerel.installPath & "\backup" & rootFolderName & dir & target) Then Exit Sub
             If IO.Directory.Exists(path & dir & target) Then
 
                 '元々のデータがある場合削除してから追加
@@ -462,7 +448,7 @@ Partial Public Class MainMenu
             Try
                 ' The backup is moved, not copied, so a restore uses it up and a second restore
                 ' finds nothing.
-                IO.Directory.Move(Selnerel.installPath & "\backup" & sefpath & dir & target, path & dir & target)
+                IO.Directory.Move(Selnerel.installPath & "\backup" & rootFolderName & dir & target, path & dir & target)
             Catch ex As Exception
 
             End Try

@@ -350,7 +350,7 @@ Partial Public Class MainMenu
     End Sub
 
     Private Sub Button37_Click(sender As Object, e As EventArgs) Handles Button37.Click
-        Dim app As Process = System.Diagnostics.Process.Start("appwiz.cpl")
+        System.Diagnostics.Process.Start("appwiz.cpl")
     End Sub
 
 #Region "BAVP"

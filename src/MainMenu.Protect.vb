@@ -355,15 +355,15 @@ Partial Public Class MainMenu
     ''' profiles are left alone. The parameter has no declared type and is joined into the path as
     ''' given.
     ''' </summary>
-    Public Sub deleteExtension(ByVal dir)
+    Public Sub deleteExtension(ByVal extensionId)
         ' LocalApplicationData is the folder of the user running the process.
         Dim appData As String = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
         Try
-            If Directory.Exists(appData & "\Google\Chrome\User Data\Default\Extensions\" & dir) Then
+            If Directory.Exists(appData & "\Google\Chrome\User Data\Default\Extensions\" & extensionId) Then
                 ' Recursive delete removes every version subfolder of the extension. Files that
                 ' are locked, for example while Chrome is running, raise an exception that is
                 ' swallowed, so the folder can be left partly removed.
-                System.IO.Directory.Delete(appData & "\Google\Chrome\User Data\Default\Extensions\" & dir, True)
+                System.IO.Directory.Delete(appData & "\Google\Chrome\User Data\Default\Extensions\" & extensionId, True)
             End If
         Catch ex As Exception
 

@@ -6,18 +6,18 @@ Partial Public Class MainMenu
 
     Sub moveFile(path As String, dir As String, target As String)
         Try
-            Dim pathE As String = path.Substring(path.LastIndexOf("\"))
+            Dim rootFolderName As String = path.Substring(path.LastIndexOf("\"))
             If File.Exists(path & dir & target) Then
                 Try
-                    File.Delete(Selnerel.installPath & "\backup" & pathE & dir & target)
+                    File.Delete(Selnerel.installPath & "\backup" & rootFolderName & dir & target)
                 Catch ex As Exception
                 End Try
                 Try
-                    System.IO.Directory.CreateDirectory(Selnerel.installPath & "\backup" & pathE & dir)
+                    System.IO.Directory.CreateDirectory(Selnerel.installPath & "\backup" & rootFolderName & dir)
                 Catch ex As Exception
                 End Try
                 Try
-                    System.IO.File.Move(path & dir & target, Selnerel.installPath & "\backup" & pathE & dir & target)
+                    System.IO.File.Move(path & dir & target, Selnerel.installPath & "\backup" & rootFolderName & dir & target)
                 Catch ex As Exception
                 End Try
             End If
@@ -26,8 +26,8 @@ Partial Public Class MainMenu
     End Sub
     Sub restoreFile(path As String, dir As String, target As String)
         Try
-            Dim pathE As String = path.Substring(path.LastIndexOf("\"))
-            If Not File.Exists(Selnerel.installPath & "\backup" & pathE & dir & target) Then Exit Sub
+            Dim rootFolderName As String = path.Substring(path.LastIndexOf("\"))
+            If Not File.Exists(Selnerel.installPath & "\backup" & rootFolderName & dir & target) Then Exit Sub
             If File.Exists(path & dir & target) Then
                 Try
                     File.Delete(path & dir & target)
@@ -40,7 +40,7 @@ Partial Public Class MainMenu
             Catch ex As Exception
             End Try
             Try
-                File.Move(Selnerel.installPath & "\backup" & pathE & dir & target, path & dir & target)
+                File.Move(Selnerel.installPath & "\backup" & rootFolderName & dir & target, path & dir & target)
             Catch ex As Exception
             End Try
         Catch ex As Exception
@@ -57,7 +57,7 @@ Partial Public Class MainMenu
         Clipboard.SetText(sender.Text)
     End Sub
 
-    Private Sub Label8_Click(sender As Object, e As EventArgs) Handles Button62.Click
+    Private Sub Button62_Click(sender As Object, e As EventArgs) Handles Button62.Click
         checkDeleted()
         FormClean.ControlBox = True
         FormClean.ShowDialog()
@@ -65,25 +65,24 @@ Partial Public Class MainMenu
     End Sub
 
     Sub checkDeleted()
-        Dim folderRm As String = ""
+        Dim removedList As String = ""
         Try
-            Dim ListD() As String = System.IO.Directory.GetDirectories(Selnerel.installPath & "\backup")
+            Dim backupFolders() As String = System.IO.Directory.GetDirectories(Selnerel.installPath & "\backup")
 
-            For Each targetD As String In ListD
+            For Each folderName As String In backupFolders
                 Try
-                    If (targetD.LastIndexOf("\") > 0) Then
-                        targetD = targetD.Substring(targetD.LastIndexOf("\") + 1)
+                    If (folderName.LastIndexOf("\") > 0) Then
+                        folderName = folderName.Substring(folderName.LastIndexOf("\") + 1)
                     End If
                     ' Mono joins the listed names with "/".
-                    targetD = IO.Path.GetFileName(targetD)
-                    If (Not targetD = "Program Files") And Not targetD = "Program Files (x86)" And Not targetD = "ProgramData" And Not targetD = "update" And (vbCrLf & folderRm).IndexOf(vbCrLf & targetD & " 駆除日（") = -1 Then
-                        Dim rResult As String = "N/F"
-                        rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & targetD)
+                    folderName = IO.Path.GetFileName(folderName)
+                    If (Not folderName = "Program Files") And Not folderName = "Program Files (x86)" And Not folderName = "ProgramData" And Not folderName = "update" And (vbCrLf & removedList).IndexOf(vbCrLf & folderName & " 駆除日（") = -1 Then
+                        Dim removalDate As String = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & folderName)
 
-                        If Not rResult = "N/F" Then
-                            folderRm = folderRm & targetD & " 駆除日（" & rResult & "）" & vbCrLf
+                        If Not removalDate = "N/F" Then
+                            removedList = removedList & folderName & " 駆除日（" & removalDate & "）" & vbCrLf
 
-                            addRid(targetD, rResult)
+                            addRid(folderName, removalDate)
                         End If
                     End If
 
@@ -96,21 +95,20 @@ Partial Public Class MainMenu
         End Try
         Try
 
-            Dim List() As String = System.IO.Directory.GetDirectories(Selnerel.installPath & "\backup\Program Files")
-            For Each target As String In List
+            Dim folders() As String = System.IO.Directory.GetDirectories(Selnerel.installPath & "\backup\Program Files")
+            For Each target As String In folders
                 Try
                     If (target.LastIndexOf("\") > 0) Then
                         target = target.Substring(target.LastIndexOf("\") + 1)
                     End If
                     target = IO.Path.GetFileName(target)
-                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And (vbCrLf & folderRm).IndexOf(vbCrLf & target & " 駆除日（") = -1 Then
-                        Dim rResult As String = "N/F"
-                        rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
+                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And (vbCrLf & removedList).IndexOf(vbCrLf & target & " 駆除日（") = -1 Then
+                        Dim removalDate As String = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
 
-                        If Not rResult = "N/F" Then
-                            folderRm = folderRm & target & " 駆除日（" & rResult & "）" & vbCrLf
+                        If Not removalDate = "N/F" Then
+                            removedList = removedList & target & " 駆除日（" & removalDate & "）" & vbCrLf
 
-                            addRid(target, rResult)
+                            addRid(target, removalDate)
                         End If
                     End If
 
@@ -122,21 +120,20 @@ Partial Public Class MainMenu
 
         End Try
         Try
-            Dim List() As String = System.IO.Directory.GetDirectories(Selnerel.installPath & "\backup\Program Files (x86)")
-            For Each target As String In List
+            Dim folders() As String = System.IO.Directory.GetDirectories(Selnerel.installPath & "\backup\Program Files (x86)")
+            For Each target As String In folders
                 Try
                     If (target.LastIndexOf("\") > 0) Then
                         target = target.Substring(target.LastIndexOf("\") + 1)
                     End If
                     target = IO.Path.GetFileName(target)
-                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And (vbCrLf & folderRm).IndexOf(vbCrLf & target & " 駆除日（") = -1 Then
-                        Dim rResult As String = "N/F"
-                        rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
+                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And (vbCrLf & removedList).IndexOf(vbCrLf & target & " 駆除日（") = -1 Then
+                        Dim removalDate As String = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
 
-                        If Not rResult = "N/F" Then
-                            folderRm = folderRm & target & " 駆除日（" & rResult & "）" & vbCrLf
+                        If Not removalDate = "N/F" Then
+                            removedList = removedList & target & " 駆除日（" & removalDate & "）" & vbCrLf
 
-                            addRid(target, rResult)
+                            addRid(target, removalDate)
                         End If
                     End If
 
@@ -148,21 +145,20 @@ Partial Public Class MainMenu
 
         End Try
         Try
-            Dim List() As String = System.IO.Directory.GetDirectories(Selnerel.installPath & "\backup\ProgramData")
-            For Each target As String In List
+            Dim folders() As String = System.IO.Directory.GetDirectories(Selnerel.installPath & "\backup\ProgramData")
+            For Each target As String In folders
                 Try
                     If (target.LastIndexOf("\") > 0) Then
                         target = target.Substring(target.LastIndexOf("\") + 1)
                     End If
                     target = IO.Path.GetFileName(target)
-                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And (vbCrLf & folderRm).IndexOf(vbCrLf & target & " 駆除日（") = -1 Then
-                        Dim rResult As String = "N/F"
-                        rResult = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
+                    If (Not target = "Program Files") And Not target = "Program Files (x86)" And Not target = "ProgramData" And Not target = "update" And (vbCrLf & removedList).IndexOf(vbCrLf & target & " 駆除日（") = -1 Then
+                        Dim removalDate As String = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & target)
 
-                        If Not rResult = "N/F" Then
-                            folderRm = folderRm & target & " 駆除日（" & rResult & "）" & vbCrLf
+                        If Not removalDate = "N/F" Then
+                            removedList = removedList & target & " 駆除日（" & removalDate & "）" & vbCrLf
 
-                            addRid(target, rResult)
+                            addRid(target, removalDate)
                         End If
                     End If
 
@@ -173,7 +169,7 @@ Partial Public Class MainMenu
         Catch ex As Exception
 
         End Try
-        FormClean.TextBox1.Text = folderRm
+        FormClean.TextBox1.Text = removedList
         If FormClean.TextBox1.Text <> "" Then
             FormClean.Label1.Text = "下記ソフトを駆除しました"
         Else
@@ -461,10 +457,10 @@ Partial Public Class MainMenu
     End Sub
 
     Sub sendDeleted(folder As String)
-        Dim rResult As String = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & folder)
+        Dim removalDate As String = Registry.ReadKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "rem-" & folder)
 
-        If Not rResult = "N/F" Then
-            addRid(folder, rResult)
+        If Not removalDate = "N/F" Then
+            addRid(folder, removalDate)
         End If
     End Sub
 

@@ -9,35 +9,35 @@ Partial Public Class MainMenu
     ''' </summary>
     Sub Tune()
         Try
-            Dim buf As String()
+            Dim optOutNames As String()
             Dim num As Integer = 1
             Dim Txt As String = ""
             Dim txt2 As String
-            Dim num2 As Integer
-            Dim pattern As String
-            Dim fs As Boolean
+            Dim windowsOnAt As Integer
+            Dim tunedValue As String
+            Dim applyRow As Boolean
 
             'レジストリ変更
-            buf = Mod_Master.getConf(Selnerel.info.OSText)
+            optOutNames = Mod_Master.getConf(Selnerel.info.OSText)
             For i As Integer = 0 To Form_Master.Master.RowCount - 1
-                fs = True
+                applyRow = True
                 ' Rows whose name in column 1 appears in the configured list for this OS are
                 ' skipped.
-                For Each s2 As String In buf
-                    If (CStr(Form_Master.Master.Item(1, i).Value) = s2) Then
-                        fs = False
+                For Each optOutName As String In optOutNames
+                    If (CStr(Form_Master.Master.Item(1, i).Value) = optOutName) Then
+                        applyRow = False
                     End If
                 Next
-                If (fs = True) Then
+                If (applyRow = True) Then
                     ' Columns from 8 onward hold one target value per OS, picked by the OS list's
                     ' index. "N/U" means the row is not used on that OS.
-                    pattern = Form_Master.Master.Item(8 + Selnerel.OSList.SelectedIndex, i).Value
+                    tunedValue = Form_Master.Master.Item(8 + Selnerel.OSList.SelectedIndex, i).Value
                     Try
-                        If (CStr(Form_Master.Master.Item(8 + Selnerel.OSList.SelectedIndex, i).Value) <> "N/U") Then
-                            Call Registry.WriteKey(Form_Master.Master.Item(2, i).Value, Form_Master.Master.Item(3, i).Value, Form_Master.Master.Item(4, i).Value, Form_Master.Master.Item(5, i).Value, pattern)
+                        If (tunedValue <> "N/U") Then
+                            Call Registry.WriteKey(Form_Master.Master.Item(2, i).Value, Form_Master.Master.Item(3, i).Value, Form_Master.Master.Item(4, i).Value, Form_Master.Master.Item(5, i).Value, tunedValue)
                             ' Column 6 records what was written, and Detune compares it with
                             ' column 7.
-                            Form_Master.Master.Item(6, i).Value = pattern
+                            Form_Master.Master.Item(6, i).Value = tunedValue
                         End If
                     Catch ex As Exception
                         If (CStr(Form_Master.Master.Item(1, i).Value) <> "USBポーリング間隔変更") Then
@@ -56,33 +56,33 @@ Partial Public Class MainMenu
             Next
 
             'CSRSS変更
-            Dim key As String
-            Dim index As Integer
+            Dim windowsValue As String
+            Dim sharedSectionStart As Integer
             Dim dataAfterValue As String,
             dataBeforeValue As String,
-            dataValue As String,
-            temp As String
+            sharedSection As String,
+            newWindowsValue As String
 
-            key = Registry.ReadKey("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\Control\Session Manager\SubSystems", "Windows") 'keyをRead
-            ' 22 is the length of "Windows SharedSection=", so index points at the first character
+            windowsValue = Registry.ReadKey("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\Control\Session Manager\SubSystems", "Windows")
+            ' 22 is the length of "Windows SharedSection=", so sharedSectionStart points at the first character
             ' of the value after the equals sign.
-            index = key.IndexOf("Windows SharedSection=") + 22
-            num2 = key.IndexOf("Windows=On")
-            dataBeforeValue = key.Substring(0, index)
-            ' The value runs up to "Windows=On". If that marker is missing, num2 is -1, Substring
+            sharedSectionStart = windowsValue.IndexOf("Windows SharedSection=") + 22
+            windowsOnAt = windowsValue.IndexOf("Windows=On")
+            dataBeforeValue = windowsValue.Substring(0, sharedSectionStart)
+            ' The value runs up to "Windows=On". If that marker is missing, windowsOnAt is -1, Substring
             ' throws, and the outer Catch skips every fixed write below as well.
-            dataValue = Trim(key.Substring(index, num2 - index))
-            dataAfterValue = key.Substring(num2)
+            sharedSection = Trim(windowsValue.Substring(sharedSectionStart, windowsOnAt - sharedSectionStart))
+            dataAfterValue = windowsValue.Substring(windowsOnAt)
             ' The current value is copied to the program's own key for Detune, unless it is already
             ' the tuned value written below, so a second run keeps the saved original.
-            If (dataValue <> "2048,20480,1024") Then
-                Call Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "SharedSection", "REG_SZ", dataValue)
+            If (sharedSection <> "2048,20480,1024") Then
+                Call Registry.WriteKey("HKEY_LOCAL_MACHINE", "Software\Selnerel\Selnerel", "SharedSection", "REG_SZ", sharedSection)
             End If
             ' The space lost to Trim is put back. For example, "SharedSection=1024,20480,768
             ' Windows=On" becomes "SharedSection=2048,20480,1024 Windows=On".
-            temp = dataBeforeValue + "2048,20480,1024" + " " + dataAfterValue
+            newWindowsValue = dataBeforeValue + "2048,20480,1024" + " " + dataAfterValue
 
-            Call Registry.WriteKeyWithSameType("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\Control\Session Manager\SubSystems", "Windows", temp)
+            Call Registry.WriteKeyWithSameType("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\Control\Session Manager\SubSystems", "Windows", newWindowsValue)
 
             Registry.WriteKey("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\services\LanmanWorkstation\Parameters", "IRPStackSize", "REG_DWORD", "30")
             Registry.WriteKey("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\services\LanmanWorkstation\Parameters", "MaxMpxCt", "REG_DWORD", "255")
@@ -178,23 +178,23 @@ Partial Public Class MainMenu
 
         Try
             'CSRSS変更
-            Dim key As String
-            Dim index As Integer, num2 As Integer
+            Dim windowsValue As String
+            Dim sharedSectionStart As Integer, windowsOnAt As Integer
             Dim dataAfterValue As String,
                 dataBeforeValue As String,
-                dataValue As String,
-                temp As String
+                sharedSection As String,
+                newWindowsValue As String
 
-            key = Registry.ReadKey("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\Control\Session Manager\SubSystems", "Windows") 'keyをRead
-            index = key.IndexOf("Windows SharedSection=") + 22
-            num2 = key.IndexOf("Windows=On")
-            dataBeforeValue = key.Substring(0, index)
-            dataValue = Trim(key.Substring(index, num2 - index))
-            dataAfterValue = key.Substring(num2)
+            windowsValue = Registry.ReadKey("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\Control\Session Manager\SubSystems", "Windows")
+            sharedSectionStart = windowsValue.IndexOf("Windows SharedSection=") + 22
+            windowsOnAt = windowsValue.IndexOf("Windows=On")
+            dataBeforeValue = windowsValue.Substring(0, sharedSectionStart)
+            sharedSection = Trim(windowsValue.Substring(sharedSectionStart, windowsOnAt - sharedSectionStart))
+            dataAfterValue = windowsValue.Substring(windowsOnAt)
             ' "N/F" means no copy was stored, so the Windows value is left as it is.
             If (Common.checkKey("SharedSection") <> "N/F") Then
-                temp = dataBeforeValue + Common.checkKey("SharedSection") + " " + dataAfterValue
-                Registry.WriteKeyWithSameType("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\Control\Session Manager\SubSystems", "Windows", temp)
+                newWindowsValue = dataBeforeValue + Common.checkKey("SharedSection") + " " + dataAfterValue
+                Registry.WriteKeyWithSameType("HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\Control\Session Manager\SubSystems", "Windows", newWindowsValue)
             End If
         Catch ex As Exception
         End Try

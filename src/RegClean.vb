@@ -1,15 +1,15 @@
 Imports System.IO
 
 Module RegClean
-    Dim fileText = ""
-    Public Sub clean()
+    Dim fileText As String = ""
+    Public Sub scan()
         Try
             ' When this folder exists, the App Paths, Help and SharedDlls scans are skipped. All
             ' other scans always run.
             If Not Directory.Exists("C:\AVS") Then
                 GetDeepPath("B", "HKEY_LOCAL_MACHINE", "SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths")
                 GetDeepHelp("F", "HKEY_LOCAL_MACHINE", "SOFTWARE\Microsoft\Windows\Help")
-                GetDeepShareDLL("I", "HKEY_LOCAL_MACHINE", "SOFTWARE\Microsoft\Windows\CurrentVersion\SharedDlls")
+                GetDeepSharedDlls("I", "HKEY_LOCAL_MACHINE", "SOFTWARE\Microsoft\Windows\CurrentVersion\SharedDlls")
             End If
             GetDeepFireWall("G", "HKEY_LOCAL_MACHINE", "SYSTEM\CurrentControlSet\Services\SharedAccess\Parameters\FirewallPolicy\StandardProfile\AuthorizedApplications")
             GetDeepPathJ("J", "HKEY_CURRENT_USER", "Software\Microsoft\Windows\ShellNoRoam\MUICache")
@@ -26,52 +26,48 @@ Module RegClean
 
             ' Hyphens replace colons because colons are not allowed in file names. The result is a
             ' file named "yyyy-MM-dd HH-mm-ss.ger".
-            Dim DateAndTime As String = DateTime.Now.ToString("yyyy-MM-dd HH-mm-ss")
-            ' Any exception earlier in clean, or in this save, is caught below and empties fileText,
+            Dim timestamp As String = DateTime.Now.ToString("yyyy-MM-dd HH-mm-ss")
+            ' Any exception earlier in scan, or in this save, is caught below and empties fileText,
             ' so delete removes nothing that no rollback file holds.
-            Common.saveFile(My.Forms.Selnerel.installPath, DateAndTime + ".ger", CStr(fileText))
+            Common.saveFile(My.Forms.Selnerel.installPath, timestamp + ".ger", fileText)
         Catch ex As Exception
             fileText = ""
         End Try
     End Sub
     Public Sub delete()
-        clean()
+        scan()
         Try
-            ' Each line has the form type###type2###area###path###valueName###value. After
+            ' Each line has the form type###valueType###area###path###valueName###value. After
             ' splitting on "###", index 2 is the hive, 3 the key path and 4 the value name.
-            Dim ss As String() = Split(CStr(fileText), vbCrLf)
-            For Each s As String In ss
+            Dim lines As String() = Split(fileText, vbCrLf)
+            For Each line As String In lines
                 Try
-                    Dim temp As String() = Split(s, "###")
-                    Dim deepno As Integer = 0
-                    Dim barcode As Integer = 0
-                    Dim softno As Integer = 0
-                    Dim step1 As String = ""
-                    Dim step2 As String = ""
-                    Dim step3 As String = ""
-                    Dim step4 As String = ""
-                    Dim step5 As String = ""
-                    Try : step1 = temp(0) : Catch ex As Exception : End Try
-                    Try : step2 = temp(1) : Catch ex As Exception : End Try
-                    Try : step3 = temp(2) : Catch ex As Exception : End Try
-                    Try : step4 = temp(3) : Catch ex As Exception : End Try
-                    Try : step5 = temp(4) : Catch ex As Exception : End Try
+                    Dim fields As String() = Split(line, "###")
+                    Dim jdlBackupAt As Integer = 0
+                    Dim toshibaAvAt As Integer = 0
+                    Dim syLinkAt As Integer = 0
+                    Dim hive As String = ""
+                    Dim keyPath As String = ""
+                    Dim valueName As String = ""
+                    Try : hive = fields(2) : Catch ex As Exception : End Try
+                    Try : keyPath = fields(3) : Catch ex As Exception : End Try
+                    Try : valueName = fields(4) : Catch ex As Exception : End Try
                     ' A record is kept when its key path contains any of these three substrings (the
                     ' dll also in the value name, where SharedDlls and MUICache keep the file), so
                     ' entries under those software folders are never deleted.
-                    Try : deepno = step4.IndexOf("JdlNetStorage\Config\Backup") : Catch ex As Exception : End Try
-                    Try : barcode = step4.IndexOf("toshiba\AVApplication") : Catch ex As Exception : End Try
-                    Try : softno = (step4 & step5).IndexOf("SyLink.dll") : Catch ex As Exception : End Try
-                    If deepno = -1 And barcode = -1 And softno = -1 Then
+                    Try : jdlBackupAt = keyPath.IndexOf("JdlNetStorage\Config\Backup") : Catch ex As Exception : End Try
+                    Try : toshibaAvAt = keyPath.IndexOf("toshiba\AVApplication") : Catch ex As Exception : End Try
+                    Try : syLinkAt = (keyPath & valueName).IndexOf("SyLink.dll") : Catch ex As Exception : End Try
+                    If jdlBackupAt = -1 And toshibaAvAt = -1 And syLinkAt = -1 Then
                         ' This skips lines with fewer than five fields, such as the empty string
                         ' after the final CRLF.
-                        If step3 <> "" And step4 <> "" And step5 <> "" Then
+                        If hive <> "" And keyPath <> "" And valueName <> "" Then
 
                             ' Both a key delete and a value delete are attempted with the same
                             ' arguments, each in its own Try, so a failure of one still lets the
                             ' other run.
-                            Try : Registry.DeleteKey(step3, step4, step5) : Catch ex As Exception : End Try
-                            Try : Registry.DeleteValue(step3, step4, step5) : Catch ex As Exception : End Try
+                            Try : Registry.DeleteKey(hive, keyPath, valueName) : Catch ex As Exception : End Try
+                            Try : Registry.DeleteValue(hive, keyPath, valueName) : Catch ex As Exception : End Try
 
                         End If
 
@@ -96,18 +92,17 @@ Module RegClean
 
         Try
             Dim subkeyList As String()
-            Dim valueKey As String()
-            valueKey = Registry.GetValueNames(area, path)
-            If TypeOf valueKey Is String() Then
-                For Each temp As String In valueKey
+            Dim valueNames As String()
+            valueNames = Registry.GetValueNames(area, path)
+            If TypeOf valueNames Is String() Then
+                For Each valueName As String In valueNames
 
-                    Dim value As String = Registry.ReadKey(area, path, temp)
-                    Dim k = area + "\" + path + "\" + temp
-                    Dim s = value
+                    Dim value As String = Registry.ReadKey(area, path, valueName)
+                    Dim k = area + "\" + path + "\" + valueName
+                    Dim s = replacePath(value)
                     Dim name As String = k.Substring(k.LastIndexOf("\") + 1)
 
-                    s = replacePath(s)
-                    Dim name2 As String = path.Substring(path.LastIndexOf("\") + 1)
+                    Dim keyName As String = path.Substring(path.LastIndexOf("\") + 1)
 
 
                     ' Only values named "Path" are considered here.
@@ -116,13 +111,13 @@ Module RegClean
                         ' named after its program, which lies in such a folder: "C:\Prog\App" under
                         ' "...\App Paths\a.exe" is tested as "C:\Prog\App\a.exe". Elsewhere the
                         ' folder itself is tested. The entry is in use while one of them exists.
-                        Dim tested = s.Split(";"c).Where(Function(d) d <> "").Select(Function(d) If(path.ToLower.Contains("\app paths\"), d + "\" + name2, d))
+                        Dim tested = s.Split(";"c).Where(Function(d) d <> "").Select(Function(d) If(path.ToLower.Contains("\app paths\"), d + "\" + keyName, d))
                         If tested.Any(Function(t) File.Exists(t) Or Directory.Exists(t)) Then
                         Else
-                            Dim type2 = Registry.ReadType(area, path, temp)
+                            Dim valueType = Registry.ReadType(area, path, valueName)
 
                             ' REG_BINARY values are never listed.
-                            If type2 <> "REG_BINARY" And fileText.indexof(area + "###" + path + "###" + temp) = -1 Then
+                            If valueType <> "REG_BINARY" And fileText.IndexOf(area + "###" + path + "###" + valueName) = -1 Then
                                 ' Values whose data contains any of these product strings are
                                 ' never listed.
                                 If value.IndexOf("Dell DataSafe Local Backup") = -1 Then
@@ -132,7 +127,7 @@ Module RegClean
                                                 If value.IndexOf("CASIO") = -1 Then
 
 
-                                                    fileText = fileText + type + "###" + type2 + "###" + area + "###" + path + "###" + temp + "###" + value + vbCrLf
+                                                    fileText = fileText + type + "###" + valueType + "###" + area + "###" + path + "###" + valueName + "###" + value + vbCrLf
 
                                                 End If
                                             End If
@@ -151,15 +146,15 @@ Module RegClean
 
             If TypeOf subkeyList Is String() Then
 
-                For Each [sub] In subkeyList
-                    Dim join As String = ""
+                For Each subkeyName In subkeyList
+                    Dim subkeyPath As String = ""
                     ' An empty path means the hive root, so no leading backslash is added.
                     If path = "" Then
-                        join = [sub]
+                        subkeyPath = subkeyName
                     Else
-                        join = path + "\" + [sub]
+                        subkeyPath = path + "\" + subkeyName
                     End If
-                    GetDeepPath(type, area, join)
+                    GetDeepPath(type, area, subkeyPath)
                 Next
             End If
         Catch ex As Exception
@@ -170,30 +165,28 @@ Module RegClean
 
         Try
             Dim subkeyList As String()
-            Dim valueKey As String()
-            valueKey = Registry.GetValueNames(area, path)
-            If TypeOf valueKey Is String() Then
-                For Each temp As String In valueKey
+            Dim valueNames As String()
+            valueNames = Registry.GetValueNames(area, path)
+            If TypeOf valueNames Is String() Then
+                For Each valueName As String In valueNames
 
-                    Dim value As String = Registry.ReadKey(area, path, temp)
-                    Dim k = area + "\" + path + "\" + temp
+                    Dim value As String = Registry.ReadKey(area, path, valueName)
+                    Dim k = area + "\" + path + "\" + valueName
 
-                    Dim s = value.Replace(";", " ")
+                    Dim s = replacePath(value.Replace(";", " "))
                     Dim name As String = k.Substring(k.LastIndexOf("\") + 1)
 
-                    s = replacePath(s)
-                    Dim name2 As String = path.Substring(path.LastIndexOf("\") + 1)
                     ' Only "LocalPackage" values are checked, and the data is tested as-is with no
                     ' key segment appended.
                     If name = "LocalPackage" Then
                         If File.Exists(s) Or Directory.Exists(s) Then
                         Else
-                            Dim type2 = Registry.ReadType(area, path, temp)
+                            Dim valueType = Registry.ReadType(area, path, valueName)
 
-                            If type2 <> "REG_BINARY" And fileText.indexof(area + "###" + path + "###" + temp) = -1 Then
+                            If valueType <> "REG_BINARY" And fileText.IndexOf(area + "###" + path + "###" + valueName) = -1 Then
 
 
-                                fileText = fileText + type + "###" + type2 + "###" + area + "###" + path + "###" + temp + "###" + value + vbCrLf
+                                fileText = fileText + type + "###" + valueType + "###" + area + "###" + path + "###" + valueName + "###" + value + vbCrLf
 
 
                             End If
@@ -207,14 +200,14 @@ Module RegClean
 
             If TypeOf subkeyList Is String() Then
 
-                For Each [sub] In subkeyList
-                    Dim join As String = ""
+                For Each subkeyName In subkeyList
+                    Dim subkeyPath As String = ""
                     If path = "" Then
-                        join = [sub]
+                        subkeyPath = subkeyName
                     Else
-                        join = path + "\" + [sub]
+                        subkeyPath = path + "\" + subkeyName
                     End If
-                    GetDeepPathQ(type, area, join)
+                    GetDeepPathQ(type, area, subkeyPath)
                 Next
             End If
         Catch ex As Exception
@@ -224,18 +217,17 @@ Module RegClean
     Public Sub GetDeepPathJ(ByVal type As String, ByVal area As String, ByVal path As String)
 
         Try
-            Dim valueKey As String()
-            valueKey = Registry.GetValueNames(area, path)
-            If TypeOf valueKey Is String() Then
-                For Each temp As String In valueKey
+            Dim valueNames As String()
+            valueNames = Registry.GetValueNames(area, path)
+            If TypeOf valueNames Is String() Then
+                For Each valueName As String In valueNames
 
-                    Dim value As String = Registry.ReadKey(area, path, temp)
-                    Dim k = area + "\" + path + "\" + temp
+                    Dim value As String = Registry.ReadKey(area, path, valueName)
+                    Dim k = area + "\" + path + "\" + valueName
                     ' The file path comes from the value name, not the data. The +9 skips
                     ' "MUICache" (8 characters) plus the following backslash.
                     Dim s = k.Substring(k.LastIndexOf("MUICache") + 9)
                     s = s.Replace("@", "")
-                    Dim name2 As String = k.Substring(k.LastIndexOf("\") + 1)
 
                     s = replacePath(s)
                     ' This cuts a trailing resource suffix. For example, "@C:\x\a.exe,-101"
@@ -246,14 +238,14 @@ Module RegClean
 
                     If File.Exists(s) Or Directory.Exists(s) Then
                     Else
-                        Dim type2 = Registry.ReadType(area, path, temp)
+                        Dim valueType = Registry.ReadType(area, path, valueName)
                         ' This replacement keeps multi-line data from breaking the
                         ' one-record-per-line format that delete splits on.
                         value = value.Replace(vbCrLf, "$$$")
-                        If fileText.indexof(area + "###" + path + "###" + temp) = -1 Then
+                        If fileText.IndexOf(area + "###" + path + "###" + valueName) = -1 Then
 
 
-                            fileText = fileText + type + "###" + type2 + "###" + area + "###" + path + "###" + temp + "###" + value + vbCrLf
+                            fileText = fileText + type + "###" + valueType + "###" + area + "###" + path + "###" + valueName + "###" + value + vbCrLf
 
                         End If
                     End If
@@ -272,24 +264,22 @@ Module RegClean
     Public Sub GetDeepHelp(ByVal type As String, ByVal area As String, ByVal path As String)
 
         Try
-            Dim valueKey As String()
-            valueKey = Registry.GetValueNames(area, path)
-            If TypeOf valueKey Is String() Then
-                For Each temp As String In valueKey
+            Dim valueNames As String()
+            valueNames = Registry.GetValueNames(area, path)
+            If TypeOf valueNames Is String() Then
+                For Each valueName As String In valueNames
 
-                    Dim value As String = Registry.ReadKey(area, path, temp)
-                    Dim k = area + "\" + path + "\" + temp
-                    Dim s = value.Replace(";", " ")
+                    Dim value As String = Registry.ReadKey(area, path, valueName)
+                    Dim s = replacePath(value.Replace(";", " "))
 
-                    s = replacePath(s)
                     If File.Exists(s) Or Directory.Exists(s) Then
                     Else
-                        Dim type2 = Registry.ReadType(area, path, temp)
+                        Dim valueType = Registry.ReadType(area, path, valueName)
 
-                        If type2 <> "REG_BINARY" And fileText.indexof(area + "###" + path + "###" + temp) = -1 Then
+                        If valueType <> "REG_BINARY" And fileText.IndexOf(area + "###" + path + "###" + valueName) = -1 Then
 
 
-                            fileText = fileText + type + "###" + type2 + "###" + area + "###" + path + "###" + temp + "###" + value + vbCrLf
+                            fileText = fileText + type + "###" + valueType + "###" + area + "###" + path + "###" + valueName + "###" + value + vbCrLf
 
                         End If
                     End If
@@ -306,28 +296,26 @@ Module RegClean
 
         Try
             Dim subkeyList As String()
-            Dim valueKey As String()
-            valueKey = Registry.GetValueNames(area, path)
-            If TypeOf valueKey Is String() Then
-                For Each temp As String In valueKey
+            Dim valueNames As String()
+            valueNames = Registry.GetValueNames(area, path)
+            If TypeOf valueNames Is String() Then
+                For Each valueName As String In valueNames
 
-                    Dim value As String = Registry.ReadKey(area, path, temp)
-                    Dim k = area + "\" + path + "\" + temp
+                    Dim value As String = Registry.ReadKey(area, path, valueName)
                     ' Text is kept up to the last dot plus three characters. For example,
                     ' "C:\a\b.exe:*:Enabled:b" becomes "C:\a\b.exe". With fewer than three
                     ' characters after the dot, Substring throws and the rest of this key is
                     ' skipped.
-                    Dim s = value.Substring(0, value.LastIndexOf(".") + 4)
+                    Dim s = replacePath(value.Substring(0, value.LastIndexOf(".") + 4))
 
-                    s = replacePath(s)
                     If File.Exists(s) Or Directory.Exists(s) Then
                     Else
-                        Dim type2 = Registry.ReadType(area, path, temp)
+                        Dim valueType = Registry.ReadType(area, path, valueName)
 
-                        If type2 <> "REG_BINARY" And fileText.indexof(area + "###" + path + "###" + temp + vbCrLf) = -1 Then
+                        If valueType <> "REG_BINARY" And fileText.IndexOf(area + "###" + path + "###" + valueName + vbCrLf) = -1 Then
 
 
-                            fileText = fileText + type + "###" + type2 + "###" + area + "###" + path + "###" + temp + "###" + value + vbCrLf
+                            fileText = fileText + type + "###" + valueType + "###" + area + "###" + path + "###" + valueName + "###" + value + vbCrLf
 
                         End If
                     End If
@@ -339,42 +327,40 @@ Module RegClean
 
             If TypeOf subkeyList Is String() Then
 
-                For Each [sub] In subkeyList
-                    Dim join As String = ""
+                For Each subkeyName In subkeyList
+                    Dim subkeyPath As String = ""
                     If path = "" Then
-                        join = [sub]
+                        subkeyPath = subkeyName
                     Else
-                        join = path + "\" + [sub]
+                        subkeyPath = path + "\" + subkeyName
                     End If
-                    GetDeepFireWall(type, area, join)
+                    GetDeepFireWall(type, area, subkeyPath)
                 Next
             End If
         Catch ex As Exception
 
         End Try
     End Sub
-    Public Sub GetDeepShareDLL(ByVal type As String, ByVal area As String, ByVal path As String)
+    Public Sub GetDeepSharedDlls(ByVal type As String, ByVal area As String, ByVal path As String)
 
         Try
             Dim subkeyList As String()
-            Dim valueKey As String()
-            valueKey = Registry.GetValueNames(area, path)
-            If TypeOf valueKey Is String() Then
-                For Each temp As String In valueKey
+            Dim valueNames As String()
+            valueNames = Registry.GetValueNames(area, path)
+            If TypeOf valueNames Is String() Then
+                For Each valueName As String In valueNames
 
-                    Dim value As String = Registry.ReadKey(area, path, temp)
-                    Dim k = area + "\" + path
+                    Dim value As String = Registry.ReadKey(area, path, valueName)
                     ' For SharedDlls the value name itself is the file path.
-                    Dim s = temp
-                    s = replacePath(s)
+                    Dim s = replacePath(valueName)
                     If File.Exists(s) Or Directory.Exists(s) Then
                     Else
-                        Dim type2 = Registry.ReadType(area, path, temp)
+                        Dim valueType = Registry.ReadType(area, path, valueName)
 
-                        If type2 <> "REG_BINARY" And fileText.indexof(area + "###" + path + "###" + temp) = -1 Then
+                        If valueType <> "REG_BINARY" And fileText.IndexOf(area + "###" + path + "###" + valueName) = -1 Then
 
 
-                            fileText = fileText + type + "###" + type2 + "###" + area + "###" + path + "###" + temp + "###" + value + vbCrLf
+                            fileText = fileText + type + "###" + valueType + "###" + area + "###" + path + "###" + valueName + "###" + value + vbCrLf
 
                         End If
                     End If
@@ -386,14 +372,14 @@ Module RegClean
 
             If TypeOf subkeyList Is String() Then
 
-                For Each [sub] In subkeyList
-                    Dim join As String = ""
+                For Each subkeyName In subkeyList
+                    Dim subkeyPath As String = ""
                     If path = "" Then
-                        join = [sub]
+                        subkeyPath = subkeyName
                     Else
-                        join = path + "\" + [sub]
+                        subkeyPath = path + "\" + subkeyName
                     End If
-                    GetDeepShareDLL(type, area, join)
+                    GetDeepSharedDlls(type, area, subkeyPath)
                 Next
             End If
         Catch ex As Exception
@@ -404,17 +390,15 @@ Module RegClean
 
         Try
             Dim value As String = Registry.ReadKey(area, path, "")
-            Dim k = area + "\" + path + "\"
-            Dim s = ""
             ' Keys whose default value reads as "N/V" are listed. This record has five fields, so
             ' the read value takes the value-name position.
             If value = "N/V" Then
 
-                Dim type2 = Registry.ReadType(area, path, "")
-                If type2 <> "REG_BINARY" And fileText.indexof(area + "###" + path) = -1 Then
+                Dim valueType = Registry.ReadType(area, path, "")
+                If valueType <> "REG_BINARY" And fileText.IndexOf(area + "###" + path) = -1 Then
 
 
-                    fileText = fileText + type + "###" + type2 + "###" + area + "###" + path + "###" + value + vbCrLf
+                    fileText = fileText + type + "###" + valueType + "###" + area + "###" + path + "###" + value + vbCrLf
 
                 End If
 
@@ -427,14 +411,14 @@ Module RegClean
 
             If TypeOf subkeyList Is String() Then
 
-                For Each [sub] In subkeyList
-                    Dim join As String = ""
+                For Each subkeyName In subkeyList
+                    Dim subkeyPath As String = ""
                     If path = "" Then
-                        join = [sub]
+                        subkeyPath = subkeyName
                     Else
-                        join = path + "\" + [sub]
+                        subkeyPath = path + "\" + subkeyName
                     End If
-                    GetDeepEmpty(type, area, join)
+                    GetDeepEmpty(type, area, subkeyPath)
                 Next
             End If
         Catch ex As Exception
