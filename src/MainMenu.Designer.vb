@@ -256,7 +256,7 @@ Partial Class MainMenu
         Me.Recommend = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.iconImage = New System.Windows.Forms.DataGridViewImageColumn()
         Me.StartupName = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DisEnable = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.IfDisabled = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Info = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.exepath = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.comp = New System.Windows.Forms.DataGridViewTextBoxColumn()

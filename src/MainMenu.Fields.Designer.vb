@@ -199,7 +199,7 @@ Partial Class MainMenu
     Friend WithEvents Recommend As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents iconImage As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents StartupName As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DisEnable As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IfDisabled As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Info As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents exepath As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents comp As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -139,7 +139,7 @@ Partial Public Class MainMenu
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.StartUpList.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.StartUpList.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.StartUpList.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.enable, Me.Recommend, Me.iconImage, Me.StartupName, Me.DisEnable, Me.Info, Me.exepath, Me.comp, Me.inRegistry, Me.ExeName, Me.fullPath, Me.Current})
+        Me.StartUpList.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.enable, Me.Recommend, Me.iconImage, Me.StartupName, Me.IfDisabled, Me.Info, Me.exepath, Me.comp, Me.inRegistry, Me.ExeName, Me.fullPath, Me.Current})
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -194,11 +194,11 @@ Partial Public Class MainMenu
         Me.StartupName.Name = "StartupName"
         Me.StartupName.Width = 57
         '
-        'DisEnable
+        'IfDisabled
         '
-        Me.DisEnable.HeaderText = "無効にした場合"
-        Me.DisEnable.Name = "DisEnable"
-        Me.DisEnable.Width = 117
+        Me.IfDisabled.HeaderText = "無効にした場合"
+        Me.IfDisabled.Name = "IfDisabled"
+        Me.IfDisabled.Width = 117
         '
         'Info
         '
