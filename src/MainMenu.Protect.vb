@@ -375,7 +375,7 @@ Partial Public Class MainMenu
     ''' fresh, and the Babylon, Hao and Ask removals run only after the FormClean dialog has been
     ''' closed.
     ''' </summary>
-    Private Sub Button60Click(sender As System.Object, e As System.EventArgs) Handles Button60.Click
+    Private Sub Button60_Click(sender As System.Object, e As System.EventArgs) Handles Button60.Click
         protection = True
         FormClean.TextBox1.Text = ""
         protect()
@@ -386,7 +386,7 @@ Partial Public Class MainMenu
 
     Public Sub protect()
         checkPrograms()
-        ' checkPrograms runs first and this test reads TextBox1 afterwards. Button60Click clears
+        ' checkPrograms runs first and this test reads TextBox1 afterwards. Button60_Click clears
         ' the box beforehand, so a non-empty result comes from this run only.
         If FormClean.TextBox1.Text <> "" Then
             If Selnerel.parentID = "j68arp7m" Then
